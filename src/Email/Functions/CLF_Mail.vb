@@ -1,0 +1,52 @@
+Imports System.Net.Mail
+Imports System.Net
+
+
+Namespace Email.Functions
+Public Class CLF_Mail
+    Private MyDirection As MailAddress
+    Private EMail As MailMessage
+    Public Function SEND_MAIL(ByVal ArrayDirections As ArrayList, _
+                              ByVal DataFrom As Structures.Email.CL_LANVALIO_Mail_config_client, _
+                              ByVal TexBody As System.Text.StringBuilder, _
+                              ByVal Subject As String, _
+                              ByVal MailPriority As System.Net.Mail.MailPriority) As Boolean
+        Dim SendOk As Boolean
+        'Preparamos el origen del e-mail
+        MyDirection = New MailAddress("remitente@mail.example", DataFrom.MyName)
+        EMail = New MailMessage
+        With EMail
+            .BodyEncoding = System.Text.Encoding.Default
+            .IsBodyHtml = False
+            .From = MyDirection
+            .Subject = Subject
+            .Priority = MailPriority
+            For i = 0 To ArrayDirections.Count - 1
+                Dim ContactoUnitario As Structures.Estructura_datos_nuevo_contacto
+                ContactoUnitario = ArrayDirections(i)
+                Dim destino As New MailAddress(ContactoUnitario.E_Mail, ContactoUnitario.Nombre, System.Text.Encoding.UTF8)
+                .To.Add(destino)
+            Next
+            .Body = TexBody.ToString
+        End With
+
+        '''''''''''''Configuraciones de servidor  smtp mail transfer Protocol
+        Dim client As New SmtpClient
+        With client
+            .Host = "mail.example"
+            .Port = 26
+            .Credentials = New Net.NetworkCredential("SMTP_USER", "SMTP_PASSWORD")
+            .EnableSsl = False
+        End With
+        My.Application.DoEvents()
+        client.SendAsync(EMail, "user")
+        SendOk = True
+        Return SendOk
+    End Function
+    Public Sub New()
+        With Me
+
+        End With
+    End Sub
+End Class
+End Namespace

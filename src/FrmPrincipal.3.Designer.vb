@@ -1,0 +1,59 @@
+Partial Class FrmPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents En15SegundosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents En30SegundosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents En45SegundosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents En1MinutoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents En2MinutosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents En5MinutosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlCierreDeVentanaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProtegerDocumentoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CrearPerfilDeContraseñaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TimerFXButtonShowResult As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripTextBoxPassword As System.Windows.Forms.TextBox
+    Friend WithEvents RTCtrlCLS As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonRTBTC_CLS As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonCadenaPrueba As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxCodexPassword As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents AcercaDeZenteDexMessengerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MásToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabelLineas As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripDropDownButton5 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents OpcionesGeneralesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FuenteDe14ptToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialogGif As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents MurallaDeCristalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AplicarMurallaDeCristalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Durante10SegundosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Durante15SegundosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Durante20SegundosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Segundos30ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Segundos45ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MinutoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Minutos2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Minutos5ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KeyGeneratorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents NaranjaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GrisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButtonPrivate As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents KEYGeneratorToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBoxPubli As System.Windows.Forms.PictureBox
+    Friend WithEvents PublicityToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PublicityToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RichTextBoxPubli As System.Windows.Forms.RichTextBox
+    Friend WithEvents TimerUpdate As System.Windows.Forms.Timer
+    Friend WithEvents RichTextBoxEncodingResult As System.Windows.Forms.RichTextBox
+    Friend WithEvents PanelOcultarRTXt As System.Windows.Forms.Panel
+
+End Class

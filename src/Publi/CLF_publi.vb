@@ -1,0 +1,5 @@
+Namespace Publi
+Public Class CLF_publi
+
+End Class
+End Namespace
