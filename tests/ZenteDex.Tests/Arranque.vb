@@ -1,0 +1,72 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Starts the program behind its date check: the steps Carga.REDIREC_STRUCTURE_FORMS runs after
+''' f_control_date, called through the program's own code, each on one STA thread of its own.
+''' </summary>
+Public Module Arranque
+
+    Public ReadOnly Property Carpeta As String
+        Get
+            Return My.Application.Info.DirectoryPath
+        End Get
+    End Property
+
+    Private Sub Paso(ByVal Nombre As String, ParamArray Args() As Object)
+        GetType(ZenteDex.Carga).GetMethod(Nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Static).Invoke(Nothing, Args)
+    End Sub
+
+    Public Sub Arrancar(Optional ByVal Internet_is_on As Boolean = False)
+        Try
+            With Carga.P_CLAVE_ACCESO
+                .ISProtected = False
+                .ClaveiD = ""
+            End With
+            Carga.P_CLAVE_ACCESO = Carga.f_clave_de_contraseña()
+        Catch
+        End Try
+        Try
+            Paso("FrmOptions_config")
+        Catch
+        End Try
+        With ZenteDex.My.Forms.FrmPrincipal
+            .CONFIGURAR_FORM()
+            Try
+                .S_Deserializar_biblioteca_de_contactos()
+            Catch
+            End Try
+        End With
+        Try
+            Paso("F_config_FrmShow")
+        Catch
+        End Try
+        Try
+            Paso("S_FrmPasswordPerfil")
+        Catch
+        End Try
+        MTex.REDIREC_CONFIG_TEX()
+        Paso("s_modo_release", Internet_is_on)
+        ' FrmSplash's next steps: without an access key the main window opens.
+        If Not Carga.P_CLAVE_ACCESO.ISProtected Then Carga.s_show_forms()
+    End Sub
+
+    ''' <summary>
+    ''' Runs a test body on a new STA thread: the program's default forms (My.Forms) belong to
+    ''' the thread that makes them, so each test gets fresh ones.
+    ''' </summary>
+    Public Sub EnHilo(ByVal Cuerpo As Action)
+        Dim Fallo As Exception = Nothing
+        Dim Hilo As New Thread(Sub()
+                                   Try
+                                       Cuerpo()
+                                   Catch ex As Exception
+                                       Fallo = ex
+                                   End Try
+                               End Sub)
+        Hilo.SetApartmentState(ApartmentState.STA)
+        Hilo.Start()
+        Hilo.Join()
+        If Fallo IsNot Nothing Then Throw New Exception(Fallo.ToString, Fallo)
+    End Sub
+End Module
