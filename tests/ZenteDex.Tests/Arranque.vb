@@ -52,10 +52,41 @@ Public Module Arranque
     End Sub
 
     ''' <summary>
-    ''' Runs a test body on a new STA thread: the program's default forms (My.Forms) belong to
-    ''' the thread that makes them, so each test gets fresh ones.
+    ''' Runs Accion and answers with Respuesta each modal box or dialog that it opens (MsgBox,
+    ''' ShowDialog), as a user would click it.
     ''' </summary>
-    Public Sub EnHilo(ByVal Cuerpo As Action)
+    Public Sub Responder(ByVal Respuesta As DialogResult, ByVal Accion As Action)
+        Dim Abiertas As New ArrayList(Application.OpenForms)
+        Dim Reloj As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler Reloj.Tick, Sub()
+                                   For Each F As Form In Application.OpenForms
+                                       If F.Modal AndAlso Not Abiertas.Contains(F) Then
+                                           F.DialogResult = Respuesta
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        Reloj.Start()
+        Try
+            Accion()
+        Finally
+            Reloj.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs a test body on a new STA thread: the program's default forms (My.Forms) belong to
+    ''' the thread that makes them, so each test gets fresh ones, as a new start would. Unless
+    ''' Conservar, the settings files are put back as shipped first.
+    ''' </summary>
+    Public Sub EnHilo(ByVal Cuerpo As Action, Optional ByVal Conservar As Boolean = False)
+        If Not Conservar Then
+            ' The settings files as shipped, and no access key.
+            For Each Archivo As String In Directory.GetFiles(Path.Combine(Carpeta, "defaults"))
+                File.Copy(Archivo, Path.Combine(Carpeta, Path.GetFileName(Archivo)), True)
+            Next
+            File.Delete(Path.Combine(Carpeta, "xtc.bin"))
+        End If
         Dim Fallo As Exception = Nothing
         Dim Hilo As New Thread(Sub()
                                    Try

@@ -13,8 +13,11 @@ Public Class CodificarTests
                    F.ToolStripTextBoxPassword.Text = "clave1"
                    F.ButtonCodificar.PerformClick()
                    Assert.NotEqual("hola mundo", F.rTXT.Text)
+                   Dim Pagina As String = Path.Combine(Carpeta, "javascript", "document.html")
+                   File.Delete(Pagina)
                    F.ButtonEnconding.PerformClick()
                    Assert.Equal("hola mundo", F.rTXT.Text)
+                   Assert.Contains("hola mundo<br />", File.ReadAllText(Pagina))
                End Sub)
     End Sub
 End Class

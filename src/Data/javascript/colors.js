@@ -1,0 +1,1 @@
+// Placeholder: the FX script colors.js is missing.

@@ -1,0 +1,1 @@
+// Placeholder: the FX script cuore.js is missing.

@@ -1,0 +1,1 @@
+// Placeholder: the FX script fall.js is missing.

@@ -1,0 +1,1 @@
+// Placeholder: the FX script lluvia.js is missing.

@@ -1,0 +1,1 @@
+// Placeholder: the FX script sfera.js is missing.

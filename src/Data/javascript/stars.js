@@ -1,0 +1,1 @@
+// Placeholder: the FX script stars.js is missing.
