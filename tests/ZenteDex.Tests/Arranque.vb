@@ -47,8 +47,17 @@ Public Module Arranque
         End Try
         MTex.REDIREC_CONFIG_TEX()
         Paso("s_modo_release", Internet_is_on)
-        ' FrmSplash's next steps: without an access key the main window opens.
-        If Not Carga.P_CLAVE_ACCESO.ISProtected Then Carga.s_show_forms()
+        ' FrmSplash's next steps: the main window, or the access key form when protected.
+        If Not Carga.P_CLAVE_ACCESO.ISProtected Then
+            Carga.s_show_forms()
+        Else
+            With ZenteDex.My.Forms.FrmClaveAcceso
+                .WindowState = FormWindowState.Normal
+                .StartPosition = FormStartPosition.CenterScreen
+                .TopMost = True
+                .Show()
+            End With
+        End If
     End Sub
 
     ''' <summary>
