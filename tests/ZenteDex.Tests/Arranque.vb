@@ -61,6 +61,19 @@ Public Module Arranque
     End Sub
 
     ''' <summary>
+    ''' Encodes and decodes the text of the main window with a valid password, as the user does
+    ''' with its two buttons, and returns the message page that the decode writes.
+    ''' </summary>
+    Public Function CodificarYDecodificar() As String
+        With ZenteDex.My.Forms.FrmPrincipal
+            .ToolStripTextBoxPassword.Text = "clave1"
+            .ButtonCodificar.PerformClick()
+            .ButtonEnconding.PerformClick()
+        End With
+        Return File.ReadAllText(Path.Combine(Carpeta, "javascript", "document.html"))
+    End Function
+
+    ''' <summary>
     ''' Runs Accion and answers with Respuesta each modal box or dialog that it opens (MsgBox,
     ''' ShowDialog), as a user would click it.
     ''' </summary>

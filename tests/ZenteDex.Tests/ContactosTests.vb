@@ -1,10 +1,15 @@
 Public Class ContactosTests
 
     <Fact>
-    Public Sub El_catalogo_de_emoticonos_se_carga_al_arrancar()
+    Public Sub El_arranque_sin_red_carga_los_emoticonos_y_avisa()
         EnHilo(Sub()
-                   Arrancar()
+                   Arrancar(Internet_is_on:=False)
                    Assert.Equal("0.gif", ZenteDex.My.Forms.FrmShow.E_Emotis("0.gif"))
+                   With ZenteDex.My.Forms.FrmInternet_control
+                       Assert.True(.Visible)
+                       .ButtonClose.PerformClick()
+                       Assert.False(.Visible)
+                   End With
                End Sub)
     End Sub
 
