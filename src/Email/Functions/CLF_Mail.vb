@@ -31,11 +31,10 @@ Public Class CLF_Mail
         End With
 
         '''''''''''''Configuraciones de servidor  smtp mail transfer Protocol
+        ' Host, port and credentials come from the program's config file
+        ' (system.net/mailSettings/smtp/network in App.config).
         Dim client As New SmtpClient
         With client
-            .Host = "mail.example"
-            .Port = 26
-            .Credentials = New Net.NetworkCredential("SMTP_USER", "SMTP_PASSWORD")
             .EnableSsl = False
         End With
         My.Application.DoEvents()

@@ -1,0 +1,85 @@
+Imports System.Configuration
+Imports System.Reflection
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Xml
+
+''' <summary>
+''' Sends through Debian's aiosmtpd, started on 127.0.0.1 at a free port with a Maildir, and
+''' pointed at through this test's own config (system.net/mailSettings/smtp/network).
+''' </summary>
+Public Class CorreoTests
+
+    Private Sub EsperarServidor(ByVal Puerto As Integer)
+        For Intento As Integer = 1 To 100
+            Try
+                Call New TcpClient("127.0.0.1", Puerto).Close()
+                Exit Sub
+            Catch ex As SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Enviar_manda_el_texto_codificado_a_los_contactos_marcados()
+        Dim Libre As New TcpListener(IPAddress.Loopback, 0)
+        Libre.Start()
+        Dim Puerto As Integer = CType(Libre.LocalEndpoint, IPEndPoint).Port
+        Libre.Stop()
+        Dim Buzon As String = Path.Combine(Path.GetTempPath(), "zentedex-maildir-" & Puerto)
+        Dim Configuracion As String = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
+        Dim Xml As New XmlDocument
+        Xml.Load(Configuracion)
+        Dim Red = CType(Xml.SelectSingleNode("//system.net/mailSettings/smtp/network"), XmlElement)
+        Red.SetAttribute("host", "127.0.0.1")
+        Red.SetAttribute("port", Puerto.ToString)
+        Xml.Save(Configuracion)
+        ConfigurationManager.RefreshSection("system.net/mailSettings/smtp")
+        ' Mono reads the config file once per domain and RefreshSection does not read it again:
+        ' dropping Mono's cached Configuration makes the next GetSection read the file anew.
+        Dim Sistema = GetType(ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)?.GetValue(Nothing)
+        Sistema?.GetType().GetField("cfg", BindingFlags.NonPublic Or BindingFlags.Instance)?.SetValue(Sistema, Nothing)
+        Dim Servidor = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m aiosmtpd -n -l 127.0.0.1:" & Puerto & " -c aiosmtpd.handlers.Mailbox " & Buzon) With {.UseShellExecute = False})
+        Try
+            EnHilo(Sub()
+                       Arrancar()
+                       Dim Firma As New ZenteDex.Structures.Email.CL_LANVALIO_Mail_config_client With {.MyName = "Ana", .MyMail_direction = "ana@example.com", .IsDefined = True}
+                       Call New ZenteDex.Functions.FrmOptions.CLF_FrmOptions().F_serializar_configuracion_mail_user(Firma)
+                       Dim F = ZenteDex.My.Forms.FrmPrincipal
+                       For Each Nombre In {"Luis", "Eva"}
+                           F.ToolStripButtonAgregarContacto.PerformClick()
+                           ZenteDex.My.Forms.FrmNewContact.TextBoxName.Text = Nombre
+                           ZenteDex.My.Forms.FrmNewContact.TextBoxEmail.Text = Nombre.ToLower & "@example.com"
+                           ZenteDex.My.Forms.FrmNewContact.ButtonSaveContact.PerformClick()
+                       Next
+                       F.rTXT.Text = "hola mundo"
+                       F.ToolStripTextBoxPassword.Text = "clave1"
+                       F.ButtonCodificar.PerformClick()
+                       F.TextBoxSubject.Text = "Lee esto"
+                       F.ComboBoxMailPriority.SelectedIndex = 2
+                       ' No contact checked: a box says so, and nothing goes out.
+                       Responder(DialogResult.OK, Sub() F.ButtonEnviarEmail.PerformClick())
+                       F.CheckedListBox.SetItemChecked(1, True)
+                       EsperarServidor(Puerto)
+                       F.ButtonEnviarEmail.PerformClick()
+                       Dim Nuevos = Path.Combine(Buzon, "new")
+                       Dim Limite = Now.AddSeconds(30)
+                       Do While Now < Limite AndAlso (Not Directory.Exists(Nuevos) OrElse Directory.GetFiles(Nuevos).Length = 0)
+                           Application.DoEvents()
+                           Threading.Thread.Sleep(100)
+                       Loop
+                       Dim Correo = File.ReadAllText(Assert.Single(Directory.GetFiles(Nuevos)))
+                       Dim Partes = Correo.Replace(vbCr, "").Split({vbLf & vbLf}, 2, StringSplitOptions.None)
+                       Assert.Contains(vbLf & "To: ""Eva"" <eva@example.com>" & vbLf, Partes(0))
+                       Assert.Contains(vbLf & "Subject: Tienes un nuevo mensaje secreto!  Ana dice: Lee esto" & vbLf, Partes(0))
+                       Assert.Contains(vbLf & "Importance: high" & vbLf, Partes(0))
+                       Dim Cuerpo = Text.Encoding.UTF8.GetString(Convert.FromBase64String(Partes(1).Replace(vbLf, "")))
+                       Assert.Contains(F.rTXT.Text.Replace(vbLf, vbCrLf), Cuerpo)
+                   End Sub)
+        Finally
+            Servidor.Kill()
+            Directory.Delete(Buzon, True)
+        End Try
+    End Sub
+End Class
