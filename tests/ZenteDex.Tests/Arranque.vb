@@ -96,10 +96,14 @@ Public Module Arranque
         End Try
     End Sub
 
+    Private ReadOnly Cola As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private HiloUI As Thread
+
     ''' <summary>
-    ''' Runs a test body on a new STA thread: the program's default forms (My.Forms) belong to
-    ''' the thread that makes them, so each test gets fresh ones, as a new start would. Unless
-    ''' Conservar, the settings files are put back as shipped first.
+    ''' Runs a test body on the one STA thread that drives the program's forms (Mono's Windows
+    ''' Forms serve one UI thread). The default forms (My.Forms) of the test before are disposed
+    ''' first, so each test starts with fresh ones, as a new start would. Unless Conservar, the
+    ''' settings files are put back as shipped first.
     ''' </summary>
     Public Sub EnHilo(ByVal Cuerpo As Action, Optional ByVal Conservar As Boolean = False)
         If Not Conservar Then
@@ -109,17 +113,34 @@ Public Module Arranque
             Next
             File.Delete(Path.Combine(Carpeta, "xtc.bin"))
         End If
+        If HiloUI Is Nothing Then
+            HiloUI = New Thread(Sub()
+                                    For Each Accion As Action In Cola.GetConsumingEnumerable()
+                                        Accion()
+                                    Next
+                                End Sub) With {.IsBackground = True}
+            HiloUI.SetApartmentState(ApartmentState.STA)
+            HiloUI.Start()
+        End If
         Dim Fallo As Exception = Nothing
-        Dim Hilo As New Thread(Sub()
-                                   Try
-                                       Cuerpo()
-                                   Catch ex As Exception
-                                       Fallo = ex
-                                   End Try
-                               End Sub)
-        Hilo.SetApartmentState(ApartmentState.STA)
-        Hilo.Start()
-        Hilo.Join()
+        Dim Hecho As New ManualResetEvent(False)
+        Cola.Add(Sub()
+                     Try
+                         For Each Campo As FieldInfo In GetType(ZenteDex.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+                             Dim Formulario = TryCast(Campo.GetValue(ZenteDex.My.MyProject.Forms), Form)
+                             If Formulario IsNot Nothing Then
+                                 Formulario.Dispose()
+                                 Campo.SetValue(ZenteDex.My.MyProject.Forms, Nothing)
+                             End If
+                         Next
+                         Cuerpo()
+                     Catch ex As Exception
+                         Fallo = ex
+                     Finally
+                         Hecho.Set()
+                     End Try
+                 End Sub)
+        Hecho.WaitOne()
         If Fallo IsNot Nothing Then Throw New Exception(Fallo.ToString, Fallo)
     End Sub
 End Module
