@@ -211,7 +211,8 @@ Public Class FrmPasswordPerfil
         Dim index_item As Integer = Me.ListBoxNamesPerfiles.SelectedIndex
 
         If index_item >= 0 Then
-            FrmPrincipal.ToolStripTextBoxPassword.Text = Me.TextBoxPasswordItem.Text
+            ' The stored password, not the upper-cased one shown: the key is case-sensitive.
+            FrmPrincipal.ToolStripTextBoxPassword.Text = CType(Me.BIBLIOTECA_PERFILES.BibliotecaPerfiles.Item(index_item), LANVALIO_Estructura_perfil_contraseña).Password
             Me.LabelInfor2.Text = "La contraseña se ha cargado correctamente."
             Me.ButtonLoadPerfil.Enabled = False
         End If

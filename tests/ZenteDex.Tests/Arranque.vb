@@ -74,15 +74,28 @@ Public Module Arranque
     End Function
 
     ''' <summary>
-    ''' Runs Accion and answers with Respuesta each modal box or dialog that it opens (MsgBox,
-    ''' ShowDialog), as a user would click it.
+    ''' Adds a contact as the user does, through FrmNewContact.
     ''' </summary>
-    Public Sub Responder(ByVal Respuesta As DialogResult, ByVal Accion As Action)
+    Public Sub AgregarContacto(ByVal Nombre As String, ByVal Correo As String)
+        ZenteDex.My.Forms.FrmPrincipal.ToolStripButtonAgregarContacto.PerformClick()
+        With ZenteDex.My.Forms.FrmNewContact
+            .TextBoxName.Text = Nombre
+            .TextBoxEmail.Text = Correo
+            .ButtonSaveContact.PerformClick()
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Runs Accion and answers with Respuesta each modal box or dialog that it opens (MsgBox,
+    ''' ShowDialog), as a user would click it; Eleccion first fills in what the user would choose.
+    ''' </summary>
+    Public Sub Responder(ByVal Respuesta As DialogResult, ByVal Accion As Action, Optional ByVal Eleccion As Action = Nothing)
         Dim Abiertas As New ArrayList(Application.OpenForms)
         Dim Reloj As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler Reloj.Tick, Sub()
                                    For Each F As Form In Application.OpenForms
                                        If F.Modal AndAlso Not Abiertas.Contains(F) Then
+                                           Eleccion?.Invoke()
                                            F.DialogResult = Respuesta
                                            Exit For
                                        End If

@@ -13,20 +13,36 @@ Public Class ContactosTests
                End Sub)
     End Sub
 
+    Private Function Guardados() As String()
+        Using Archivo = File.OpenRead(Path.Combine(Carpeta, "biblio.bin"))
+            Dim Biblio = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(Archivo), ZenteDex.Structures.CL_LANVALIO_BiblioContacts)
+            Return Biblio.ArrayBiblio.Cast(Of ZenteDex.Structures.Estructura_datos_nuevo_contacto).Select(Function(C) C.Nombre).ToArray()
+        End Using
+    End Function
+
     <Fact>
-    Public Sub Un_contacto_nuevo_se_guarda_en_biblio_y_vuelve_al_arrancar()
+    Public Sub Los_contactos_se_agregan_borran_y_marcan_y_biblio_los_sigue()
         EnHilo(Sub()
                    Arrancar()
-                   ZenteDex.My.Forms.FrmPrincipal.ToolStripButtonAgregarContacto.PerformClick()
-                   With ZenteDex.My.Forms.FrmNewContact
-                       .TextBoxName.Text = "Ana"
-                       .TextBoxEmail.Text = "ana@example.com"
-                       .ButtonSaveContact.PerformClick()
-                   End With
+                   AgregarContacto("", "sin@example.com")
+                   Assert.NotEqual("", ZenteDex.My.Forms.FrmNewContact.ErrorProvider1.GetError(ZenteDex.My.Forms.FrmNewContact.TextBoxName))
+                   AgregarContacto("Sin", "sin-arroba")
+                   Assert.NotEqual("", ZenteDex.My.Forms.FrmNewContact.ErrorProvider1.GetError(ZenteDex.My.Forms.FrmNewContact.TextBoxEmail))
+                   Assert.Empty(Guardados())
+                   AgregarContacto("Ana", "ana@example.com")
+                   AgregarContacto("Luis", "luis@example.com")
+                   AgregarContacto("Eva", "eva@example.com")
+                   Assert.Equal({"Ana", "Luis", "Eva"}, Guardados())
+                   Dim F = ZenteDex.My.Forms.FrmPrincipal
+                   F.CheckedListBox.SetItemChecked(1, True)
+                   F.ToolStripButtonEliminarContacto.PerformClick()
+                   Assert.Equal({"Ana", "Eva"}, Guardados())
+                   F.ToolStripButton3.PerformClick()
+                   Assert.Equal(2, F.CheckedListBox.CheckedItems.Count)
                End Sub)
         EnHilo(Sub()
                    Arrancar()
-                   Assert.Equal({"Ana : ana@example.com"}, ZenteDex.My.Forms.FrmPrincipal.CheckedListBox.Items.Cast(Of String)())
+                   Assert.Equal({"Ana : ana@example.com", "Eva : eva@example.com"}, ZenteDex.My.Forms.FrmPrincipal.CheckedListBox.Items.Cast(Of String)())
                End Sub, Conservar:=True)
     End Sub
 End Class

@@ -47,12 +47,8 @@ Public Class CorreoTests
                        Dim Firma As New ZenteDex.Structures.Email.CL_LANVALIO_Mail_config_client With {.MyName = "Ana", .MyMail_direction = "ana@example.com", .IsDefined = True}
                        Call New ZenteDex.Functions.FrmOptions.CLF_FrmOptions().F_serializar_configuracion_mail_user(Firma)
                        Dim F = ZenteDex.My.Forms.FrmPrincipal
-                       For Each Nombre In {"Luis", "Eva"}
-                           F.ToolStripButtonAgregarContacto.PerformClick()
-                           ZenteDex.My.Forms.FrmNewContact.TextBoxName.Text = Nombre
-                           ZenteDex.My.Forms.FrmNewContact.TextBoxEmail.Text = Nombre.ToLower & "@example.com"
-                           ZenteDex.My.Forms.FrmNewContact.ButtonSaveContact.PerformClick()
-                       Next
+                       AgregarContacto("Luis", "luis@example.com")
+                       AgregarContacto("Eva", "eva@example.com")
                        F.rTXT.Text = "hola mundo"
                        F.ToolStripTextBoxPassword.Text = "clave1"
                        F.ButtonCodificar.PerformClick()

@@ -1,0 +1,195 @@
+Imports System.Reflection
+Imports ZenteDex.Html.CSS
+
+''' <summary>
+''' The remaining jobs of the main window, driven as a user drives them.
+''' </summary>
+Public Class TrabajosTests
+
+    Private Sub Esperar(ByVal Condicion As Func(Of Boolean), ByVal Segundos As Integer)
+        Dim Limite = Now.AddSeconds(Segundos)
+        Do Until Condicion() OrElse Now > Limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+    End Sub
+
+    <Fact>
+    Public Sub Los_scripts_decoran_la_pagina_y_el_mensaje_se_autodestruye()
+        EnHilo(Sub()
+                   Arrancar()
+                   Dim F = ZenteDex.My.Forms.FrmPrincipal
+                   F.rTXT.Text = "hola"
+                   For Each Item In {F.RosaToolStripMenuItem, F.DarkBlueToolStripMenuItem, F.FuenteDe12ptToolStripMenuItem, F.ComicSansToolStripMenuItem, F.CuadradoMedianoToolStripMenuItem, F.En10SegundosToolStripMenuItem, F.ProtegerDocumentoToolStripMenuItem, F.Durante10SegundosToolStripMenuItem, F.NevadaToolStripMenuItem}
+                       Item.PerformClick()
+                   Next
+                   For Each Codigo In {"forecolorpink", "backcolorblueblack", "fontsize16", "comicsans", "square_440_440", "in_10_seconds", "protected_on", "glass_wall_10", "fx_fall"}
+                       Assert.Contains("<st>   " & Codigo & "  <nd>", F.rTXT.Text)
+                   Next
+                   Dim Pagina = CodificarYDecodificar()
+                   Assert.Contains("body,td,th {" & New HTML_fore_color_tex().forecolorpink & New HTML_Font_family().ComicSans_base & New HTML_font_size().FS_16 & "}", Pagina)
+                   Assert.Contains("body  {" & New HTML_back_ground_page().Blue, Pagina)
+                   Assert.Contains(New ZenteDex.Html.Function.CLF_Html().F_create_path_URL_JavaScript("fall.js"), Pagina)
+                   Dim Show = ZenteDex.My.Forms.FrmShow
+                   Assert.Equal(New Size(440, 440), Show.Size)
+                   Assert.False(F.rTXT.Enabled)
+                   Assert.False(F.ButtonCodificar.Enabled)
+                   ' Showing it: the window fades in, the glass wall comes and goes, the message destroys itself.
+                   F.ButtonShowMsg.PerformClick()
+                   Esperar(Function() Show.Visible AndAlso Show.Opacity >= 1, 10)
+                   Assert.True(Show.Visible)
+                   Dim Muro = ZenteDex.My.Forms.FrmMurallaCrystal
+                   Assert.True(Muro.Visible)
+                   Esperar(Function() Show.RichTextBoxShow.Text = "¡Borrado!" AndAlso Muro.IsDisposed, 20)
+                   Assert.Equal("¡Borrado!", Show.RichTextBoxShow.Text)
+                   Assert.True(Muro.IsDisposed)
+                   Assert.Equal("", F.rTXT.Text)
+                   Assert.True(F.rTXT.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Un_emoticono_de_la_biblioteca_llega_a_la_pagina_y_uno_de_fuera_no()
+        EnHilo(Sub()
+                   Arrancar()
+                   Dim F = ZenteDex.My.Forms.FrmPrincipal
+                   F.rTXT.Text = "hola"
+                   F.rTXT.SelectionStart = 4
+                   Dim Fuera = Path.Combine(Path.GetTempPath(), "1.gif")
+                   File.Copy(Path.Combine(Carpeta, "gifs", "emoticonos", "1.gif"), Fuera, True)
+                   Responder(DialogResult.OK, Sub() F.MásToolStripMenuItem.PerformClick(), Sub() F.OpenFileDialogGif.FileName = Fuera)
+                   Assert.Equal("hola", F.rTXT.Text)
+                   Responder(DialogResult.OK, Sub() F.MásToolStripMenuItem.PerformClick(), Sub() F.OpenFileDialogGif.FileName = Path.Combine(Carpeta, "gifs", "emoticonos", "1.gif"))
+                   Assert.Equal("hola  <st>   1.gif  <nd> ", F.rTXT.Text)
+                   Assert.Contains("<img src=""" & Path.Combine(Carpeta, "gifs", "emoticonos", "1.gif") & """   />", CodificarYDecodificar())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Deshacer_devuelve_el_texto_anterior()
+        EnHilo(Sub()
+                   Arrancar()
+                   Dim F = ZenteDex.My.Forms.FrmPrincipal
+                   F.rTXT.Text = "hola mundo"
+                   F.ToolStripTextBoxPassword.Text = "clave1"
+                   F.ButtonCodificar.PerformClick()
+                   F.ButtonDeshacer_C_D.PerformClick()
+                   Assert.Equal("hola mundo", F.rTXT.Text)
+                   GetType(ZenteDex.FrmPrincipal).GetMethod("F_deshacer_ultima_accion_C_D", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F, {New ZenteDex.FrmPrincipal.Estuctura_variables_motor_codificacion})
+                   Assert.Equal("No hay acciones para deshacer.", F.ToolStripStatusLabelInfor.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Los_perfiles_de_contraseña_se_guardan_borran_y_cargan()
+        EnHilo(Sub()
+                   Arrancar()
+                   ZenteDex.My.Forms.FrmPrincipal.CrearPerfilDeContraseñaToolStripMenuItem.PerformClick()
+                   With ZenteDex.My.Forms.FrmPasswordPerfil
+                       For Each Perfil In {({"Corta", "abc"}), ({"Trabajo", "abcd"}), ({"Casa", "efgh"})}
+                           .TextBoxNamePerfil.Text = Perfil(0)
+                           .TextBoxPassword.Text = Perfil(1)
+                           .ButtonSavePerfil.PerformClick()
+                       Next
+                       Assert.Equal({"Trabajo", "Casa"}, .ListBoxNamesPerfiles.Items.Cast(Of String)())
+                       .TabControlDataPerfiles.SelectedTab = .TabPagePerfilesDataBase
+                       .ListBoxNamesPerfiles.SelectedIndex = 0
+                       .ButtonErasePerfil.PerformClick()
+                       Using Archivo = File.OpenRead(Path.Combine(Carpeta, "biblioperfil.bin"))
+                           Dim Biblio = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(Archivo), ZenteDex.Structures.Perfiles.LANVALIO_Biblioteca_perfiles)
+                           Assert.Equal({"Casa"}, Biblio.BibliotecaPerfiles.Cast(Of ZenteDex.Structures.Perfiles.LANVALIO_Estructura_perfil_contraseña).Select(Function(P) P.NamePerfil))
+                       End Using
+                       .ListBoxNamesPerfiles.SelectedIndex = 0
+                       .ButtonLoadPerfil.PerformClick()
+                   End With
+                   Assert.Equal("efgh", ZenteDex.My.Forms.FrmPrincipal.ToolStripTextBoxPassword.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Los_documentos_se_guardan_abren_y_borran()
+        EnHilo(Sub()
+                   Arrancar()
+                   Dim F = ZenteDex.My.Forms.FrmPrincipal
+                   Dim Documento = Path.Combine(Path.GetTempPath(), "zentedex-documento.rtf")
+                   File.Delete(Documento)
+                   F.rTXT.Text = "hola documento"
+                   Responder(DialogResult.OK, Sub() F.GuardarToolStripMenuItem.PerformClick(), Sub() F.SaveFileDialog1.FileName = Documento)
+                   Assert.StartsWith("{\rtf", File.ReadAllText(Documento))
+                   F.NuevoToolStripMenuItem.PerformClick()
+                   Assert.Equal("", F.rTXT.Text)
+                   Responder(DialogResult.OK, Sub() F.AbrirToolStripMenuItem.PerformClick(), Sub() F.OpenFileDialog1.FileName = Documento)
+                   Assert.Equal("hola documento", F.rTXT.Text.TrimEnd(vbLf(0)))
+                   Responder(DialogResult.Yes, Sub() F.BorrarTodoToolStripMenuItem.PerformClick())
+                   Assert.Equal("", F.rTXT.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub El_menu_de_edicion_actua_sobre_el_texto()
+        EnHilo(Sub()
+                   Arrancar()
+                   Dim F = ZenteDex.My.Forms.FrmPrincipal
+                   F.rTXT.Text = "hola mundo"
+                   Assert.Equal("Carácteres: 10", F.ToolStripStatusLabelNumCaracteres.Text)
+                   F.rTXT.Select(0, 5)
+                   F.CortarToolStripMenuItem.PerformClick()
+                   Assert.Equal("mundo", F.rTXT.Text)
+                   Assert.Equal("Carácteres: 5", F.ToolStripStatusLabelNumCaracteres.Text)
+                   F.ToolStripDropDownButtonEdition.ShowDropDown()
+                   F.DeshacerToolStripMenuItem.PerformClick()
+                   Assert.Equal("hola mundo", F.rTXT.Text)
+                   F.ToolStripDropDownButtonEdition.ShowDropDown()
+                   F.RehacerToolStripMenuItem.PerformClick()
+                   Assert.Equal("mundo", F.rTXT.Text)
+                   F.rTXT.Select(5, 0)
+                   F.PegarToolStripMenuItem.PerformClick()
+                   Assert.Equal("mundohola ", F.rTXT.Text.TrimEnd(vbLf(0)))
+                   F.rTXT.Select(0, 5)
+                   F.ToolStripMenuItem1.PerformClick()
+                   Assert.Equal("mundo", Clipboard.GetText())
+                   F.SeleccionarTodoToolStripMenuItem.PerformClick()
+                   Assert.Equal(F.rTXT.TextLength, F.rTXT.SelectionLength)
+                   F.rTXT.Select(0, 0)
+                   F.CopiarTodoToolStripMenuItem.PerformClick()
+                   Assert.Equal(F.rTXT.Text, Clipboard.GetText())
+
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FSerialization_escribe_cada_archivo_con_el_nombre_de_su_caja()
+        EnHilo(Sub()
+                   Dim Herramienta = ZenteDex.My.Forms.FSerialization
+                   Herramienta.Show()
+                   Dim Cajas = {Herramienta.TextBox1, Herramienta.TextBoxBiblioBin, Herramienta.TextBoxAudioConfig, Herramienta.TextBoxBiblioPerfil, Herramienta.TextBoxPassword}
+                   Dim Botones = {Herramienta.Button1, Herramienta.ButtonCrearBiblioContacts, Herramienta.Button4, Herramienta.Button5, Herramienta.ButtonPassword}
+                   Dim Tipos = {GetType(ZenteDex.Structures.Email.CL_LANVALIO_Mail_config_client), GetType(ZenteDex.Structures.CL_LANVALIO_BiblioContacts), GetType(ZenteDex.Structures.Audio.CL_LANVALIO_Sounds_system), GetType(ZenteDex.Structures.Perfiles.LANVALIO_Biblioteca_perfiles), GetType(ZenteDex.Structures.Clave.CL_LANVALIO_ClaveAcceso)}
+                   For I As Integer = 0 To 4
+                       Cajas(I).Text = "prueba" & I & ".bin"
+                       Responder(DialogResult.Cancel, AddressOf Botones(I).PerformClick)
+                       Dim Archivo = Path.Combine(Carpeta, Cajas(I).Text)
+                       Using Flujo = File.OpenRead(Archivo)
+                           Assert.IsType(Tipos(I), New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(Flujo))
+                       End Using
+                       File.Delete(Archivo)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Ayuda_y_Acerca_de_se_abren()
+        EnHilo(Sub()
+                   Arrancar()
+                   Dim F = ZenteDex.My.Forms.FrmPrincipal
+                   F.AyudaToolStripMenuItem.PerformClick()
+                   Assert.True(ZenteDex.My.Forms.FrmHelp.Visible)
+                   F.AcercaDeZenteDexMessengerToolStripMenuItem.PerformClick()
+                   With ZenteDex.My.Forms.FrmCreditos
+                       Assert.True(.Visible)
+                       Assert.Equal("http://www.zentedex.example", .LinkLabelURL_ZenteDex.Links(0).LinkData)
+                       Assert.Equal("http://www.zentedex.example/advertising.html", .LinkLabelURL_publicidad.Links(0).LinkData)
+                   End With
+               End Sub)
+    End Sub
+End Class
