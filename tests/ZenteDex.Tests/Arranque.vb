@@ -1,3 +1,5 @@
+Imports System.Net
+Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Threading
 
@@ -72,6 +74,38 @@ Public Module Arranque
         End With
         Return File.ReadAllText(Path.Combine(Carpeta, "javascript", "document.html"))
     End Function
+
+    ''' <summary>
+    ''' Starts a local server (Programa with the Argumentos for a free port on 127.0.0.1), waits
+    ''' until it listens and gives its port in Puerto.
+    ''' </summary>
+    Public Function IniciarServidor(ByVal Programa As String, ByVal Argumentos As Func(Of Integer, String), ByRef Puerto As Integer) As Process
+        Dim Libre As New TcpListener(IPAddress.Loopback, 0)
+        Libre.Start()
+        Puerto = CType(Libre.LocalEndpoint, IPEndPoint).Port
+        Libre.Stop()
+        Dim Proceso = Process.Start(New ProcessStartInfo(Programa, Argumentos(Puerto)) With {.UseShellExecute = False})
+        For Intento As Integer = 1 To 100
+            Try
+                Call New TcpClient("127.0.0.1", Puerto).Close()
+                Exit For
+            Catch ex As SocketException
+                Thread.Sleep(100)
+            End Try
+        Next
+        Return Proceso
+    End Function
+
+    ''' <summary>
+    ''' Lets the program's timers and async completions run until Condicion holds.
+    ''' </summary>
+    Public Sub Esperar(ByVal Condicion As Func(Of Boolean), Optional ByVal Segundos As Integer = 20)
+        Dim Limite = Now.AddSeconds(Segundos)
+        Do Until Condicion() OrElse Now > Limite
+            Application.DoEvents()
+            Thread.Sleep(50)
+        Loop
+    End Sub
 
     ''' <summary>
     ''' Adds a contact as the user does, through FrmNewContact.

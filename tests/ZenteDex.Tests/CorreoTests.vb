@@ -1,7 +1,5 @@
 Imports System.Configuration
 Imports System.Reflection
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Xml
 
 ''' <summary>
@@ -10,24 +8,12 @@ Imports System.Xml
 ''' </summary>
 Public Class CorreoTests
 
-    Private Sub EsperarServidor(ByVal Puerto As Integer)
-        For Intento As Integer = 1 To 100
-            Try
-                Call New TcpClient("127.0.0.1", Puerto).Close()
-                Exit Sub
-            Catch ex As SocketException
-                Threading.Thread.Sleep(100)
-            End Try
-        Next
-    End Sub
-
     <Fact>
     Public Sub Enviar_manda_el_texto_codificado_a_los_contactos_marcados()
-        Dim Libre As New TcpListener(IPAddress.Loopback, 0)
-        Libre.Start()
-        Dim Puerto As Integer = CType(Libre.LocalEndpoint, IPEndPoint).Port
-        Libre.Stop()
-        Dim Buzon As String = Path.Combine(Path.GetTempPath(), "zentedex-maildir-" & Puerto)
+        Dim Buzon As String = Path.Combine(Path.GetTempPath(), "zentedex-maildir")
+        If Directory.Exists(Buzon) Then Directory.Delete(Buzon, True)
+        Dim Puerto As Integer
+        Dim Servidor = IniciarServidor("/usr/bin/python3", Function(P) "-m aiosmtpd -n -l 127.0.0.1:" & P & " -c aiosmtpd.handlers.Mailbox " & Buzon, Puerto)
         Dim Configuracion As String = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
         Dim Xml As New XmlDocument
         Xml.Load(Configuracion)
@@ -40,7 +26,6 @@ Public Class CorreoTests
         ' dropping Mono's cached Configuration makes the next GetSection read the file anew.
         Dim Sistema = GetType(ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)?.GetValue(Nothing)
         Sistema?.GetType().GetField("cfg", BindingFlags.NonPublic Or BindingFlags.Instance)?.SetValue(Sistema, Nothing)
-        Dim Servidor = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m aiosmtpd -n -l 127.0.0.1:" & Puerto & " -c aiosmtpd.handlers.Mailbox " & Buzon) With {.UseShellExecute = False})
         Try
             EnHilo(Sub()
                        Arrancar()
@@ -57,14 +42,9 @@ Public Class CorreoTests
                        ' No contact checked: a box says so, and nothing goes out.
                        Responder(DialogResult.OK, Sub() F.ButtonEnviarEmail.PerformClick())
                        F.CheckedListBox.SetItemChecked(1, True)
-                       EsperarServidor(Puerto)
                        F.ButtonEnviarEmail.PerformClick()
                        Dim Nuevos = Path.Combine(Buzon, "new")
-                       Dim Limite = Now.AddSeconds(30)
-                       Do While Now < Limite AndAlso (Not Directory.Exists(Nuevos) OrElse Directory.GetFiles(Nuevos).Length = 0)
-                           Application.DoEvents()
-                           Threading.Thread.Sleep(100)
-                       Loop
+                       Esperar(Function() Directory.Exists(Nuevos) AndAlso Directory.GetFiles(Nuevos).Length > 0)
                        Dim Correo = File.ReadAllText(Assert.Single(Directory.GetFiles(Nuevos)))
                        Dim Partes = Correo.Replace(vbCr, "").Split({vbLf & vbLf}, 2, StringSplitOptions.None)
                        Assert.Contains(vbLf & "To: ""Eva"" <eva@example.com>" & vbLf, Partes(0))

@@ -1,5 +1,4 @@
 Imports System.Net
-Imports System.Net.Sockets
 
 ''' <summary>
 ''' The banner through the ad server stand-in (stubs/AdServer), reached as the HTTP proxy.
@@ -7,40 +6,15 @@ Imports System.Net.Sockets
 Public Class PublicidadTests
 
     Private Function Servir(ByVal Carpeta As String) As Process
-        Dim Libre As New TcpListener(IPAddress.Loopback, 0)
-        Libre.Start()
-        Dim Puerto As Integer = CType(Libre.LocalEndpoint, IPEndPoint).Port
-        Libre.Stop()
-        Dim Servidor = Process.Start(New ProcessStartInfo("mono", Path.Combine(Carpeta_tests, "AdServer.exe") & " " & Puerto & " """ & Carpeta & """") With {.UseShellExecute = False})
-        For Intento As Integer = 1 To 100
-            Try
-                Call New TcpClient("127.0.0.1", Puerto).Close()
-                Exit For
-            Catch ex As SocketException
-                Threading.Thread.Sleep(100)
-            End Try
-        Next
+        Dim Puerto As Integer
+        Dim Servidor = IniciarServidor("mono", Function(P) """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AdServer.exe") & """ " & P & " """ & Carpeta & """", Puerto)
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & Puerto)
         Return Servidor
     End Function
 
-    Private ReadOnly Property Carpeta_tests As String
-        Get
-            Return AppDomain.CurrentDomain.BaseDirectory
-        End Get
-    End Property
-
-    Private Sub Esperar(ByVal Condicion As Func(Of Boolean))
-        Dim Limite = Now.AddSeconds(20)
-        Do Until Condicion() OrElse Now > Limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub El_banner_muestra_el_primer_cliente_de_la_lista()
-        Dim Servidor = Servir(Path.Combine(Carpeta_tests, "www"))
+        Dim Servidor = Servir(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "www"))
         Try
             EnHilo(Sub()
                        Arrancar(Internet_is_on:=True)
@@ -61,7 +35,7 @@ Public Class PublicidadTests
         Dim Carpeta = Path.Combine(Path.GetTempPath(), "zentedex-publi-corta")
         Directory.CreateDirectory(Path.Combine(Carpeta, "publi", "banners"))
         File.WriteAllText(Path.Combine(Carpeta, "publi", "urlpubli.txt"), "http://www.cliente-uno.example" & vbLf & "http://www.messenger-site.example/publi/banners/cliente1.gif" & vbLf)
-        File.Copy(Path.Combine(Carpeta_tests, "www", "publi", "banners", "banner1.gif"), Path.Combine(Carpeta, "publi", "banners", "banner1.gif"), True)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "www", "publi", "banners", "banner1.gif"), Path.Combine(Carpeta, "publi", "banners", "banner1.gif"), True)
         Dim Servidor = Servir(Carpeta)
         Try
             EnHilo(Sub()

@@ -6,14 +6,6 @@ Imports ZenteDex.Html.CSS
 ''' </summary>
 Public Class TrabajosTests
 
-    Private Sub Esperar(ByVal Condicion As Func(Of Boolean), ByVal Segundos As Integer)
-        Dim Limite = Now.AddSeconds(Segundos)
-        Do Until Condicion() OrElse Now > Limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub Los_scripts_decoran_la_pagina_y_el_mensaje_se_autodestruye()
         EnHilo(Sub()
