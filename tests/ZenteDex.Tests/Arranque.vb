@@ -5,7 +5,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' Starts the program behind its date check: the steps Carga.REDIREC_STRUCTURE_FORMS runs after
-''' f_control_date, called through the program's own code, each on one STA thread of its own.
+''' f_control_date, called through the program's own code.
 ''' </summary>
 Public Module Arranque
 
