@@ -56,6 +56,7 @@ Partial Class FrmInternet_control
         Me.Controls.Add(Me.LabelInfor)
         Me.Name = "FrmInternet_control"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.TopMost = True
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

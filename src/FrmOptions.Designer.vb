@@ -46,7 +46,6 @@ Partial Class FrmOptions
         Me.ButtonSaveAudio = New System.Windows.Forms.Button()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.ButtonClose = New System.Windows.Forms.Button()
-        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.SuspendLayout()
         '
         'TabControl1
@@ -279,5 +278,4 @@ Partial Class FrmOptions
     Friend WithEvents ButtonSaveAudio As System.Windows.Forms.Button
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents ButtonClose As System.Windows.Forms.Button
-    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class

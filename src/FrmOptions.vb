@@ -15,7 +15,7 @@ Public Class FrmOptions
     Private FOpt As New CLF_FrmOptions
 
     ''' <summary>
-    ''' Spanish captions and tooltips of the options controls, as MTex does for FrmPrincipal.
+    ''' Spanish captions of the options controls, as MTex does for FrmPrincipal.
     ''' </summary>
     Public Class Tex_FrmOptions
         Private ReadOnly Formulario As FrmOptions
@@ -41,10 +41,6 @@ Public Class FrmOptions
                 .CheckBoxNoSounds.Text = "Sin sonidos"
                 .ButtonSaveAudio.Text = "Guardar"
                 .ButtonClose.Text = "Cerrar"
-                .ToolTip1.SetToolTip(.TextBoxNameUserMail, "Nombre con el que firma sus mensajes")
-                .ToolTip1.SetToolTip(.TextBoxEmailUser, "Su dirección de correo electrónico")
-                .ToolTip1.SetToolTip(.TextBoxPasswordApplication, "Clave que se pedirá al iniciar el programa")
-                .ToolTip1.SetToolTip(.CheckBoxNoSounds, "No reproducir sonidos del sistema")
             End With
         End Sub
     End Class
@@ -90,13 +86,6 @@ Public Class FrmOptions
         If FOpt.F_serializar_configuracion_audio(Audio) Then
             CONFIG_OPTIONS.SoundSystem = Audio
         End If
-    End Sub
-
-    ''' <summary>
-    ''' Lets the user hear the sound chosen in the list that changed.
-    ''' </summary>
-    Private Sub ComboBoxSound_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxSoundCodify.SelectionChangeCommitted, ComboBoxSoundEncoding.SelectionChangeCommitted, ComboBoxSoundMail.SelectionChangeCommitted
-        FOpt.F_reproducir_audio_sistema(F_sonido_elegido(CType(sender, ComboBox)))
     End Sub
 
     Private Sub ButtonSaveConfigUserMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSaveConfigUserMail.Click

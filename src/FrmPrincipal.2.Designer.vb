@@ -73,5 +73,6 @@ Partial Class FrmPrincipal
     Friend WithEvents ContextMenuStripForeColor As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ToolStripDropDownButtonScriptsMain As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents ColorDelTextoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColorDeFondoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

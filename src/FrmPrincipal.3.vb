@@ -37,6 +37,7 @@ Partial Public Class FrmPrincipal
                         .SaveFileDialog1.Filter = ("RTF files (*.rtf)|*.rtf")
                         .SaveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
                         .SaveFileDialog1.Title = ("ZenteDex Messenger 1.0 - Guardar documento")
+                        .SaveFileDialog1.FileName = ""
                         .SaveFileDialog1.ShowDialog()
                         Try
                             ' If the dialog is dismissed the call fails on an empty file name. The
@@ -121,15 +122,16 @@ Partial Public Class FrmPrincipal
 
     Public Sub CONFIGURAR_FORM()
         With Me
-            ' The panel covers the editor exactly. S_modo_nuevo_documento hides it again. If rTXT
-            ' is moved or resized later, the panel has to follow.
+            ' The form's size is set first, since it resizes rTXT. The panel then covers the
+            ' editor exactly. S_modo_nuevo_documento hides it again. If rTXT is moved or resized
+            ' later, the panel has to follow.
+            .Size = New Size(412, 688)
             .PanelOcultarRTXt.Size = Me.rTXT.Size
             .PanelOcultarRTXt.Location = Me.rTXT.Location
 
 
             .TimerUpdate.Start()
 
-            .Size = New Size(412, 688)
 
             With Me.rTXT
                 .Font = New Font("Arial", 12, FontStyle.Regular, GraphicsUnit.Pixel)
@@ -247,6 +249,7 @@ Partial Public Class FrmPrincipal
                         .SaveFileDialog1.Filter = ("RTF files (*.rtf)|*.rtf")
                         .SaveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
                         .SaveFileDialog1.Title = ("ZenteDex Messenger 1.0 - Guardar documento")
+                        .SaveFileDialog1.FileName = ""
                         .SaveFileDialog1.ShowDialog()
                         Try
                             Me.rTXT.SaveFile(Me.SaveFileDialog1.FileName)

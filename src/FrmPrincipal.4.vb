@@ -383,8 +383,9 @@ Partial Public Class FrmPrincipal
             .Filter = "RTF files (*.rtf)|*.rtf"
             .InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
             .Title = "ZenteDex Messenger 1.0 - Guardar documento"
-            ' The dialog result is not checked. If SaveFile throws, the empty Catch absorbs it and
-            ' MeSaveDocument keeps its value.
+            ' FileName is cleared first so that Cancel leaves it empty: SaveFile then throws, the
+            ' empty Catch absorbs it, nothing is written and MeSaveDocument keeps its value.
+            .FileName = ""
             .ShowDialog()
 
         End With
@@ -422,9 +423,10 @@ Partial Public Class FrmPrincipal
         Try
 
             ' LoadFile with only a path expects RTF. A file in another format throws and ends up
-            ' in the Catch. A successful load fires TextChanged, which updates the counters and
-            ' MeSaveDocument.
+            ' in the Catch. After a successful load the TextChanged update runs (LoadFile does not
+            ' raise TextChanged everywhere): counters, encoding buttons and MeSaveDocument.
             rTXT.LoadFile(OpenFileDialog1.FileName)
+            RichTextBoxTextoORIGINAL_TextChanged(rTXT, EventArgs.Empty)
 
         Catch
 

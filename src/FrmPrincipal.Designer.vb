@@ -135,6 +135,7 @@ Partial Class FrmPrincipal
         Me.OpcionesGeneralesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripDropDownButtonScriptsMain = New System.Windows.Forms.ToolStripDropDownButton()
         Me.ColorDelTextoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ColorDeFondoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmoticonToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TamañoDeLaPantallaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SonidosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -1224,7 +1225,7 @@ Partial Class FrmPrincipal
         'ToolStripDropDownButtonScriptsMain
         '
         Me.ToolStripDropDownButtonScriptsMain.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripDropDownButtonScriptsMain.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ColorDelTextoToolStripMenuItem, Me.EmoticonToolStripMenuItem, Me.TamañoDeLaPantallaToolStripMenuItem, Me.SonidosToolStripMenuItem, Me.TamañoDeLaFuenteToolStripMenuItem, Me.TipoDeFuenteToolStripMenuItem, Me.AutoDestrucciónToolStripMenuItem, Me.ProtegerDocumentoToolStripMenuItem, Me.AplicarMurallaDeCristalToolStripMenuItem, Me.EfectosFXToolStripMenuItem})
+        Me.ToolStripDropDownButtonScriptsMain.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ColorDelTextoToolStripMenuItem, Me.ColorDeFondoToolStripMenuItem, Me.EmoticonToolStripMenuItem, Me.TamañoDeLaPantallaToolStripMenuItem, Me.SonidosToolStripMenuItem, Me.TamañoDeLaFuenteToolStripMenuItem, Me.TipoDeFuenteToolStripMenuItem, Me.AutoDestrucciónToolStripMenuItem, Me.ProtegerDocumentoToolStripMenuItem, Me.AplicarMurallaDeCristalToolStripMenuItem, Me.EfectosFXToolStripMenuItem})
         Me.ToolStripDropDownButtonScriptsMain.Image = CType(resources.GetObject("ToolStripDropDownButtonScriptsMain.Image"), System.Drawing.Image)
         Me.ToolStripDropDownButtonScriptsMain.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripDropDownButtonScriptsMain.Name = "ToolStripDropDownButtonScriptsMain"
@@ -1237,6 +1238,13 @@ Partial Class FrmPrincipal
         Me.ColorDelTextoToolStripMenuItem.Name = "ColorDelTextoToolStripMenuItem"
         Me.ColorDelTextoToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
         Me.ColorDelTextoToolStripMenuItem.Text = "Color del texto"
+        '
+        'ColorDeFondoToolStripMenuItem
+        '
+        Me.ColorDeFondoToolStripMenuItem.DropDown = Me.ContextMenuStripBackColor
+        Me.ColorDeFondoToolStripMenuItem.Name = "ColorDeFondoToolStripMenuItem"
+        Me.ColorDeFondoToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
+        Me.ColorDeFondoToolStripMenuItem.Text = "Color de fondo"
         '
         'EmoticonToolStripMenuItem
         '

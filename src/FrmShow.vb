@@ -427,7 +427,7 @@ Public Class FrmShow
             Dim Cadena_script As CLR_resultado_busqueda_script = Array.ArrayScripts.Item(i)
 
 
-            RichTextBoxShow.Find(Cadena_script.ScriptCadena)
+            RichTextBoxShow.Select(RichTextBoxShow.Find(Cadena_script.ScriptCadena), Cadena_script.ScriptCadena.Length)
             RichTextBox2.SelectedText = "Localizada para borrado: " & RichTextBoxShow.SelectedText & vbCrLf
             RichTextBoxShow.Cut()
 
@@ -564,6 +564,7 @@ Public Class FrmShow
         If Sounds.HaySound Then
             My.Computer.Audio.Stop()
         End If
+        ToolStripButtonClose_Click(sender, e)
     End Sub
 
     Private Sub FrmShow_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -670,6 +671,7 @@ Public Class FrmShow
             .SaveFileDialog1.Filter = "HTML files (*.html)|*.html"
             .SaveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
             .SaveFileDialog1.Title = "ZenteDex Messenger 1.0 - Guardar documento "
+            .SaveFileDialog1.FileName = ""
             .SaveFileDialog1.ShowDialog()
             Try
                 Me.RichTextBoxNormalice.Text = Me.WebBrowser1.DocumentText

@@ -6,7 +6,7 @@ Public Class ContactosTests
                    Arrancar(Internet_is_on:=False)
                    Assert.Equal("0.gif", ZenteDex.My.Forms.FrmShow.E_Emotis("0.gif"))
                    With ZenteDex.My.Forms.FrmInternet_control
-                       Assert.True(.Visible)
+                       Assert.True(.Visible AndAlso .TopMost)
                        .ButtonClose.PerformClick()
                        Assert.False(.Visible)
                    End With

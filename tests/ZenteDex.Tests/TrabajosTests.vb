@@ -12,13 +12,16 @@ Public Class TrabajosTests
                    Arrancar()
                    Dim F = ZenteDex.My.Forms.FrmPrincipal
                    F.rTXT.Text = "hola"
-                   For Each Item In {F.RosaToolStripMenuItem, F.DarkBlueToolStripMenuItem, F.FuenteDe12ptToolStripMenuItem, F.ComicSansToolStripMenuItem, F.CuadradoMedianoToolStripMenuItem, F.En10SegundosToolStripMenuItem, F.ProtegerDocumentoToolStripMenuItem, F.Durante10SegundosToolStripMenuItem, F.NevadaToolStripMenuItem}
+                   Dim Fondo = F.ToolStripDropDownButtonScriptsMain.DropDownItems.OfType(Of ToolStripMenuItem).Single(Function(Opcion) Opcion.Text = "Color de fondo")
+                   For Each Item In {F.RosaToolStripMenuItem, Fondo.DropDownItems.OfType(Of ToolStripItem).Single(Function(Opcion) Opcion.Text = "Dark Blue"), F.FuenteDe12ptToolStripMenuItem, F.ComicSansToolStripMenuItem, F.CuadradoMedianoToolStripMenuItem, F.En10SegundosToolStripMenuItem, F.ProtegerDocumentoToolStripMenuItem, F.Durante10SegundosToolStripMenuItem, F.NevadaToolStripMenuItem}
                        Item.PerformClick()
                    Next
                    For Each Codigo In {"forecolorpink", "backcolorblueblack", "fontsize16", "comicsans", "square_440_440", "in_10_seconds", "protected_on", "glass_wall_10", "fx_fall"}
                        Assert.Contains("<st>   " & Codigo & "  <nd>", F.rTXT.Text)
                    Next
                    Dim Pagina = CodificarYDecodificar()
+                   Assert.DoesNotContain("<st>", Pagina)
+                   Assert.Equal(F.rTXT.Bounds, F.PanelOcultarRTXt.Bounds)
                    Assert.Contains("body,td,th {" & New HTML_fore_color_tex().forecolorpink & New HTML_Font_family().ComicSans_base & New HTML_font_size().FS_16 & "}", Pagina)
                    Assert.Contains("body  {" & New HTML_back_ground_page().Blue, Pagina)
                    Assert.Contains(New ZenteDex.Html.Function.CLF_Html().F_create_path_URL_JavaScript("fall.js"), Pagina)
@@ -37,6 +40,16 @@ Public Class TrabajosTests
                    Assert.True(Muro.IsDisposed)
                    Assert.Equal("", F.rTXT.Text)
                    Assert.True(F.rTXT.Enabled)
+                   ' Destroyed when its window is closed.
+                   F.rTXT.Text = "adios"
+                   F.AlCierreDeVentanaToolStripMenuItem.PerformClick()
+                   CodificarYDecodificar()
+                   F.ButtonShowMsg.PerformClick()
+                   Esperar(Function() Show.Opacity >= 1, 10)
+                   Show.SalirToolStripMenuItem.PerformClick()
+                   Assert.Equal("", F.rTXT.Text)
+                   Assert.True(F.rTXT.Enabled)
+                   Assert.False(File.Exists(Path.Combine(Carpeta, "javascript", "document.html")))
                End Sub)
     End Sub
 
@@ -108,10 +121,14 @@ Public Class TrabajosTests
                    F.rTXT.Text = "hola documento"
                    Responder(DialogResult.OK, Sub() F.GuardarToolStripMenuItem.PerformClick(), Sub() F.SaveFileDialog1.FileName = Documento)
                    Assert.StartsWith("{\rtf", File.ReadAllText(Documento))
+                   F.rTXT.Text = "otro"
+                   Responder(DialogResult.Cancel, Sub() F.GuardarToolStripMenuItem.PerformClick())
+                   Assert.DoesNotContain("otro", File.ReadAllText(Documento))
                    F.NuevoToolStripMenuItem.PerformClick()
                    Assert.Equal("", F.rTXT.Text)
                    Responder(DialogResult.OK, Sub() F.AbrirToolStripMenuItem.PerformClick(), Sub() F.OpenFileDialog1.FileName = Documento)
                    Assert.Equal("hola documento", F.rTXT.Text.TrimEnd(vbLf(0)))
+                   Assert.True(F.ButtonCodificar.Enabled)
                    Responder(DialogResult.Yes, Sub() F.BorrarTodoToolStripMenuItem.PerformClick())
                    Assert.Equal("", F.rTXT.Text)
                End Sub)
