@@ -8,7 +8,6 @@ Public Class FrmScriptAudio
     Private FScript As New Scripts.CLF_Scripts
 
     Private Sub FrmScriptAudio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If ListBoxSounds.Items.Count > 0 Then Exit Sub
         For Each Sonido As Biblioteca_tipos_script.E_sounds_script In [Enum].GetValues(GetType(Biblioteca_tipos_script.E_sounds_script))
             ListBoxSounds.Items.Add(Sonido)
         Next

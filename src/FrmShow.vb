@@ -554,13 +554,6 @@ Public Class FrmShow
     Private Sub FrmShow_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         e.Cancel = True
 
-        If e.Cancel = True Then
-            With Me
-                .WindowState = FormWindowState.Normal
-                .Size = New Size(600, 500)
-                .Hide()
-            End With
-        End If
         If Sounds.HaySound Then
             My.Computer.Audio.Stop()
         End If
