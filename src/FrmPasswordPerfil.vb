@@ -77,7 +77,11 @@ Public Class FrmPasswordPerfil
                 Me.TextBoxPassword.PasswordChar = "*"c
 
                 Me.BIBLIOTECA_PERFILES.BibliotecaPerfiles.Add(NuevoPerfil)
-                F_serializar_biblioteca_perfiles(Me.BIBLIOTECA_PERFILES)
+                estado_operacion = F_serializar_biblioteca_perfiles(Me.BIBLIOTECA_PERFILES)
+                If Not estado_operacion Then
+                    Me.BIBLIOTECA_PERFILES.BibliotecaPerfiles.Remove(NuevoPerfil)
+                    Me.ErrorProvider1.SetError(ButtonSavePerfil, "No ha sido posible guardar el perfil.")
+                End If
                 S_cargar_biblioteca_en_listBox(Me.BIBLIOTECA_PERFILES)
 
             End With
@@ -95,10 +99,9 @@ Public Class FrmPasswordPerfil
         path_biblioteca = My.Application.Info.DirectoryPath & "\biblioperfil.bin"
 
         Try
-            Dim binaryFile As FileStream
-            binaryFile = File.Create(path_biblioteca)
-            formateador.Serialize(binaryFile, Biblio)
-            binaryFile.Close()
+            Using binaryFile As FileStream = File.Create(path_biblioteca)
+                formateador.Serialize(binaryFile, Biblio)
+            End Using
             Return True
         Catch ex As Exception
             Return False
@@ -121,6 +124,7 @@ Public Class FrmPasswordPerfil
             Biblio = CType(formateador.Deserialize(binaryFile), LANVALIO_Biblioteca_perfiles)
             Me.BIBLIOTECA_PERFILES = Biblio
             S_cargar_biblioteca_en_listBox(Me.BIBLIOTECA_PERFILES)
+            estado_deserializacion = True
         Catch
         End Try
         binaryFile.Close()
@@ -156,7 +160,8 @@ Public Class FrmPasswordPerfil
         Me.ButtonSavePerfil.Enabled = True
     End Sub
 
-    Private Sub FrmPasswordPerfil_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub FrmPasswordPerfil_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Me.Visible Then Exit Sub
         With Me
             .TextBoxNamePerfil.Text = "Nombre del perfil..."
             .TextBoxNamePerfil.SelectionLength = TextBoxNamePerfil.Text.Length
@@ -171,7 +176,7 @@ Public Class FrmPasswordPerfil
         If index_item >= 0 Then
 
             selected_item = Me.BIBLIOTECA_PERFILES.BibliotecaPerfiles.Item(index_item)
-            Me.TextBoxPasswordItem.Text = selected_item.Password.ToString.ToUpper
+            Me.TextBoxPasswordItem.Text = selected_item.Password.ToString
             Me.ButtonErasePerfil.Enabled = True
             Me.ButtonLoadPerfil.Enabled = True
 
@@ -211,7 +216,7 @@ Public Class FrmPasswordPerfil
         Dim index_item As Integer = Me.ListBoxNamesPerfiles.SelectedIndex
 
         If index_item >= 0 Then
-            ' The stored password, not the upper-cased one shown: the key is case-sensitive.
+            ' The stored password: the key is case-sensitive.
             FrmPrincipal.ToolStripTextBoxPassword.Text = CType(Me.BIBLIOTECA_PERFILES.BibliotecaPerfiles.Item(index_item), LANVALIO_Estructura_perfil_contraseña).Password
             Me.LabelInfor2.Text = "La contraseña se ha cargado correctamente."
             Me.ButtonLoadPerfil.Enabled = False
@@ -220,6 +225,7 @@ Public Class FrmPasswordPerfil
             .Stop()
             .Start()
             .Interval = 3000
+            RemoveHandler .Tick, AddressOf S_LabelInfor2_cls
             AddHandler .Tick, AddressOf S_LabelInfor2_cls
         End With
     End Sub

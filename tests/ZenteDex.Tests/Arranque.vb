@@ -122,14 +122,18 @@ Public Module Arranque
     ''' <summary>
     ''' Runs Accion and answers with Respuesta each modal box or dialog that it opens (MsgBox,
     ''' ShowDialog), as a user would click it; Eleccion first fills in what the user would choose.
+    ''' Gives the titles of the windows answered, in order.
     ''' </summary>
-    Public Sub Responder(ByVal Respuesta As DialogResult, ByVal Accion As Action, Optional ByVal Eleccion As Action = Nothing)
+    Public Function Responder(ByVal Respuesta As DialogResult, ByVal Accion As Action, Optional ByVal Eleccion As Action = Nothing) As List(Of String)
         Dim Abiertas As New ArrayList(Application.OpenForms)
+        Dim Titulos As New List(Of String)
         Dim Reloj As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler Reloj.Tick, Sub()
                                    For Each F As Form In Application.OpenForms
                                        If F.Modal AndAlso Not Abiertas.Contains(F) Then
                                            Eleccion?.Invoke()
+                                           Abiertas.Add(F)
+                                           Titulos.Add(F.Text)
                                            F.DialogResult = Respuesta
                                            Exit For
                                        End If
@@ -141,7 +145,8 @@ Public Module Arranque
         Finally
             Reloj.Dispose()
         End Try
-    End Sub
+        Return Titulos
+    End Function
 
     Private ReadOnly Cola As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private HiloUI As Thread

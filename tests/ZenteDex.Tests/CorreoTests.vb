@@ -1,10 +1,13 @@
 Imports System.Configuration
+Imports System.Net
 Imports System.Reflection
+Imports System.Security.Cryptography.X509Certificates
 Imports System.Xml
 
 ''' <summary>
-''' Sends through Debian's aiosmtpd, started on 127.0.0.1 at a free port with a Maildir, and
-''' pointed at through this test's own config (system.net/mailSettings/smtp/network).
+''' Sends through Debian's aiosmtpd, started on 127.0.0.1 at a free port with a Maildir and
+''' STARTTLS on a certificate made for the test, and pointed at through this test's own config
+''' (system.net/mailSettings/smtp/network).
 ''' </summary>
 Public Class CorreoTests
 
@@ -12,14 +15,22 @@ Public Class CorreoTests
     Public Sub Enviar_manda_el_texto_codificado_a_los_contactos_marcados()
         Dim Buzon As String = Path.Combine(Path.GetTempPath(), "zentedex-maildir")
         If Directory.Exists(Buzon) Then Directory.Delete(Buzon, True)
+        Environment.SetEnvironmentVariable("OPENSSL_CONF", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tls.cnf"))
+        Dim Certificado As String = Path.Combine(Path.GetTempPath(), "zentedex-smtp")
+        Process.Start("openssl", "req -x509 -newkey rsa:2048 -nodes -days 1 -subj /CN=127.0.0.1 -addext subjectAltName=IP:127.0.0.1 -keyout " & Certificado & ".key -out " & Certificado & ".pem").WaitForExit()
+        Dim Propio As New X509Certificate2(Certificado & ".pem")
+        ServicePointManager.ServerCertificateValidationCallback = Function(Emisor, Recibido, Cadena, Errores) New X509Certificate2(Recibido).Thumbprint = Propio.Thumbprint
         Dim Puerto As Integer
-        Dim Servidor = IniciarServidor("/usr/bin/python3", Function(P) "-m aiosmtpd -n -l 127.0.0.1:" & P & " -c aiosmtpd.handlers.Mailbox " & Buzon, Puerto)
+        Dim Servidor = IniciarServidor("/usr/bin/python3", Function(P) "-m aiosmtpd -n -l 127.0.0.1:" & P & " -c aiosmtpd.handlers.Mailbox " & Buzon & " --tlscert " & Certificado & ".pem --tlskey " & Certificado & ".key", Puerto)
         Dim Configuracion As String = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
         Dim Xml As New XmlDocument
         Xml.Load(Configuracion)
         Dim Red = CType(Xml.SelectSingleNode("//system.net/mailSettings/smtp/network"), XmlElement)
         Red.SetAttribute("host", "127.0.0.1")
         Red.SetAttribute("port", Puerto.ToString)
+        ' The test server keeps no accounts.
+        Red.RemoveAttribute("userName")
+        Red.RemoveAttribute("password")
         Xml.Save(Configuracion)
         ConfigurationManager.RefreshSection("system.net/mailSettings/smtp")
         ' Mono reads the config file once per domain and RefreshSection does not read it again:
@@ -52,9 +63,15 @@ Public Class CorreoTests
                        Assert.Contains(vbLf & "Importance: high" & vbLf, Partes(0))
                        Dim Cuerpo = Text.Encoding.UTF8.GetString(Convert.FromBase64String(Partes(1).Replace(vbLf, "")))
                        Assert.Contains(F.rTXT.Text.Replace(vbLf, vbCrLf), Cuerpo)
+                       ' With the server gone the send fails: a box says so, and nothing is reported as sent.
+                       Servidor.Kill()
+                       Servidor.WaitForExit()
+                       F.ToolStripStatusLabelInfor.Text = ""
+                       Assert.Equal({"ZenteDex Messenger 1.0"}, Responder(DialogResult.OK, Sub() F.ButtonEnviarEmail.PerformClick()))
+                       Assert.Equal("", F.ToolStripStatusLabelInfor.Text)
                    End Sub)
         Finally
-            Servidor.Kill()
+            If Not Servidor.HasExited Then Servidor.Kill()
             Directory.Delete(Buzon, True)
         End Try
     End Sub

@@ -91,12 +91,26 @@ Public Class TrabajosTests
                    Arrancar()
                    ZenteDex.My.Forms.FrmPrincipal.CrearPerfilDeContraseñaToolStripMenuItem.PerformClick()
                    With ZenteDex.My.Forms.FrmPasswordPerfil
+                       ' A repaint keeps the name being typed.
+                       .TextBoxNamePerfil.Text = "Trabajo"
+                       .Refresh()
+                       Assert.Equal("Trabajo", .TextBoxNamePerfil.Text)
                        For Each Perfil In {({"Corta", "abc"}), ({"Trabajo", "abcd"}), ({"Casa", "efgh"})}
                            .TextBoxNamePerfil.Text = Perfil(0)
                            .TextBoxPassword.Text = Perfil(1)
                            .ButtonSavePerfil.PerformClick()
                        Next
                        Assert.Equal({"Trabajo", "Casa"}, .ListBoxNamesPerfiles.Items.Cast(Of String)())
+                       ' A save that cannot write the file keeps nothing and says so.
+                       Using Bloqueo = File.Open(Path.Combine(Carpeta, "biblioperfil.bin"), FileMode.Open, FileAccess.Read, FileShare.None)
+                           .LabelInfor.Text = ""
+                           .TextBoxNamePerfil.Text = "Bloqueado"
+                           .TextBoxPassword.Text = "ijkl"
+                           .ButtonSavePerfil.PerformClick()
+                       End Using
+                       Assert.Equal({"Trabajo", "Casa"}, .ListBoxNamesPerfiles.Items.Cast(Of String)())
+                       Assert.Equal("", .LabelInfor.Text)
+                       Assert.NotEqual("", .ErrorProvider1.GetError(.ButtonSavePerfil))
                        .TabControlDataPerfiles.SelectedTab = .TabPagePerfilesDataBase
                        .ListBoxNamesPerfiles.SelectedIndex = 0
                        .ButtonErasePerfil.PerformClick()
@@ -105,6 +119,7 @@ Public Class TrabajosTests
                            Assert.Equal({"Casa"}, Biblio.BibliotecaPerfiles.Cast(Of ZenteDex.Structures.Perfiles.LANVALIO_Estructura_perfil_contraseña).Select(Function(P) P.NamePerfil))
                        End Using
                        .ListBoxNamesPerfiles.SelectedIndex = 0
+                       Assert.Equal("efgh", .TextBoxPasswordItem.Text)
                        .ButtonLoadPerfil.PerformClick()
                    End With
                    Assert.Equal("efgh", ZenteDex.My.Forms.FrmPrincipal.ToolStripTextBoxPassword.Text)

@@ -33,13 +33,21 @@ Public Class CLF_Mail
         '''''''''''''Configuraciones de servidor  smtp mail transfer Protocol
         ' Host, port and credentials come from the program's config file
         ' (system.net/mailSettings/smtp/network in App.config).
-        Dim client As New SmtpClient
-        With client
-            .EnableSsl = False
-        End With
-        My.Application.DoEvents()
-        client.SendAsync(EMail, "user")
-        SendOk = True
+        ' The send waits for the server's answer, so only a delivered message returns True.
+        Using client As New SmtpClient
+            With client
+                .EnableSsl = True
+            End With
+            My.Application.DoEvents()
+            Try
+                client.Send(EMail)
+                SendOk = True
+            Catch ex As Exception
+                MsgBox("No ha sido posible enviar el mensaje: " & ex.Message, MsgBoxStyle.Information, "ZenteDex Messenger 1.0")
+                SendOk = False
+            End Try
+        End Using
+        EMail.Dispose()
         Return SendOk
     End Function
     Public Sub New()
