@@ -1,11 +1,11 @@
 Public Class FrmHelp
 
     ''' <summary>
-    ''' Cancelling the close and hiding keeps this instance and its browser history alive, so the
-    ''' form can be shown again instead of being disposed.
+    ''' Cancelling the user's close and hiding keeps this instance and its browser history alive, so
+    ''' the form can be shown again instead of being disposed. An exit or shutdown still closes it.
     ''' </summary>
     Private Sub FrmHelp_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
+        e.Cancel = (e.CloseReason = CloseReason.UserClosing)
         Me.Hide()
     End Sub
 

@@ -18,7 +18,7 @@ Public Class FrmInsertURL
     End Sub
 
     Private Sub FrmInsertURL_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
+        e.Cancel = (e.CloseReason = CloseReason.UserClosing)
         Me.Hide()
     End Sub
 End Class

@@ -8,7 +8,7 @@ Public Class FrmInternet_control
     End Sub
 
     Private Sub FrmInternet_control_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
+        e.Cancel = (e.CloseReason = CloseReason.UserClosing)
         Me.Hide()
     End Sub
 End Class

@@ -53,8 +53,7 @@ Public Class FrmNewContact
             'Agregar nuevo contacto
             With FrmPrincipal.BiblioContacts
                 ' The contact goes into the in-memory list before the file is written. If writing
-                ' throws, the contact stays in the list and the panel still shows it, but False is
-                ' returned.
+                ' throws, it leaves the list again, the form says so and False is returned.
                 .ArrayBiblio.Add(my_new_contact)
             End With
             'Ahora se va a modificar el archivo de la biblioteca, para cargar este nuevo contacto
@@ -62,6 +61,8 @@ Public Class FrmNewContact
                 'Guardar los cambios en la biblioteca personal de contactos
                 FrmPrincipal.S_serializar_biblioteca_de_contactos()
             Catch
+                FrmPrincipal.BiblioContacts.ArrayBiblio.Remove(my_new_contact)
+                Me.ErrorProvider1.SetError(ButtonSaveContact, "No ha sido posible guardar el contacto.")
                 booleano_salida = False
             End Try
             'Llamar al procedimiento global para actualizar la biblioteca de contactos en el panelbox interno
@@ -81,11 +82,11 @@ Public Class FrmNewContact
     End Sub
 
     ''' <summary>
-    ''' Closing is cancelled and the form is hidden instead, so the same instance and its typed
+    ''' The user's close is cancelled and the form is hidden instead, so the same instance and its typed
     ''' values stay alive for the next time it is shown.
     ''' </summary>
     Private Sub FrmNewContact_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
+        e.Cancel = (e.CloseReason = CloseReason.UserClosing)
         Me.Hide()
     End Sub
 

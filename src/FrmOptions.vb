@@ -130,10 +130,10 @@ Public Class FrmOptions
     End Sub
 
     ''' <summary>
-    ''' Hides instead of closing, so the default instance and CONFIG_OPTIONS live on.
+    ''' Hides instead of closing when the user closes it, so the default instance and CONFIG_OPTIONS live on.
     ''' </summary>
     Private Sub FrmOptions_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
+        e.Cancel = (e.CloseReason = CloseReason.UserClosing)
         Me.Hide()
     End Sub
 End Class

@@ -24,7 +24,7 @@ Public Class FrmPasswordPerfil
     End Sub
 
     Private Sub FrmPasswordPerfil_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
+        e.Cancel = (e.CloseReason = CloseReason.UserClosing)
         Me.Hide()
     End Sub
 

@@ -25,8 +25,8 @@ Partial Public Class FrmPrincipal
     End Sub
 
     ''' <summary>
-    ''' End stops the process at once, so Yes and No never reach the normal close. Only Cancel keeps
-    ''' the form open, through e.Cancel.
+    ''' End stops the process at once, so Yes and No never reach the normal close. Only Cancel, or a
+    ''' save that is cancelled or fails, keeps the form open, through e.Cancel.
     ''' </summary>
     Private Sub FrmPrincipal_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.rTXT.Text.Length > 0 And Me.MeSaveDocument = True Then
@@ -40,13 +40,14 @@ Partial Public Class FrmPrincipal
                         .SaveFileDialog1.FileName = ""
                         .SaveFileDialog1.ShowDialog()
                         Try
-                            ' If the dialog is dismissed the call fails on an empty file name. The
-                            ' error is swallowed and End still runs, so the application exits
-                            ' without saving.
+                            ' If the dialog is dismissed the call fails on an empty file name, and
+                            ' the program stays open with the document, as it does for a failed save.
                             Me.rTXT.SaveFile(Me.SaveFileDialog1.FileName)
                             Me.MeSaveDocument = False
                         Catch
-                            'NADA
+                            If Me.SaveFileDialog1.FileName.Length > 0 Then MsgBox("No ha sido posible guardar este documento.", MsgBoxStyle.Information, "ZenteDex Messenger 1.0")
+                            e.Cancel = True
+                            Exit Sub
                         End Try
                     End With
                     End
@@ -87,8 +88,11 @@ Partial Public Class FrmPrincipal
         Dim StreamFile As FileStream = IO.File.Open(CUrrent_path, FileMode.Open)
         ' Replaces the whole in-memory collection with what is on disk. The list box is rebuilt
         ' from it right after, so both stay in step.
-        BiblioContacts = DirectCast(Bin.Deserialize(StreamFile), Structures.CL_LANVALIO_BiblioContacts)
-        StreamFile.Close()
+        Try
+            BiblioContacts = DirectCast(Bin.Deserialize(StreamFile), Structures.CL_LANVALIO_BiblioContacts)
+        Finally
+            StreamFile.Close()
+        End Try
         PanelBox_Cargar_Biblioteca(BiblioContacts)
     End Sub
 
@@ -234,8 +238,8 @@ Partial Public Class FrmPrincipal
 #Region " -------------------- BORRARRRRRRRRRRRRRRRRRRROOOOOOOOOO --------------------"
     ''' <summary>
     ''' Same prompt as the FormClosing handler, for the Exit menu. End does not raise FormClosing,
-    ''' so the user is not asked twice. Cancel just returns, because there is no close event to
-    ''' cancel here.
+    ''' so the user is not asked twice. Cancel, or a save that is cancelled or fails, just returns,
+    ''' because there is no close event to cancel here.
     ''' </summary>
     Private Sub s_exit_application()
         'CON ESTA FUNCIÓN, SE OBLIGA A SALIR EN CASO DE TENER
@@ -255,7 +259,8 @@ Partial Public Class FrmPrincipal
                             Me.rTXT.SaveFile(Me.SaveFileDialog1.FileName)
                             Me.MeSaveDocument = False
                         Catch
-                            'NADA
+                            If Me.SaveFileDialog1.FileName.Length > 0 Then MsgBox("No ha sido posible guardar este documento.", MsgBoxStyle.Information, "ZenteDex Messenger 1.0")
+                            Exit Sub
                         End Try
                     End With
                     End

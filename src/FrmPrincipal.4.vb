@@ -384,7 +384,8 @@ Partial Public Class FrmPrincipal
             .InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
             .Title = "ZenteDex Messenger 1.0 - Guardar documento"
             ' FileName is cleared first so that Cancel leaves it empty: SaveFile then throws, the
-            ' empty Catch absorbs it, nothing is written and MeSaveDocument keeps its value.
+            ' Catch stays silent for it, nothing is written and MeSaveDocument keeps its value.
+            ' A chosen file that cannot be written is reported.
             .FileName = ""
             .ShowDialog()
 
@@ -399,6 +400,10 @@ Partial Public Class FrmPrincipal
             MeSaveDocument = False
 
         Catch
+
+            If SaveFileDialog1.FileName.Length > 0 Then
+                MsgBox("No ha sido posible guardar este documento.", MsgBoxStyle.Information, "ZenteDex Messenger 1.0")
+            End If
 
         End Try
 

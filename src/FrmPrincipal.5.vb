@@ -578,6 +578,7 @@ Partial Public Class FrmPrincipal
                             rTXT.Text = RTCtrl.Text
 
                             ToolStripStatusLabelInfor.Text = "Decodificación completada"
+                            F_ENCODING = True
 
                             Motor.IsActionEncoding = True
                             Motor.IsActionCodify = False
@@ -871,8 +872,12 @@ Partial Public Class FrmPrincipal
 
         'Configuraremos el PictureBox para que tenga el NewCliente
         With Me
-            ' PictureBox.Load fetches the image synchronously, and a failed fetch raises here.
-            .PictureBoxPubli.Load(NewClient.URL_image)
+            ' PictureBox.Load fetches the image synchronously; a failed fetch leaves no image.
+            Try
+                .PictureBoxPubli.Load(NewClient.URL_image)
+            Catch
+                .PictureBoxPubli.Image = Nothing
+            End Try
         End With
 
     End Sub
@@ -886,6 +891,7 @@ Partial Public Class FrmPrincipal
 
         Dim B_Result As Boolean = True
         Dim URL As New Uri("http://www.messenger-site.example/publi/urlpubli.txt")
+        RemoveHandler FWeb.DownloadStringCompleted, AddressOf Download_string_complette_Event
         AddHandler FWeb.DownloadStringCompleted, AddressOf Download_string_complette_Event
 
         Try

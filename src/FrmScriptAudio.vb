@@ -30,7 +30,7 @@ Public Class FrmScriptAudio
     End Sub
 
     Private Sub FrmScriptAudio_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
+        e.Cancel = (e.CloseReason = CloseReason.UserClosing)
         Me.Hide()
     End Sub
 End Class

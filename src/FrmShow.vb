@@ -429,7 +429,7 @@ Public Class FrmShow
 
             RichTextBoxShow.Select(RichTextBoxShow.Find(Cadena_script.ScriptCadena), Cadena_script.ScriptCadena.Length)
             RichTextBox2.SelectedText = "Localizada para borrado: " & RichTextBoxShow.SelectedText & vbCrLf
-            RichTextBoxShow.Cut()
+            RichTextBoxShow.SelectedText = ""
 
         Next
 
@@ -486,6 +486,8 @@ Public Class FrmShow
 
     Public Function RECIREC_CREATE_MESSAGE(ByVal Texto As String) As Boolean
         Me.RichTextBoxShow.ReadOnly = False
+        ' The countdown of a message closed before its end does not reach this one.
+        Me.TimerAutoD.Stop()
         S_renove_form_and_variables()
         Me.WindowState = FormWindowState.Normal
         Me.StartPosition = FormStartPosition.CenterScreen
@@ -539,6 +541,8 @@ Public Class FrmShow
             IO.File.WriteAllText(absPath, Me.RichTextBoxNormalice.Text, System.Text.Encoding.UTF8)
             Me.WebBrowser1.Navigate(absPath)
         Catch
+            Me.RichTextBoxShow.ReadOnly = True
+            Return False
         End Try
 
         Dim HTML_process As Boolean = True
@@ -552,7 +556,7 @@ Public Class FrmShow
 #Region "Inicio y carga del Form."
 
     Private Sub FrmShow_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
+        e.Cancel = (e.CloseReason = CloseReason.UserClosing)
 
         If Sounds.HaySound Then
             My.Computer.Audio.Stop()
@@ -671,7 +675,10 @@ Public Class FrmShow
                 RichTextBoxNormalice.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
 
             Catch ex As Exception
-
+                ' A cancelled dialog leaves FileName empty and stays silent.
+                If SaveFileDialog1.FileName.Length > 0 Then
+                    MsgBox("No ha sido posible guardar este documento.", MsgBoxStyle.Information, "ZenteDex Messenger 1.0")
+                End If
             End Try
         End With
 

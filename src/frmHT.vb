@@ -6,8 +6,12 @@ Public Class frmHT
 
         Dim pagina As String = "http://www.vendor.example/sys/example.htm"
         Me.WebBrowser1.Navigate(pagina)
-        RichTextBox1.Text = WebBrowser1.DocumentText
         Me.Text = pagina
+    End Sub
+
+    ' Navigate returns before the page is loaded: its source is read once it is.
+    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
+        RichTextBox1.Text = WebBrowser1.DocumentText
     End Sub
 
 

@@ -1505,11 +1505,10 @@ End Class
                     NOVO_SCRIPT_E.Code = novo
 
                     ' E_Emotis maps each file name to itself. If two subfolders hold the same file
-                    ' name, this Add throws. The Catch below then keeps the entries already added
-                    ' to Salida and skips the assignment to FrmShow.E_Emotis.
-                    E_Emotis.Add(novo, novo)
+                    ' name, the one read last stands for both.
+                    E_Emotis(novo) = novo
 
-                    Salida.Add(NOVO_SCRIPT_E.Code, NOVO_SCRIPT_E)
+                    Salida(NOVO_SCRIPT_E.Code) = NOVO_SCRIPT_E
 
 
                 Next
@@ -1903,7 +1902,7 @@ End Class
 
         ElseIf code = Biblioteca_tipos_script.E_type_font.tahoma.ToString Then
 
-            res_TypeFont = Type_font.Georgia_base
+            res_TypeFont = Type_font.Tahoma_base
 
         ElseIf code = Biblioteca_tipos_script.E_type_font.timesnewroman.ToString Then
 

@@ -46,6 +46,11 @@ Public Class PublicidadTests
                        Esperar(Function() F.ClientWeb.URL_web <> "")
                        Assert.Equal("http://www.messenger-site.example", F.ClientWeb.URL_web)
                        Assert.Equal("http://www.messenger-site.example/publi/banners/banner1.gif", F.PictureBoxPubli.ImageLocation)
+                       ' A banner that cannot be fetched leaves no image.
+                       File.WriteAllText(Path.Combine(Carpeta, "publi", "urlpubli.txt"), "http://www.cliente-uno.example" & vbLf & "http://www.messenger-site.example/publi/banners/no-existe.gif" & vbLf & "Cliente Uno" & vbLf)
+                       ZenteDex.My.Forms.FrmPublicityControl.Button2.PerformClick()
+                       Esperar(Function() F.ClientWeb.URL_web = "http://www.cliente-uno.example")
+                       Assert.Null(F.PictureBoxPubli.Image)
                        ZenteDex.My.Forms.FrmPublicityControl.Button1.PerformClick()
                        Assert.False(ZenteDex.My.Forms.FrmPublicityControl.Visible)
                    End Sub)

@@ -13,16 +13,16 @@ Public Class TrabajosTests
                    Dim F = ZenteDex.My.Forms.FrmPrincipal
                    F.rTXT.Text = "hola"
                    Dim Fondo = F.ToolStripDropDownButtonScriptsMain.DropDownItems.OfType(Of ToolStripMenuItem).Single(Function(Opcion) Opcion.Text = "Color de fondo")
-                   For Each Item In {F.RosaToolStripMenuItem, Fondo.DropDownItems.OfType(Of ToolStripItem).Single(Function(Opcion) Opcion.Text = "Dark Blue"), F.FuenteDe12ptToolStripMenuItem, F.ComicSansToolStripMenuItem, F.CuadradoMedianoToolStripMenuItem, F.En10SegundosToolStripMenuItem, F.ProtegerDocumentoToolStripMenuItem, F.Durante10SegundosToolStripMenuItem, F.NevadaToolStripMenuItem}
+                   For Each Item In {F.RosaToolStripMenuItem, Fondo.DropDownItems.OfType(Of ToolStripItem).Single(Function(Opcion) Opcion.Text = "Dark Blue"), F.FuenteDe12ptToolStripMenuItem, F.TahomaToolStripMenuItem, F.CuadradoMedianoToolStripMenuItem, F.En10SegundosToolStripMenuItem, F.ProtegerDocumentoToolStripMenuItem, F.Durante10SegundosToolStripMenuItem, F.NevadaToolStripMenuItem}
                        Item.PerformClick()
                    Next
-                   For Each Codigo In {"forecolorpink", "backcolorblueblack", "fontsize16", "comicsans", "square_440_440", "in_10_seconds", "protected_on", "glass_wall_10", "fx_fall"}
+                   For Each Codigo In {"forecolorpink", "backcolorblueblack", "fontsize16", "tahoma", "square_440_440", "in_10_seconds", "protected_on", "glass_wall_10", "fx_fall"}
                        Assert.Contains("<st>   " & Codigo & "  <nd>", F.rTXT.Text)
                    Next
                    Dim Pagina = CodificarYDecodificar()
                    Assert.DoesNotContain("<st>", Pagina)
                    Assert.Equal(F.rTXT.Bounds, F.PanelOcultarRTXt.Bounds)
-                   Assert.Contains("body,td,th {" & New HTML_fore_color_tex().forecolorpink & New HTML_Font_family().ComicSans_base & New HTML_font_size().FS_16 & "}", Pagina)
+                   Assert.Contains("body,td,th {" & New HTML_fore_color_tex().forecolorpink & New HTML_Font_family().Tahoma_base & New HTML_font_size().FS_16 & "}", Pagina)
                    Assert.Contains("body  {" & New HTML_back_ground_page().Blue, Pagina)
                    Assert.Contains(New ZenteDex.Html.Function.CLF_Html().F_create_path_URL_JavaScript("fall.js"), Pagina)
                    Dim Show = ZenteDex.My.Forms.FrmShow
@@ -46,6 +46,7 @@ Public Class TrabajosTests
                    CodificarYDecodificar()
                    F.ButtonShowMsg.PerformClick()
                    Esperar(Function() Show.Opacity >= 1, 10)
+                   Assert.Equal("ZenteDex Messenger 1.0", Responder(DialogResult.OK, Sub() Show.GuardarToolStripMenuItem.PerformClick(), Sub() Show.SaveFileDialog1.FileName = Path.Combine(Carpeta, "no-existe", "pagina.html")).Last())
                    Show.SalirToolStripMenuItem.PerformClick()
                    Assert.Equal("", F.rTXT.Text)
                    Assert.True(F.rTXT.Enabled)
@@ -55,8 +56,14 @@ Public Class TrabajosTests
 
     <Fact>
     Public Sub Un_emoticono_de_la_biblioteca_llega_a_la_pagina_y_uno_de_fuera_no()
+        ' A name found in two folders does not keep the other emoticons out.
+        Dim Otros = Path.Combine(Carpeta, "gifs", "otros")
+        Directory.CreateDirectory(Otros)
+        File.Copy(Path.Combine(Carpeta, "gifs", "emoticonos", "0.gif"), Path.Combine(Otros, "0.gif"), True)
         EnHilo(Sub()
                    Arrancar()
+                   Directory.Delete(Otros, True)
+                   Assert.Equal(3, ZenteDex.My.Forms.FrmShow.E_Emotis.Count)
                    Dim F = ZenteDex.My.Forms.FrmPrincipal
                    F.rTXT.Text = "hola"
                    F.rTXT.SelectionStart = 4
@@ -139,6 +146,17 @@ Public Class TrabajosTests
                    F.rTXT.Text = "otro"
                    Responder(DialogResult.Cancel, Sub() F.GuardarToolStripMenuItem.PerformClick())
                    Assert.DoesNotContain("otro", File.ReadAllText(Documento))
+                   ' A file that cannot be written is reported.
+                   Assert.Equal({"ZenteDex Messenger 1.0 - Guardar documento", "ZenteDex Messenger 1.0"}, Responder(DialogResult.OK, Sub() F.GuardarToolStripMenuItem.PerformClick(), Sub() F.SaveFileDialog1.FileName = Path.Combine(Documento, "otro.rtf")))
+                   ' Leaving, saying Yes to saving and then giving no file keeps the program and the text
+                   ' (were it to end, the run fails).
+                   Dim Fin As EventHandler = Sub() Environment.FailFast("El programa terminó sin guardar.")
+                   AddHandler AppDomain.CurrentDomain.ProcessExit, Fin
+                   Responder(DialogResult.Yes, Sub() F.SalirToolStripMenuItem.PerformClick())
+                   Responder(DialogResult.Yes, Sub() F.Close())
+                   RemoveHandler AppDomain.CurrentDomain.ProcessExit, Fin
+                   Assert.False(F.IsDisposed)
+                   Assert.Equal("otro", F.rTXT.Text)
                    F.NuevoToolStripMenuItem.PerformClick()
                    Assert.Equal("", F.rTXT.Text)
                    Responder(DialogResult.OK, Sub() F.AbrirToolStripMenuItem.PerformClick(), Sub() F.OpenFileDialog1.FileName = Documento)
@@ -207,7 +225,15 @@ Public Class TrabajosTests
                    Arrancar()
                    Dim F = ZenteDex.My.Forms.FrmPrincipal
                    F.AyudaToolStripMenuItem.PerformClick()
-                   Assert.True(ZenteDex.My.Forms.FrmHelp.Visible)
+                   With ZenteDex.My.Forms.FrmHelp
+                       Assert.True(.Visible)
+                       ' The user's close hides it; a shutdown is not held up.
+                       .Close()
+                       Assert.False(.Visible OrElse .IsDisposed)
+                       Dim Apagado As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+                       GetType(Form).GetMethod("OnFormClosing", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ZenteDex.My.Forms.FrmHelp, {Apagado})
+                       Assert.False(Apagado.Cancel)
+                   End With
                    F.AcercaDeZenteDexMessengerToolStripMenuItem.PerformClick()
                    With ZenteDex.My.Forms.FrmCreditos
                        Assert.True(.Visible)

@@ -35,12 +35,13 @@ Public Class HTML_font_size
     End Sub
 End Class
 Public Class HTML_Font_family
-    Public Arial_base, TimesNewRoman_base, Georgia_base, ComicSans_base As String
+    Public Arial_base, TimesNewRoman_base, Georgia_base, ComicSans_base, Tahoma_base As String
     Public Sub New()
         Arial_base = "font-family: Arial, Helvetica, sans-serif;"
         TimesNewRoman_base = "font-family: Times New Roman ;"
         Georgia_base = "font-family: Georgia ;"
         ComicSans_base = "font-family: Comic Sans MS ;"
+        Tahoma_base = "font-family: Tahoma ;"
     End Sub
 End Class
 Public Class HTML_back_ground_page
