@@ -235,7 +235,6 @@ Partial Public Class FrmPrincipal
     End Sub
 
 
-#Region " -------------------- BORRARRRRRRRRRRRRRRRRRRROOOOOOOOOO --------------------"
     ''' <summary>
     ''' Same prompt as the FormClosing handler, for the Exit menu. End does not raise FormClosing,
     ''' so the user is not asked twice. Cancel, or a save that is cancelled or fails, just returns,
@@ -277,7 +276,6 @@ Partial Public Class FrmPrincipal
         End If
     End Sub
 
-#End Region
 
     Private Sub SalirToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SalirToolStripMenuItem.Click
         Me.s_exit_application()

@@ -6,7 +6,6 @@ Imports ZenteDex.Scripts.CLF_Scripts
 Partial Public Class FrmPrincipal
     Inherits System.Windows.Forms.Form
 
-#Region "Codigo sin terminar....."
 
     ''' <summary>
     ''' The checks run in this order and each one ends the send with a message box: network,
@@ -319,7 +318,6 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-#End Region ' sin terminar...
 
 #Region "gestion editar text - ToolStripDropDownEdition"
 
@@ -550,7 +548,6 @@ Partial Public Class FrmPrincipal
 
 #End Region  ' menu para el rich text
 
-#Region "código no probado..."
 
 
     ''' <summary>
@@ -584,7 +581,6 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-#End Region
 
 
 #Region "FORE COLOR Y BACK COLOR"
@@ -1061,7 +1057,6 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-#Region "Código no probado en la calle."
 
 
     Private Sub SonidosFXToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -1086,7 +1081,6 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-#End Region
 
 
     ''' <summary>
