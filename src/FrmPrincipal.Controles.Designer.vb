@@ -29,7 +29,7 @@ Partial Class FrmPrincipal
     Friend WithEvents ToolStripStatusLabelLineas As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripDropDownButton5 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents OpcionesGeneralesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FuenteDe14ptToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FuenteDe14ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenFileDialogGif As System.Windows.Forms.OpenFileDialog
     Friend WithEvents MurallaDeCristalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AplicarMurallaDeCristalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -1083,12 +1083,7 @@ Partial Public Class FrmPrincipal
 
 
 
-    ''' <summary>
-    ''' Handler names, Handles clauses and sizes do not line up, so go by the code. The FuenteDe8pt
-    ''' item inserts size 9, 9pt inserts 10, 10pt inserts 12, 14pt1 inserts 14, 12pt inserts 16,
-    ''' 14pt inserts 18, 16pt inserts 24 and 18pt inserts 36.
-    ''' </summary>
-    Private Sub FuenteDe9ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe8ptToolStripMenuItem.Click
+    Private Sub FuenteDe9ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe9ptToolStripMenuItem.Click
 
         Dim S As String
         S = FScript.F_create_string_size_font(Biblioteca_tipos_script.E_size_font.fontsize9)
@@ -1096,7 +1091,7 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-    Private Sub FuenteDe10ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe9ptToolStripMenuItem.Click
+    Private Sub FuenteDe10ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe10ptToolStripMenuItem.Click
 
         Dim S As String
         S = FScript.F_create_string_size_font(Biblioteca_tipos_script.E_size_font.fontsize10)
@@ -1104,7 +1099,7 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-    Private Sub FuenteDe12ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe10ptToolStripMenuItem.Click
+    Private Sub FuenteDe12ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe12ptToolStripMenuItem.Click
 
         Dim S As String
         S = FScript.F_create_string_size_font(Biblioteca_tipos_script.E_size_font.fontsize12)
@@ -1112,7 +1107,7 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-    Private Sub FuenteDe14ptToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe14ptToolStripMenuItem1.Click
+    Private Sub FuenteDe14ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe14ptToolStripMenuItem.Click
 
         Dim S As String
         S = FScript.F_create_string_size_font(Biblioteca_tipos_script.E_size_font.fontsize14)
@@ -1120,10 +1115,7 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-    ''' <summary>
-    ''' The FuenteDe12pt item inserts size 16, not 12.
-    ''' </summary>
-    Private Sub FuenteDe12ptToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe12ptToolStripMenuItem.Click
+    Private Sub FuenteDe16ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe16ptToolStripMenuItem.Click
 
         Dim S As String
         S = FScript.F_create_string_size_font(Biblioteca_tipos_script.E_size_font.fontsize16)
@@ -1131,10 +1123,7 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-    ''' <summary>
-    ''' The FuenteDe14pt item inserts size 18. The FuenteDe14pt1 item is the one that inserts 14.
-    ''' </summary>
-    Private Sub FuenteDe14ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe14ptToolStripMenuItem.Click
+    Private Sub FuenteDe18ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe18ptToolStripMenuItem.Click
 
         Dim S As String
         S = FScript.F_create_string_size_font(Biblioteca_tipos_script.E_size_font.fontsize18)
@@ -1142,10 +1131,7 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-    ''' <summary>
-    ''' The FuenteDe16pt item inserts size 24.
-    ''' </summary>
-    Private Sub FuenteDe18ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe16ptToolStripMenuItem.Click
+    Private Sub FuenteDe24ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe24ptToolStripMenuItem.Click
 
         Dim S As String
         S = FScript.F_create_string_size_font(Biblioteca_tipos_script.E_size_font.fontsize24)
@@ -1153,10 +1139,7 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-    ''' <summary>
-    ''' The FuenteDe18pt item inserts size 36.
-    ''' </summary>
-    Private Sub FuenteDe24ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe18ptToolStripMenuItem.Click
+    Private Sub FuenteDe36ptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FuenteDe36ptToolStripMenuItem.Click
 
         Dim S As String
         S = FScript.F_create_string_size_font(Biblioteca_tipos_script.E_size_font.fontsize36)

@@ -140,14 +140,14 @@ Partial Class FrmPrincipal
         Me.TamañoDeLaPantallaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SonidosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TamañoDeLaFuenteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FuenteDe8ptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FuenteDe9ptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FuenteDe10ptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FuenteDe14ptToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.FuenteDe12ptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FuenteDe14ptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FuenteDe16ptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FuenteDe18ptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FuenteDe24ptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FuenteDe36ptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TipoDeFuenteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ArialToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TahomaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -1268,66 +1268,66 @@ Partial Class FrmPrincipal
         '
         'TamañoDeLaFuenteToolStripMenuItem
         '
-        Me.TamañoDeLaFuenteToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FuenteDe8ptToolStripMenuItem, Me.FuenteDe9ptToolStripMenuItem, Me.FuenteDe10ptToolStripMenuItem, Me.FuenteDe14ptToolStripMenuItem1, Me.FuenteDe12ptToolStripMenuItem, Me.FuenteDe14ptToolStripMenuItem, Me.FuenteDe16ptToolStripMenuItem, Me.FuenteDe18ptToolStripMenuItem})
+        Me.TamañoDeLaFuenteToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FuenteDe9ptToolStripMenuItem, Me.FuenteDe10ptToolStripMenuItem, Me.FuenteDe12ptToolStripMenuItem, Me.FuenteDe14ptToolStripMenuItem, Me.FuenteDe16ptToolStripMenuItem, Me.FuenteDe18ptToolStripMenuItem, Me.FuenteDe24ptToolStripMenuItem, Me.FuenteDe36ptToolStripMenuItem})
         Me.TamañoDeLaFuenteToolStripMenuItem.Name = "TamañoDeLaFuenteToolStripMenuItem"
         Me.TamañoDeLaFuenteToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
         Me.TamañoDeLaFuenteToolStripMenuItem.Text = "Tamaño de la fuente"
         '
-        'FuenteDe8ptToolStripMenuItem
-        '
-        Me.FuenteDe8ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FuenteDe8ptToolStripMenuItem.Name = "FuenteDe8ptToolStripMenuItem"
-        Me.FuenteDe8ptToolStripMenuItem.Size = New System.Drawing.Size(300, 44)
-        Me.FuenteDe8ptToolStripMenuItem.Text = "Fuente de 9pt"
-        '
         'FuenteDe9ptToolStripMenuItem
         '
-        Me.FuenteDe9ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FuenteDe9ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FuenteDe9ptToolStripMenuItem.Name = "FuenteDe9ptToolStripMenuItem"
         Me.FuenteDe9ptToolStripMenuItem.Size = New System.Drawing.Size(300, 44)
-        Me.FuenteDe9ptToolStripMenuItem.Text = "Fuente de 10pt"
+        Me.FuenteDe9ptToolStripMenuItem.Text = "Fuente de 9pt"
         '
         'FuenteDe10ptToolStripMenuItem
         '
-        Me.FuenteDe10ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FuenteDe10ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FuenteDe10ptToolStripMenuItem.Name = "FuenteDe10ptToolStripMenuItem"
         Me.FuenteDe10ptToolStripMenuItem.Size = New System.Drawing.Size(300, 44)
-        Me.FuenteDe10ptToolStripMenuItem.Text = "Fuente de 12pt"
-        '
-        'FuenteDe14ptToolStripMenuItem1
-        '
-        Me.FuenteDe14ptToolStripMenuItem1.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FuenteDe14ptToolStripMenuItem1.Name = "FuenteDe14ptToolStripMenuItem1"
-        Me.FuenteDe14ptToolStripMenuItem1.Size = New System.Drawing.Size(300, 44)
-        Me.FuenteDe14ptToolStripMenuItem1.Text = "Fuente de 14pt"
+        Me.FuenteDe10ptToolStripMenuItem.Text = "Fuente de 10pt"
         '
         'FuenteDe12ptToolStripMenuItem
         '
-        Me.FuenteDe12ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FuenteDe12ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FuenteDe12ptToolStripMenuItem.Name = "FuenteDe12ptToolStripMenuItem"
         Me.FuenteDe12ptToolStripMenuItem.Size = New System.Drawing.Size(300, 44)
-        Me.FuenteDe12ptToolStripMenuItem.Text = "Fuente de 16pt"
+        Me.FuenteDe12ptToolStripMenuItem.Text = "Fuente de 12pt"
         '
         'FuenteDe14ptToolStripMenuItem
         '
-        Me.FuenteDe14ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FuenteDe14ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FuenteDe14ptToolStripMenuItem.Name = "FuenteDe14ptToolStripMenuItem"
         Me.FuenteDe14ptToolStripMenuItem.Size = New System.Drawing.Size(300, 44)
-        Me.FuenteDe14ptToolStripMenuItem.Text = "Fuente de 18pt"
+        Me.FuenteDe14ptToolStripMenuItem.Text = "Fuente de 14pt"
         '
         'FuenteDe16ptToolStripMenuItem
         '
-        Me.FuenteDe16ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FuenteDe16ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FuenteDe16ptToolStripMenuItem.Name = "FuenteDe16ptToolStripMenuItem"
         Me.FuenteDe16ptToolStripMenuItem.Size = New System.Drawing.Size(300, 44)
-        Me.FuenteDe16ptToolStripMenuItem.Text = "Fuente de 24pt"
+        Me.FuenteDe16ptToolStripMenuItem.Text = "Fuente de 16pt"
         '
         'FuenteDe18ptToolStripMenuItem
         '
-        Me.FuenteDe18ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FuenteDe18ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FuenteDe18ptToolStripMenuItem.Name = "FuenteDe18ptToolStripMenuItem"
         Me.FuenteDe18ptToolStripMenuItem.Size = New System.Drawing.Size(300, 44)
-        Me.FuenteDe18ptToolStripMenuItem.Text = "Fuente de 36pt"
+        Me.FuenteDe18ptToolStripMenuItem.Text = "Fuente de 18pt"
+        '
+        'FuenteDe24ptToolStripMenuItem
+        '
+        Me.FuenteDe24ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FuenteDe24ptToolStripMenuItem.Name = "FuenteDe24ptToolStripMenuItem"
+        Me.FuenteDe24ptToolStripMenuItem.Size = New System.Drawing.Size(300, 44)
+        Me.FuenteDe24ptToolStripMenuItem.Text = "Fuente de 24pt"
+        '
+        'FuenteDe36ptToolStripMenuItem
+        '
+        Me.FuenteDe36ptToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FuenteDe36ptToolStripMenuItem.Name = "FuenteDe36ptToolStripMenuItem"
+        Me.FuenteDe36ptToolStripMenuItem.Size = New System.Drawing.Size(300, 44)
+        Me.FuenteDe36ptToolStripMenuItem.Text = "Fuente de 36pt"
         '
         'TipoDeFuenteToolStripMenuItem
         '

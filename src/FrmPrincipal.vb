@@ -38,14 +38,14 @@ Partial Public Class FrmPrincipal
     Friend WithEvents AyudaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SonidosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TamañoDeLaFuenteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FuenteDe8ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FuenteDe9ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FuenteDe10ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FuenteDe11ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FuenteDe12ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FuenteDe14ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FuenteDe11ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FuenteDe16ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FuenteDe18ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FuenteDe24ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FuenteDe36ptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TipoDeFuenteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ArialToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TimesNewRomanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -13,7 +13,7 @@ Public Class TrabajosTests
                    Dim F = ZenteDex.My.Forms.FrmPrincipal
                    F.rTXT.Text = "hola"
                    Dim Fondo = F.ToolStripDropDownButtonScriptsMain.DropDownItems.OfType(Of ToolStripMenuItem).Single(Function(Opcion) Opcion.Text = "Color de fondo")
-                   For Each Item In {F.RosaToolStripMenuItem, Fondo.DropDownItems.OfType(Of ToolStripItem).Single(Function(Opcion) Opcion.Text = "Dark Blue"), F.FuenteDe12ptToolStripMenuItem, F.TahomaToolStripMenuItem, F.CuadradoMedianoToolStripMenuItem, F.En10SegundosToolStripMenuItem, F.ProtegerDocumentoToolStripMenuItem, F.Durante10SegundosToolStripMenuItem, F.NevadaToolStripMenuItem}
+                   For Each Item In {F.RosaToolStripMenuItem, Fondo.DropDownItems.OfType(Of ToolStripItem).Single(Function(Opcion) Opcion.Text = "Dark Blue"), F.FuenteDe16ptToolStripMenuItem, F.TahomaToolStripMenuItem, F.CuadradoMedianoToolStripMenuItem, F.En10SegundosToolStripMenuItem, F.ProtegerDocumentoToolStripMenuItem, F.Durante10SegundosToolStripMenuItem, F.NevadaToolStripMenuItem}
                        Item.PerformClick()
                    Next
                    For Each Codigo In {"forecolorpink", "backcolorblueblack", "fontsize16", "tahoma", "square_440_440", "in_10_seconds", "protected_on", "glass_wall_10", "fx_fall"}
