@@ -9,10 +9,10 @@ Public Class FrmNewContact
     ''' <summary>
     ''' The designer starts the save button disabled; typing in either box turns it on.
     ''' </summary>
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxName.TextChanged
+    Private Sub TextBoxName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxName.TextChanged
         ButtonSaveContact.Enabled = True
     End Sub
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxEmail.TextChanged
+    Private Sub TextBoxEmail_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxEmail.TextChanged
         ButtonSaveContact.Enabled = True
     End Sub
 

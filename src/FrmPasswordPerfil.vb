@@ -7,7 +7,7 @@ Public Class FrmPasswordPerfil
 
 
     Public Biblio As New LANVALIO_Biblioteca_perfiles
-    Private Timer2 As New System.Windows.Forms.Timer
+    Private TimerLabelInfor2 As New System.Windows.Forms.Timer
 
     Public Property BIBLIOTECA_PERFILES() As LANVALIO_Biblioteca_perfiles
         Get
@@ -184,7 +184,7 @@ Public Class FrmPasswordPerfil
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonErasePerfil.Click
+    Private Sub ButtonErasePerfil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonErasePerfil.Click
         S_eliminar_perfil_biblioteca()
     End Sub
 
@@ -221,7 +221,7 @@ Public Class FrmPasswordPerfil
             Me.LabelInfor2.Text = "La contraseña se ha cargado correctamente."
             Me.ButtonLoadPerfil.Enabled = False
         End If
-        With Me.Timer2
+        With Me.TimerLabelInfor2
             .Stop()
             .Start()
             .Interval = 3000
@@ -232,7 +232,7 @@ Public Class FrmPasswordPerfil
 
     Private Sub S_LabelInfor2_cls(ByVal sender As Object, ByVal e As EventArgs)
         Me.LabelInfor2.Text = ""
-        Me.Timer2.Stop()
+        Me.TimerLabelInfor2.Stop()
     End Sub
 
     Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint

@@ -368,7 +368,7 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RTCtrlCLS.Click
+    Private Sub RTCtrlCLS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RTCtrlCLS.Click
         RTCtrl.Clear()
     End Sub
 
@@ -604,7 +604,7 @@ Partial Public Class FrmPrincipal
 
                                 ' The blinking of the show-result button starts only when the
                                 ' result window accepted the message.
-                                IsOk = FrmShow.RECIREC_CREATE_MESSAGE(rTXT.Text)
+                                IsOk = FrmShow.REDIREC_CREATE_MESSAGE(rTXT.Text)
 
                                 If IsOk Then
 
@@ -765,7 +765,7 @@ Partial Public Class FrmPrincipal
     ''' Opens the banner link only if it is an absolute http or https address. Anything else is
     ''' ignored, and errors starting the browser are discarded.
     ''' </summary>
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxPubli.Click
+    Private Sub PictureBoxPubli_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxPubli.Click
 
 
         Dim Destino As Uri = Nothing

@@ -228,7 +228,7 @@ Partial Public Class FrmPrincipal
         Me.PanelBox_Cargar_Biblioteca(Me.BiblioContacts)
     End Sub
 
-    Private Sub ToolStripButtonSelectAllContacts_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+    Private Sub ToolStripButtonSelectAllContacts_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButtonSelectAllContacts.Click
         For I As Integer = 0 To Me.CheckedListBox.Items.Count - 1
             Me.CheckedListBox.SetItemChecked(I, True)
         Next
@@ -365,7 +365,7 @@ Partial Public Class FrmPrincipal
         End With
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub FrmPrincipal_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
     End Sub
 

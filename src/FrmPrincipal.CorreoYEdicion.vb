@@ -341,7 +341,7 @@ Partial Public Class FrmPrincipal
     ''' match the RichTextBox at that moment. An empty action name means there is nothing to undo or
     ''' redo.
     ''' </summary>
-    Private Sub ToolStripDropDownButton_DropDownOpened(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripDropDownButtonEdition.DropDownOpened
+    Private Sub ToolStripDropDownButtonEdition_DropDownOpened(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripDropDownButtonEdition.DropDownOpened
 
         'comprobar que hay accion adeshacer
         'comprobar que hay añguna accion rehacer
@@ -429,7 +429,7 @@ Partial Public Class FrmPrincipal
             ' in the Catch. After a successful load the TextChanged update runs (LoadFile does not
             ' raise TextChanged everywhere): counters, encoding buttons and MeSaveDocument.
             rTXT.LoadFile(OpenFileDialog1.FileName)
-            RichTextBoxTextoORIGINAL_TextChanged(rTXT, EventArgs.Empty)
+            rTXT_TextChanged(rTXT, EventArgs.Empty)
 
         Catch
 
@@ -554,7 +554,7 @@ Partial Public Class FrmPrincipal
     ''' This runs on every change, including LoadFile, Clear and inserted script codes. The counters
     ''' and the enabled state of both encoding buttons always follow the current text.
     ''' </summary>
-    Private Sub RichTextBoxTextoORIGINAL_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rTXT.TextChanged
+    Private Sub rTXT_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rTXT.TextChanged
 
         'controlar la entrada/salida de texto
         'comprobar si se elimina todo el contenido para activar o desactivar los botones....
@@ -586,14 +586,14 @@ Partial Public Class FrmPrincipal
 #Region "FORE COLOR Y BACK COLOR"
 
 
-    Private Sub NegroToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NegroToolStripMenuItem1.Click
+    Private Sub NegroToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NegroToolStripMenuItem1.Click
 
         Dim SCript_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorblack)
         INSERT_STRING_SCRIPT(SCript_S)
 
     End Sub
 
-    Private Sub BlancoToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlancoToolStripMenuItem.Click
+    Private Sub BlancoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlancoToolStripMenuItem.Click
 
         Dim SCript_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorwhite)
         INSERT_STRING_SCRIPT(SCript_S)
@@ -1045,7 +1045,7 @@ Partial Public Class FrmPrincipal
 
     End Sub
 
-    Private Sub Button8_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub ButtonFSerialization_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFSerialization.Click
 
 
         With FSerialization

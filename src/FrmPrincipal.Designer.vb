@@ -29,7 +29,7 @@ Partial Class FrmPrincipal
         Me.ButtonRTBTC_CLS = New System.Windows.Forms.Button()
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.RTCtrlCLS = New System.Windows.Forms.Button()
-        Me.Button8 = New System.Windows.Forms.Button()
+        Me.ButtonFSerialization = New System.Windows.Forms.Button()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
@@ -198,7 +198,7 @@ Partial Class FrmPrincipal
         Me.ButtonEnconding = New System.Windows.Forms.Button()
         Me.ToolStripButtonAgregarContacto = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButtonEliminarContacto = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButtonSelectAllContacts = New System.Windows.Forms.ToolStripButton()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.ToolStripDropDownButtonWorld = New System.Windows.Forms.ToolStripDropDownButton()
         Me.DivertirseEnYoomgocomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -310,7 +310,7 @@ Partial Class FrmPrincipal
         Me.GroupBox1.Controls.Add(Me.Label2)
         Me.GroupBox1.Controls.Add(Me.TextBoxCodexPassword)
         Me.GroupBox1.Controls.Add(Me.GroupBox3)
-        Me.GroupBox1.Controls.Add(Me.Button8)
+        Me.GroupBox1.Controls.Add(Me.ButtonFSerialization)
         Me.GroupBox1.Location = New System.Drawing.Point(492, 802)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(630, 54)
@@ -427,14 +427,14 @@ Partial Class FrmPrincipal
         Me.RTCtrlCLS.Text = "Cls"
         Me.RTCtrlCLS.UseVisualStyleBackColor = True
         '
-        'Button8
+        'ButtonFSerialization
         '
-        Me.Button8.Location = New System.Drawing.Point(10, 19)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(112, 24)
-        Me.Button8.TabIndex = 26
-        Me.Button8.Text = "Form Serialization"
-        Me.Button8.UseVisualStyleBackColor = True
+        Me.ButtonFSerialization.Location = New System.Drawing.Point(10, 19)
+        Me.ButtonFSerialization.Name = "ButtonFSerialization"
+        Me.ButtonFSerialization.Size = New System.Drawing.Size(112, 24)
+        Me.ButtonFSerialization.TabIndex = 26
+        Me.ButtonFSerialization.Text = "Form Serialization"
+        Me.ButtonFSerialization.UseVisualStyleBackColor = True
         '
         'OpenFileDialog1
         '
@@ -637,7 +637,7 @@ Partial Class FrmPrincipal
         Me.ToolStrip3.BackColor = System.Drawing.SystemColors.Control
         Me.ToolStrip3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ToolStrip3.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.ToolStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButtonAgregarContacto, Me.ToolStripSeparator2, Me.ToolStripButtonEliminarContacto, Me.ToolStripSeparator3, Me.ToolStripButton3, Me.ToolStripSeparator4})
+        Me.ToolStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButtonAgregarContacto, Me.ToolStripSeparator2, Me.ToolStripButtonEliminarContacto, Me.ToolStripSeparator3, Me.ToolStripButtonSelectAllContacts, Me.ToolStripSeparator4})
         Me.ToolStrip3.Location = New System.Drawing.Point(3, 121)
         Me.ToolStrip3.Name = "ToolStrip3"
         Me.ToolStrip3.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
@@ -1692,15 +1692,15 @@ Partial Class FrmPrincipal
         Me.ToolStripButtonEliminarContacto.Size = New System.Drawing.Size(106, 22)
         Me.ToolStripButtonEliminarContacto.Text = "Eliminar contactos   "
         '
-        'ToolStripButton3
+        'ToolStripButtonSelectAllContacts
         '
-        Me.ToolStripButton3.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton3.ForeColor = System.Drawing.Color.Black
-        Me.ToolStripButton3.Image = CType(resources.GetObject("ToolStripButton3.Image"), System.Drawing.Image)
-        Me.ToolStripButton3.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton3.Name = "ToolStripButton3"
-        Me.ToolStripButton3.Size = New System.Drawing.Size(104, 22)
-        Me.ToolStripButton3.Text = "Seleccionar todos   "
+        Me.ToolStripButtonSelectAllContacts.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButtonSelectAllContacts.ForeColor = System.Drawing.Color.Black
+        Me.ToolStripButtonSelectAllContacts.Image = CType(resources.GetObject("ToolStripButtonSelectAllContacts.Image"), System.Drawing.Image)
+        Me.ToolStripButtonSelectAllContacts.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButtonSelectAllContacts.Name = "ToolStripButtonSelectAllContacts"
+        Me.ToolStripButtonSelectAllContacts.Size = New System.Drawing.Size(104, 22)
+        Me.ToolStripButtonSelectAllContacts.Text = "Seleccionar todos   "
         '
         'PictureBox1
         '

@@ -56,7 +56,7 @@ Partial Class FrmPrincipal
     Friend WithEvents CortarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopiarTodoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSelectAllContacts As System.Windows.Forms.ToolStripButton
     Friend WithEvents ContextMenuStripEdicion As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ToolStripMenuItemCortar As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItemCopiar As System.Windows.Forms.ToolStripMenuItem

@@ -33,7 +33,7 @@ Partial Public Class FrmPrincipal
     Friend WithEvents ContextMenuStripMainScriptFormTamaño As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents TamañoDeLaPantallaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TodaLaPantallaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents ButtonFSerialization As System.Windows.Forms.Button
     Friend WithEvents ToolStripDropDownButton4 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents AyudaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SonidosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -45,7 +45,7 @@ Public Class FrmShow
 #Region "eventos del form"
 
 
-    Private Sub TimerFXShow_Tick(sender As System.Object, e As System.EventArgs) Handles TimerShow.Tick
+    Private Sub TimerShow_Tick(sender As System.Object, e As System.EventArgs) Handles TimerShow.Tick
         With Me
             .Opacity = .Opacity + 0.04
             If Me.Opacity >= 0.4 Then
@@ -211,7 +211,7 @@ Public Class FrmShow
 
     End Sub
 
-    Private Sub TimerAutoDes_Tick(sender As System.Object, e As System.EventArgs) Handles TimerAutoD.Tick
+    Private Sub TimerAutoD_Tick(sender As System.Object, e As System.EventArgs) Handles TimerAutoD.Tick
 
         If Autodestruction.countdown >= 1 Then
             Autodestruction.countdown -= 1
@@ -484,7 +484,7 @@ Public Class FrmShow
 
 #Region "Crear resultado"
 
-    Public Function RECIREC_CREATE_MESSAGE(ByVal Texto As String) As Boolean
+    Public Function REDIREC_CREATE_MESSAGE(ByVal Texto As String) As Boolean
         Me.RichTextBoxShow.ReadOnly = False
         ' The countdown of a message closed before its end does not reach this one.
         Me.TimerAutoD.Stop()
@@ -590,7 +590,7 @@ Public Class FrmShow
 
     End Sub
 
-    Private Sub Button4_Click_1(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
 
         With Me.RichTextBoxShow
 

@@ -37,7 +37,7 @@ Public Class ContactosTests
                    F.CheckedListBox.SetItemChecked(1, True)
                    F.ToolStripButtonEliminarContacto.PerformClick()
                    Assert.Equal({"Ana", "Eva"}, Guardados())
-                   F.ToolStripButton3.PerformClick()
+                   F.ToolStripButtonSelectAllContacts.PerformClick()
                    Assert.Equal(2, F.CheckedListBox.CheckedItems.Count)
                End Sub)
         EnHilo(Sub()

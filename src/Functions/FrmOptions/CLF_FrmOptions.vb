@@ -29,18 +29,18 @@ Public Class CLF_FrmOptions
     ''' the content cannot be read or cast, the new default object is returned instead.
     ''' </summary>
     Public Function F_deserializar_configuracion_mail_config_() As ZenteDex.Structures.Email.CL_LANVALIO_Mail_config_client
-        Dim arrayserr As New ZenteDex.Structures.Email.CL_LANVALIO_Mail_config_client
+        Dim Configuracion As New ZenteDex.Structures.Email.CL_LANVALIO_Mail_config_client
         Dim Serializador As New BinaryFormatter
         Dim archivo_nombre As String = "mailuser.bin"
         Dim archivo_ruta As String = My.Application.Info.DirectoryPath & "\" & archivo_nombre
         Dim file As System.IO.FileStream = System.IO.File.Open(archivo_ruta, IO.FileMode.Open)
         Try
-            arrayserr = DirectCast(Serializador.Deserialize(file), ZenteDex.Structures.Email.CL_LANVALIO_Mail_config_client)
+            Configuracion = DirectCast(Serializador.Deserialize(file), ZenteDex.Structures.Email.CL_LANVALIO_Mail_config_client)
             file.Close()
         Catch
             file.Close()
         End Try
-        Return arrayserr
+        Return Configuracion
     End Function
 
     ''' <summary>
@@ -48,18 +48,18 @@ Public Class CLF_FrmOptions
     ''' default object.
     ''' </summary>
     Public Function F_deserializar_configuracion_audio() As ZenteDex.Structures.Audio.CL_LANVALIO_Sounds_system
-        Dim arrayserr As New ZenteDex.Structures.Audio.CL_LANVALIO_Sounds_system
+        Dim Configuracion As New ZenteDex.Structures.Audio.CL_LANVALIO_Sounds_system
         Dim Serializador As New BinaryFormatter
         Dim archivo_nombre As String = "audio.bin"
         Dim archivo_ruta As String = My.Application.Info.DirectoryPath & "\" & archivo_nombre
         Dim file As System.IO.FileStream = System.IO.File.Open(archivo_ruta, IO.FileMode.Open)
         Try
-            arrayserr = DirectCast(Serializador.Deserialize(file), ZenteDex.Structures.Audio.CL_LANVALIO_Sounds_system)
+            Configuracion = DirectCast(Serializador.Deserialize(file), ZenteDex.Structures.Audio.CL_LANVALIO_Sounds_system)
             file.Close()
         Catch
             file.Close()
         End Try
-        Return arrayserr
+        Return Configuracion
     End Function
 
     ''' <summary>
