@@ -38,8 +38,8 @@ Partial Class FrmOptions
         Me.ButtonSavePasswordApplication = New System.Windows.Forms.Button()
         Me.LabelSoundCodify = New System.Windows.Forms.Label()
         Me.ComboBoxSoundCodify = New System.Windows.Forms.ComboBox()
-        Me.LabelSoundEncoding = New System.Windows.Forms.Label()
-        Me.ComboBoxSoundEncoding = New System.Windows.Forms.ComboBox()
+        Me.LabelSoundDecodify = New System.Windows.Forms.Label()
+        Me.ComboBoxSoundDecodify = New System.Windows.Forms.ComboBox()
         Me.LabelSoundMail = New System.Windows.Forms.Label()
         Me.ComboBoxSoundMail = New System.Windows.Forms.ComboBox()
         Me.CheckBoxNoSounds = New System.Windows.Forms.CheckBox()
@@ -151,8 +151,8 @@ Partial Class FrmOptions
         '
         Me.TabPageAudio.Controls.Add(Me.LabelSoundCodify)
         Me.TabPageAudio.Controls.Add(Me.ComboBoxSoundCodify)
-        Me.TabPageAudio.Controls.Add(Me.LabelSoundEncoding)
-        Me.TabPageAudio.Controls.Add(Me.ComboBoxSoundEncoding)
+        Me.TabPageAudio.Controls.Add(Me.LabelSoundDecodify)
+        Me.TabPageAudio.Controls.Add(Me.ComboBoxSoundDecodify)
         Me.TabPageAudio.Controls.Add(Me.LabelSoundMail)
         Me.TabPageAudio.Controls.Add(Me.ComboBoxSoundMail)
         Me.TabPageAudio.Controls.Add(Me.CheckBoxNoSounds)
@@ -176,20 +176,20 @@ Partial Class FrmOptions
         Me.ComboBoxSoundCodify.Size = New System.Drawing.Size(200, 21)
         Me.ComboBoxSoundCodify.TabIndex = 1
         '
-        'LabelSoundEncoding
+        'LabelSoundDecodify
         '
-        Me.LabelSoundEncoding.AutoSize = True
-        Me.LabelSoundEncoding.Location = New System.Drawing.Point(12, 50)
-        Me.LabelSoundEncoding.Name = "LabelSoundEncoding"
-        Me.LabelSoundEncoding.TabIndex = 2
+        Me.LabelSoundDecodify.AutoSize = True
+        Me.LabelSoundDecodify.Location = New System.Drawing.Point(12, 50)
+        Me.LabelSoundDecodify.Name = "LabelSoundDecodify"
+        Me.LabelSoundDecodify.TabIndex = 2
         '
-        'ComboBoxSoundEncoding
+        'ComboBoxSoundDecodify
         '
-        Me.ComboBoxSoundEncoding.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBoxSoundEncoding.Location = New System.Drawing.Point(175, 47)
-        Me.ComboBoxSoundEncoding.Name = "ComboBoxSoundEncoding"
-        Me.ComboBoxSoundEncoding.Size = New System.Drawing.Size(200, 21)
-        Me.ComboBoxSoundEncoding.TabIndex = 3
+        Me.ComboBoxSoundDecodify.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxSoundDecodify.Location = New System.Drawing.Point(175, 47)
+        Me.ComboBoxSoundDecodify.Name = "ComboBoxSoundDecodify"
+        Me.ComboBoxSoundDecodify.Size = New System.Drawing.Size(200, 21)
+        Me.ComboBoxSoundDecodify.TabIndex = 3
         '
         'LabelSoundMail
         '
@@ -270,8 +270,8 @@ Partial Class FrmOptions
     Friend WithEvents ButtonSavePasswordApplication As System.Windows.Forms.Button
     Friend WithEvents LabelSoundCodify As System.Windows.Forms.Label
     Friend WithEvents ComboBoxSoundCodify As System.Windows.Forms.ComboBox
-    Friend WithEvents LabelSoundEncoding As System.Windows.Forms.Label
-    Friend WithEvents ComboBoxSoundEncoding As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelSoundDecodify As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxSoundDecodify As System.Windows.Forms.ComboBox
     Friend WithEvents LabelSoundMail As System.Windows.Forms.Label
     Friend WithEvents ComboBoxSoundMail As System.Windows.Forms.ComboBox
     Friend WithEvents CheckBoxNoSounds As System.Windows.Forms.CheckBox

@@ -36,7 +36,7 @@ Public Class FrmOptions
                 .CheckBoxPasswordApplication.Text = "Proteger ZenteDex Messenger con clave de acceso"
                 .ButtonSavePasswordApplication.Text = "Guardar"
                 .LabelSoundCodify.Text = "Codificación completada:"
-                .LabelSoundEncoding.Text = "Decodificación completada:"
+                .LabelSoundDecodify.Text = "Decodificación completada:"
                 .LabelSoundMail.Text = "Mensaje enviado:"
                 .CheckBoxNoSounds.Text = "Sin sonidos"
                 .ButtonSaveAudio.Text = "Guardar"
@@ -56,7 +56,7 @@ Public Class FrmOptions
         End Try
         With CONFIG_OPTIONS.SoundSystem
             S_llenar_combo_sonidos(ComboBoxSoundCodify, .SoundPath_Codify_complette)
-            S_llenar_combo_sonidos(ComboBoxSoundEncoding, .SoundPath_Encoding_complette)
+            S_llenar_combo_sonidos(ComboBoxSoundDecodify, .SoundPath_Encoding_complette)
             S_llenar_combo_sonidos(ComboBoxSoundMail, .SoundPath_X)
             CheckBoxNoSounds.Checked = .No_Sounds
         End With
@@ -79,7 +79,7 @@ Public Class FrmOptions
         Dim Audio As New CL_LANVALIO_Sounds_system
         With Audio
             .SoundPath_Codify_complette = F_sonido_elegido(ComboBoxSoundCodify)
-            .SoundPath_Encoding_complette = F_sonido_elegido(ComboBoxSoundEncoding)
+            .SoundPath_Encoding_complette = F_sonido_elegido(ComboBoxSoundDecodify)
             .SoundPath_X = F_sonido_elegido(ComboBoxSoundMail)
             .No_Sounds = CheckBoxNoSounds.Checked
         End With

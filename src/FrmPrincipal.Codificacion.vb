@@ -4,8 +4,8 @@ Partial Public Class FrmPrincipal
     Inherits Form
 
     ''' <summary>
-    ''' Flags describing the state of the encrypt/decrypt buttons. F_CODIFICAR and F_ENCODING always
-    ''' set IsActionCodify and IsActionEncoding to opposite values.
+    ''' Flags describing the state of the encrypt/decrypt buttons. F_CODIFICAR and F_DECODIFICAR always
+    ''' set IsActionCodify and IsActionDecodify to opposite values.
     ''' </summary>
     Structure Estuctura_variables_motor_codificacion
 
@@ -13,7 +13,7 @@ Partial Public Class FrmPrincipal
 
         Public IsActionCodify As Boolean
 
-        Public IsActionEncoding As Boolean
+        Public IsActionDecodify As Boolean
 
     End Structure
 
@@ -424,13 +424,13 @@ Partial Public Class FrmPrincipal
             ' The two Motor flags are always set to opposite values and record which action ran
             ' last.
             Motor.IsActionCodify = True
-            Motor.IsActionEncoding = False
+            Motor.IsActionDecodify = False
 
             ' After encoding, only decoding, undo and mail stay available, so the same text cannot
             ' be encoded twice in a row.
             ButtonCodificar.Enabled = False
             ButtonShowMsg.Enabled = False
-            ButtonEnconding.Enabled = True
+            ButtonDecodificar.Enabled = True
 
             ButtonDeshacer_C_D.Enabled = True
             ButtonEnviarEmail.Enabled = True
@@ -545,7 +545,7 @@ Partial Public Class FrmPrincipal
     ''' Decrypts Texto with the password in the toolbar. When IsDeshacer is True, only the text and
     ''' button states are restored; the result window, sound and blinking button are skipped.
     ''' </summary>
-    Private Function F_ENCODING(ByVal Texto As String, ByVal IsDeshacer As Boolean) As Boolean
+    Private Function F_DECODIFICAR(ByVal Texto As String, ByVal IsDeshacer As Boolean) As Boolean
 
         ErrorProvider1.Dispose()
 
@@ -559,7 +559,7 @@ Partial Public Class FrmPrincipal
         If Longitud < 4 Then
             ErrorProvider1.SetIconAlignment(ToolStripTextBoxPassword, ErrorIconAlignment.TopRight)
             ErrorProvider1.SetError(ToolStripTextBoxPassword, "Longitud de la contraseña incorrecta: no tiene al menos cuatro caracteres.")
-            F_ENCODING = False
+            F_DECODIFICAR = False
             B_Result = False
         Else
             If Longitud >= 4 Then
@@ -578,14 +578,14 @@ Partial Public Class FrmPrincipal
                             rTXT.Text = RTCtrl.Text
 
                             ToolStripStatusLabelInfor.Text = "Decodificación completada"
-                            F_ENCODING = True
+                            F_DECODIFICAR = True
 
-                            Motor.IsActionEncoding = True
+                            Motor.IsActionDecodify = True
                             Motor.IsActionCodify = False
 
                             ButtonCodificar.Enabled = True
 
-                            ButtonEnconding.Enabled = False
+                            ButtonDecodificar.Enabled = False
                             ButtonEnviarEmail.Enabled = False
                             ButtonDeshacer_C_D.Enabled = True
 
@@ -600,7 +600,7 @@ Partial Public Class FrmPrincipal
 
                                 FrmShow.WindowState = FormWindowState.Normal
 
-                                RichTextBoxEncodingResult.Text = rTXT.Text
+                                RichTextBoxDecodingResult.Text = rTXT.Text
 
                                 ' The blinking of the show-result button starts only when the
                                 ' result window accepted the message.
@@ -636,9 +636,9 @@ Partial Public Class FrmPrincipal
 
     End Function
 
-    Private Sub ButtonEnconding_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEnconding.Click
+    Private Sub ButtonDecodificar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDecodificar.Click
 
-        Dim B_isok As Boolean = F_ENCODING(rTXT.Text, False)
+        Dim B_isok As Boolean = F_DECODIFICAR(rTXT.Text, False)
 
     End Sub
 #End Region

@@ -312,7 +312,7 @@ Partial Public Class FrmPrincipal
             .rTXT.Enabled = False
             .ButtonCodificar.Enabled = False
             .ButtonDeshacer_C_D.Enabled = False
-            .ButtonEnconding.Enabled = False
+            .ButtonDecodificar.Enabled = False
             .ButtonEnviarEmail.Enabled = False
             .ToolStripDropDownButtonEdition.Enabled = False
         End With
@@ -324,7 +324,7 @@ Partial Public Class FrmPrincipal
             .rTXT.Enabled = True
             .ButtonCodificar.Enabled = True
             .ButtonDeshacer_C_D.Enabled = True
-            .ButtonEnconding.Enabled = True
+            .ButtonDecodificar.Enabled = True
             .ButtonEnviarEmail.Enabled = True
             .ToolStripDropDownButtonEdition.Enabled = True
         End With

@@ -53,7 +53,7 @@ Partial Class FrmPrincipal
     Friend WithEvents PublicityToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RichTextBoxPubli As System.Windows.Forms.RichTextBox
     Friend WithEvents TimerUpdate As System.Windows.Forms.Timer
-    Friend WithEvents RichTextBoxEncodingResult As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBoxDecodingResult As System.Windows.Forms.RichTextBox
     Friend WithEvents PanelOcultarRTXt As System.Windows.Forms.Panel
 
 End Class

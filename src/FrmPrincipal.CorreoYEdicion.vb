@@ -565,7 +565,7 @@ Partial Public Class FrmPrincipal
         If rTXT.Text.Length > 0 Then
 
             ButtonCodificar.Enabled = True
-            ButtonEnconding.Enabled = True
+            ButtonDecodificar.Enabled = True
             MeSaveDocument = True
 
         Else
@@ -574,7 +574,7 @@ Partial Public Class FrmPrincipal
             ' needing a save.
             S_modo_nuevo_documento()
             ButtonCodificar.Enabled = False
-            ButtonEnconding.Enabled = False
+            ButtonDecodificar.Enabled = False
             MeSaveDocument = False
 
         End If
@@ -768,20 +768,20 @@ Partial Public Class FrmPrincipal
 
     ''' <summary>
     ''' An action is undone by running the opposite operation on the current text. If IsActionCodify
-    ''' is set, F_ENCODING runs with True; if IsActionEncoding is set, F_CODIFICAR runs. When both
+    ''' is set, F_DECODIFICAR runs with True; if IsActionDecodify is set, F_CODIFICAR runs. When both
     ''' flags are set, both run in that order.
     ''' </summary>
     Private Sub F_deshacer_ultima_accion_C_D(ByVal Motor As FrmPrincipal.Estuctura_variables_motor_codificacion)
 
         If Motor.IsActionCodify = True Then
-            F_ENCODING(rTXT.Text, True)
+            F_DECODIFICAR(rTXT.Text, True)
         End If
 
-        If Motor.IsActionEncoding = True Then
+        If Motor.IsActionDecodify = True Then
             F_CODIFICAR(rTXT.Text)
         End If
 
-        If Motor.IsActionCodify = False And Motor.IsActionEncoding = False Then
+        If Motor.IsActionCodify = False And Motor.IsActionDecodify = False Then
             ToolStripStatusLabelInfor.Text = "No hay acciones para deshacer."
         End If
 

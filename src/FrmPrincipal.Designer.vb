@@ -105,7 +105,7 @@ Partial Class FrmPrincipal
         Me.PublicityToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RichTextBoxPubli = New System.Windows.Forms.RichTextBox()
         Me.TimerUpdate = New System.Windows.Forms.Timer(Me.components)
-        Me.RichTextBoxEncodingResult = New System.Windows.Forms.RichTextBox()
+        Me.RichTextBoxDecodingResult = New System.Windows.Forms.RichTextBox()
         Me.PictureBoxPubli = New System.Windows.Forms.PictureBox()
         Me.ToolStripDropDownButton1 = New System.Windows.Forms.ToolStripDropDownButton()
         Me.NuevoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -190,12 +190,12 @@ Partial Class FrmPrincipal
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.VisitarPáginaDelProductoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AcercaDeZenteDexMessengerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PictureBoxEncoding = New System.Windows.Forms.PictureBox()
+        Me.PictureBoxDecoding = New System.Windows.Forms.PictureBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.ToolStripTextBoxPassword = New System.Windows.Forms.TextBox()
         Me.ButtonDeshacer_C_D = New System.Windows.Forms.Button()
         Me.ButtonCodificar = New System.Windows.Forms.Button()
-        Me.ButtonEnconding = New System.Windows.Forms.Button()
+        Me.ButtonDecodificar = New System.Windows.Forms.Button()
         Me.ToolStripButtonAgregarContacto = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButtonEliminarContacto = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButtonSelectAllContacts = New System.Windows.Forms.ToolStripButton()
@@ -228,7 +228,7 @@ Partial Class FrmPrincipal
         Me.ContextMenuStripBackColor.SuspendLayout()
         CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBoxPubli, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PictureBoxEncoding, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBoxDecoding, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel1.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -519,7 +519,7 @@ Partial Class FrmPrincipal
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.PanelOcultarRTXt.BackColor = System.Drawing.Color.WhiteSmoke
         Me.PanelOcultarRTXt.Controls.Add(Me.LabelEtiMsgPreparate)
-        Me.PanelOcultarRTXt.Controls.Add(Me.PictureBoxEncoding)
+        Me.PanelOcultarRTXt.Controls.Add(Me.PictureBoxDecoding)
         Me.PanelOcultarRTXt.Location = New System.Drawing.Point(1, 22)
         Me.PanelOcultarRTXt.Name = "PanelOcultarRTXt"
         Me.PanelOcultarRTXt.Size = New System.Drawing.Size(377, 245)
@@ -1030,14 +1030,14 @@ Partial Class FrmPrincipal
         '
         Me.TimerUpdate.Interval = 300000
         '
-        'RichTextBoxEncodingResult
+        'RichTextBoxDecodingResult
         '
-        Me.RichTextBoxEncodingResult.Location = New System.Drawing.Point(462, 275)
-        Me.RichTextBoxEncodingResult.Name = "RichTextBoxEncodingResult"
-        Me.RichTextBoxEncodingResult.Size = New System.Drawing.Size(500, 145)
-        Me.RichTextBoxEncodingResult.TabIndex = 46
-        Me.RichTextBoxEncodingResult.Text = ""
-        Me.RichTextBoxEncodingResult.Visible = False
+        Me.RichTextBoxDecodingResult.Location = New System.Drawing.Point(462, 275)
+        Me.RichTextBoxDecodingResult.Name = "RichTextBoxDecodingResult"
+        Me.RichTextBoxDecodingResult.Size = New System.Drawing.Size(500, 145)
+        Me.RichTextBoxDecodingResult.TabIndex = 46
+        Me.RichTextBoxDecodingResult.Text = ""
+        Me.RichTextBoxDecodingResult.Visible = False
         '
         'PictureBoxPubli
         '
@@ -1599,16 +1599,16 @@ Partial Class FrmPrincipal
         Me.AcercaDeZenteDexMessengerToolStripMenuItem.Size = New System.Drawing.Size(222, 22)
         Me.AcercaDeZenteDexMessengerToolStripMenuItem.Text = "Acerca de ZenteDex Messenger"
         '
-        'PictureBoxEncoding
+        'PictureBoxDecoding
         '
-        Me.PictureBoxEncoding.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PictureBoxEncoding.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.PictureBoxEncoding.Image = CType(resources.GetObject("PictureBoxEncoding.Image"), System.Drawing.Image)
-        Me.PictureBoxEncoding.Location = New System.Drawing.Point(323, 3)
-        Me.PictureBoxEncoding.Name = "PictureBoxEncoding"
-        Me.PictureBoxEncoding.Size = New System.Drawing.Size(60, 53)
-        Me.PictureBoxEncoding.TabIndex = 0
-        Me.PictureBoxEncoding.TabStop = False
+        Me.PictureBoxDecoding.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PictureBoxDecoding.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.PictureBoxDecoding.Image = CType(resources.GetObject("PictureBoxDecoding.Image"), System.Drawing.Image)
+        Me.PictureBoxDecoding.Location = New System.Drawing.Point(323, 3)
+        Me.PictureBoxDecoding.Name = "PictureBoxDecoding"
+        Me.PictureBoxDecoding.Size = New System.Drawing.Size(60, 53)
+        Me.PictureBoxDecoding.TabIndex = 0
+        Me.PictureBoxDecoding.TabStop = False
         '
         'Panel1
         '
@@ -1619,7 +1619,7 @@ Partial Class FrmPrincipal
         Me.Panel1.Controls.Add(Me.ToolStripTextBoxPassword)
         Me.Panel1.Controls.Add(Me.ButtonDeshacer_C_D)
         Me.Panel1.Controls.Add(Me.ButtonCodificar)
-        Me.Panel1.Controls.Add(Me.ButtonEnconding)
+        Me.Panel1.Controls.Add(Me.ButtonDecodificar)
         Me.Panel1.Location = New System.Drawing.Point(3, 273)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(374, 37)
@@ -1660,17 +1660,17 @@ Partial Class FrmPrincipal
         Me.ButtonCodificar.Text = "Codificar"
         Me.ButtonCodificar.UseVisualStyleBackColor = True
         '
-        'ButtonEnconding
+        'ButtonDecodificar
         '
-        Me.ButtonEnconding.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.ButtonEnconding.Enabled = False
-        Me.ButtonEnconding.FlatAppearance.BorderColor = System.Drawing.Color.LightSteelBlue
-        Me.ButtonEnconding.Location = New System.Drawing.Point(87, 6)
-        Me.ButtonEnconding.Name = "ButtonEnconding"
-        Me.ButtonEnconding.Size = New System.Drawing.Size(77, 28)
-        Me.ButtonEnconding.TabIndex = 40
-        Me.ButtonEnconding.Text = "Decodificar"
-        Me.ButtonEnconding.UseVisualStyleBackColor = True
+        Me.ButtonDecodificar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.ButtonDecodificar.Enabled = False
+        Me.ButtonDecodificar.FlatAppearance.BorderColor = System.Drawing.Color.LightSteelBlue
+        Me.ButtonDecodificar.Location = New System.Drawing.Point(87, 6)
+        Me.ButtonDecodificar.Name = "ButtonDecodificar"
+        Me.ButtonDecodificar.Size = New System.Drawing.Size(77, 28)
+        Me.ButtonDecodificar.TabIndex = 40
+        Me.ButtonDecodificar.Text = "Decodificar"
+        Me.ButtonDecodificar.UseVisualStyleBackColor = True
         '
         'ToolStripButtonAgregarContacto
         '
@@ -1762,7 +1762,7 @@ Partial Class FrmPrincipal
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.RichTextBoxPubli)
-        Me.Controls.Add(Me.RichTextBoxEncodingResult)
+        Me.Controls.Add(Me.RichTextBoxDecodingResult)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "FrmPrincipal"
         Me.ShowIcon = False
@@ -1803,7 +1803,7 @@ Partial Class FrmPrincipal
         Me.ContextMenuStripBackColor.ResumeLayout(False)
         CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBoxPubli, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PictureBoxEncoding, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBoxDecoding, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()

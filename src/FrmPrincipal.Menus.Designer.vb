@@ -63,7 +63,7 @@ Partial Class FrmPrincipal
     Friend WithEvents ToolStripMenuItemPegar As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItemCopiarTodo As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ButtonEnconding As System.Windows.Forms.Button
+    Friend WithEvents ButtonDecodificar As System.Windows.Forms.Button
     Friend WithEvents ButtonCodificar As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripDropDownButton

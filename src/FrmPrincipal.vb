@@ -60,7 +60,7 @@ Partial Public Class FrmPrincipal
     Friend WithEvents MarquesinaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DocumentoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents En10SegundosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PictureBoxEncoding As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxDecoding As System.Windows.Forms.PictureBox
     Friend WithEvents LabelEtiMsgPreparate As System.Windows.Forms.Label
     Friend WithEvents FrmHTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EfectosFXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

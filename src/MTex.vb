@@ -15,10 +15,10 @@ Module MTex
         ' these tooltips.
         With FrmPrincipal
 
-            .ToolTip1.SetToolTip(.PictureBoxEncoding, "El mensaje ha sido decodificado correctamente.")
+            .ToolTip1.SetToolTip(.PictureBoxDecoding, "El mensaje ha sido decodificado correctamente.")
             .ToolTip1.SetToolTip(.ButtonCodificar, "Codifica el texto actual")
             .ToolTip1.SetToolTip(.ButtonDeshacer_C_D, "Revierte la última acción de codificación/decodificación")
-            .ToolTip1.SetToolTip(.ButtonEnconding, "Decodifica el mensaje")
+            .ToolTip1.SetToolTip(.ButtonDecodificar, "Decodifica el mensaje")
             .ToolTip1.SetToolTip(.ButtonEnviarEmail, "Enviar por correo")
             .ToolTip1.SetToolTip(.ButtonShowMsg, "Muestra el resultado del mensaje decodificado.")
             .ToolTip1.SetToolTip(.CheckBoxAdtionalMsg, "Haga clic si desea incluir un mensaje adicional sin encriptar.")

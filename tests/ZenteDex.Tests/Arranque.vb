@@ -70,7 +70,7 @@ Public Module Arranque
         With ZenteDex.My.Forms.FrmPrincipal
             .ToolStripTextBoxPassword.Text = "clave1"
             .ButtonCodificar.PerformClick()
-            .ButtonEnconding.PerformClick()
+            .ButtonDecodificar.PerformClick()
         End With
         Return File.ReadAllText(Path.Combine(Carpeta, "javascript", "document.html"))
     End Function

@@ -15,7 +15,7 @@ Public Class CodificarTests
                    Assert.NotEqual("hola mundo", F.rTXT.Text)
                    Dim Pagina As String = Path.Combine(Carpeta, "javascript", "document.html")
                    File.Delete(Pagina)
-                   F.ButtonEnconding.PerformClick()
+                   F.ButtonDecodificar.PerformClick()
                    Assert.Equal("hola mundo", F.rTXT.Text)
                    Assert.Contains("hola mundo<br />", File.ReadAllText(Pagina))
                End Sub)

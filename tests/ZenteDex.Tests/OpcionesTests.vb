@@ -74,7 +74,7 @@ Public Class OpcionesTests
                    With AbrirOpciones()
                        .TabControl1.SelectedTab = .TabPageAudio
                        .ComboBoxSoundCodify.SelectedItem = sound_5
-                       .ComboBoxSoundEncoding.SelectedItem = sound_6
+                       .ComboBoxSoundDecodify.SelectedItem = sound_6
                        .ComboBoxSoundMail.SelectedItem = sound_16
                        .CheckBoxNoSounds.Checked = True
                        .ButtonSaveAudio.PerformClick()
@@ -89,7 +89,7 @@ Public Class OpcionesTests
                        Assert.Equal(sound_16, .SoundPath_X)
                        Assert.True(.No_Sounds)
                    End With
-                   Assert.Equal(sound_6, ZenteDex.My.Forms.FrmOptions.ComboBoxSoundEncoding.SelectedItem)
+                   Assert.Equal(sound_6, ZenteDex.My.Forms.FrmOptions.ComboBoxSoundDecodify.SelectedItem)
                End Sub, Conservar:=True)
     End Sub
 End Class

@@ -37,7 +37,7 @@ Public Class CL_LANVALIO_Sounds_system
     Public SoundPath_Codify_complette As Type_sound
 
     ''' <summary>
-    ''' Indica la ruta del archivo de sonido que se reproduce al completar la codificación de un mensaje
+    ''' Indica la ruta del archivo de sonido que se reproduce al completar la decodificación de un mensaje
     ''' </summary>
     ''' <remarks></remarks>
     Public SoundPath_Encoding_complette As Type_sound
