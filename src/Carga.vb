@@ -85,9 +85,8 @@ Module Carga
     End Sub
 
     Private Sub S_FrmPasswordPerfil()
-        Dim ok As Boolean
         With FrmPasswordPerfil
-            ok = .F_deserializar_biblioteca()
+            .F_deserializar_biblioteca()
         End With
     End Sub
 
@@ -130,11 +129,9 @@ Module Carga
 
     Private Sub FrmOptions_config()
         Dim res As Boolean
-        Dim check_state_limited As Boolean = True
         Dim FrmOptionsFunc As New CLF_FrmOptions
         Dim Data As Structures.Email.CL_LANVALIO_Mail_config_client
-        Dim FrmOptionsInstance As FrmOptions = FrmOptions
-        With FrmOptionsInstance
+        With FrmOptions
             If P_CLAVE_ACCESO.ISProtected = True Then
                 .CheckBoxPasswordApplication.CheckState = CheckState.Checked
                 .TextBoxPasswordApplication.Text = P_CLAVE_ACCESO.ClaveiD.ToString.ToUpper
@@ -145,7 +142,6 @@ Module Carga
             End If
             .FormTex.REDIREC_CONFIG_TEX_CONTROLS()
             .REDIREC_CREATE_TAB_PAGE_AUDIO()
-            Data = New Structures.Email.CL_LANVALIO_Mail_config_client
             Data = FrmOptionsFunc.F_deserializar_configuracion_mail_config_()
             res = Data.IsDefined
             Select Case res
@@ -155,7 +151,7 @@ Module Carga
                     .ButtonSaveConfigUserMail.Enabled = True
                     .TextBoxNameUserMail.Focus()
                     .LabelInforEmailUserOk.Text = "Estado: No han sido dados valores de firma"
-                Case check_state_limited
+                Case True
                     .TextBoxEmailUser.Text = Data.MyMail_direction
                     .TextBoxNameUserMail.Text = Data.MyName
                     .ButtonSaveConfigUserMail.Enabled = False
@@ -207,7 +203,6 @@ Module Carga
     End Sub
 
     Private Sub s_modo_release(ByVal internet_is_on As Boolean)
-        Dim res As Boolean
         With FrmPrincipal
             .Text = "ZenteDex Messenger 1.0"
             .rTXT.BackColor = Color.WhiteSmoke
@@ -224,7 +219,7 @@ Module Carga
                 .Show()
             End With
         ElseIf internet_is_on = True Then
-            res = FrmPrincipal.F_GET_file_download_urlpublicity()
+            FrmPrincipal.F_GET_file_download_urlpublicity()
         End If
         With FrmOptions
             .CheckBox1.Visible = False

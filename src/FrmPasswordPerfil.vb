@@ -65,8 +65,7 @@ Public Class FrmPasswordPerfil
         End If
 
         If Not condicion1 Or Not condicion2 Then
-            estado_operacion = False
-            Return estado_operacion
+            Return False
         End If
 
         NuevoPerfil = New LANVALIO_Estructura_perfil_contraseña
@@ -139,9 +138,8 @@ Public Class FrmPasswordPerfil
             Dim i As Integer
             Dim x As LANVALIO_Estructura_perfil_contraseña
             For i = 0 To Biblio.BibliotecaPerfiles.Count - 1
-                x = New LANVALIO_Estructura_perfil_contraseña
                 x = Biblio.BibliotecaPerfiles.Item(i)
-                .ListBoxNamesPerfiles.Items.Add(x.NamePerfil.ToString)
+                .ListBoxNamesPerfiles.Items.Add(x.NamePerfil)
             Next
         End With
 
@@ -171,12 +169,12 @@ Public Class FrmPasswordPerfil
 
     Private Sub ListBoxNamesPerfiles_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxNamesPerfiles.SelectedIndexChanged
         Dim index_item As Integer = Me.ListBoxNamesPerfiles.SelectedIndex
-        Dim selected_item As New LANVALIO_Estructura_perfil_contraseña
+        Dim selected_item As LANVALIO_Estructura_perfil_contraseña
 
         If index_item >= 0 Then
 
             selected_item = Me.BIBLIOTECA_PERFILES.BibliotecaPerfiles.Item(index_item)
-            Me.TextBoxPasswordItem.Text = selected_item.Password.ToString
+            Me.TextBoxPasswordItem.Text = selected_item.Password
             Me.ButtonErasePerfil.Enabled = True
             Me.ButtonLoadPerfil.Enabled = True
 

@@ -385,8 +385,6 @@ Partial Public Class FrmPrincipal
 
     Private Function F_CODIFICAR(ByVal Texto As String) As Boolean
 
-        Dim B_Condicion As Boolean = True
-
         ' This runs before the password check, so an error icon from the previous attempt does not
         ' stay shown.
         ErrorProvider1.Dispose()
@@ -401,8 +399,7 @@ Partial Public Class FrmPrincipal
         ' the only path that returns False.
         If LongitudPassword < 4 Then
             ErrorProvider1.SetError(ToolStripTextBoxPassword, "La contraseña debe tener una longitud mínima 4 caracteres. Puede usar letras, números y símbolos.")
-            B_Condicion = False
-            Return B_Condicion
+            Return False
         Else
             If LongitudPassword >= 4 Then
                 '' Procesable la contraseña: 
@@ -454,7 +451,7 @@ Partial Public Class FrmPrincipal
 
         End Try
 
-        Return B_Condicion
+        Return True
 
     End Function
 
@@ -482,9 +479,9 @@ Partial Public Class FrmPrincipal
 
         Select Case Texto.Length
 
-            Case Is <= 50
+            Case Is <= Bloke
                 Cadena.Append(Texto)
-            Case Is > 50
+            Case Is > Bloke
 
                 Do
 
@@ -537,7 +534,7 @@ Partial Public Class FrmPrincipal
 
         ' The result is not used. Errors are reported inside F_CODIFICAR through the error icon or
         ' a message box.
-        Dim B_Return As Boolean = F_CODIFICAR(rTXT.Text)
+        F_CODIFICAR(rTXT.Text)
 
     End Sub
 
@@ -550,7 +547,7 @@ Partial Public Class FrmPrincipal
         ErrorProvider1.Dispose()
 
         Dim Objeto_Encoding_Decoding As New CLF_Criptography(ToolStripTextBoxPassword.Text)
-        Dim B_Result, IsOk As Boolean
+        Dim IsOk As Boolean
 
         Dim Longitud As Integer = ToolStripTextBoxPassword.Text.Length
 
@@ -560,7 +557,6 @@ Partial Public Class FrmPrincipal
             ErrorProvider1.SetIconAlignment(ToolStripTextBoxPassword, ErrorIconAlignment.TopRight)
             ErrorProvider1.SetError(ToolStripTextBoxPassword, "Longitud de la contraseña incorrecta: no tiene al menos cuatro caracteres.")
             F_DECODIFICAR = False
-            B_Result = False
         Else
             If Longitud >= 4 Then
 
@@ -626,7 +622,6 @@ Partial Public Class FrmPrincipal
                     Else
 
                         MsgBox("No ha sido posible realizar la decodificación. El posible que el texto codificado esté dañado o que la contraseña sea incorrecta.", MsgBoxStyle.Information, "Imposible continuar. - ZenteDex Messenger 1.0")
-                        B_Result = False
                     End If
 
                 End With
@@ -638,7 +633,7 @@ Partial Public Class FrmPrincipal
 
     Private Sub ButtonDecodificar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDecodificar.Click
 
-        Dim B_isok As Boolean = F_DECODIFICAR(rTXT.Text, False)
+        F_DECODIFICAR(rTXT.Text, False)
 
     End Sub
 #End Region
@@ -702,7 +697,7 @@ Partial Public Class FrmPrincipal
         End Try
 
 
-        Dim Ext As String = Info.Extension.ToString.ToUpper
+        Dim Ext As String = Info.Extension.ToUpper
 
         ' Both sides are upper-cased, so ".GIF" and ".gif" are treated the same.
         If Ext = ".gif".ToUpper Then
@@ -923,10 +918,6 @@ Partial Public Class FrmPrincipal
 
         Lista = New ArrayList
 
-        Client = New Publi.CL_motor_publicitario.CL_estructura_url_cliente
-
-        Dim NumLíneas As Integer = RichTextBoxPubli.Lines.Length / 3
-
         ' Lines is split from the box text, so the vbCrLf appended by the download handler becomes
         ' an empty last line, which the blank-line filter removes.
         Array = RichTextBoxPubli.Lines
@@ -989,7 +980,7 @@ Partial Public Class FrmPrincipal
         ' A new banner list is requested only while a network connection is reported available.
         If My.Computer.Network.IsAvailable Then
 
-            Dim B_r As Boolean = F_GET_file_download_urlpublicity()
+            F_GET_file_download_urlpublicity()
 
         End If
 

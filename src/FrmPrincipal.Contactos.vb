@@ -161,7 +161,6 @@ Partial Public Class FrmPrincipal
     Private Sub Menu_item_copiar_selection_text(ByVal sender As Object, ByVal e As EventArgs)
         With Me.rTXT
             .Text.Normalize()
-            Dim Selected As String = .SelectedText
             .Copy()
         End With
     End Sub
@@ -169,7 +168,6 @@ Partial Public Class FrmPrincipal
     Private Sub Menu_Item_Cortar_portapapeles_texto(ByVal sender As Object, ByVal e As EventArgs)
         With Me.rTXT
             .Text.Normalize()
-            Dim Selected As String = .SelectedText
             .Cut()
         End With
     End Sub

@@ -16,12 +16,10 @@ Partial Public Class FrmPrincipal
         Dim mail_ As New CLF_Mail
         Dim mail_prio As Net.Mail.MailPriority
         Dim Send_mail As Boolean
-        Dim VALIDATION_TRUE As Boolean = True
         Dim subJECT As String
         Dim AR As ArrayList
-        Dim contact As New Estructura_datos_nuevo_contacto
-        Dim Num As String '"""
-        Dim MY_CLINT_SMTP As New Structures.Email.CL_LANVALIO_Mail_config_client
+        Dim contact As Estructura_datos_nuevo_contacto
+        Dim MY_CLINT_SMTP As Structures.Email.CL_LANVALIO_Mail_config_client
         Dim FRMOPT As New ZenteDex.Functions.FrmOptions.CLF_FrmOptions
 
         'VERIFICAR SI CUENTA CON UNA CONEXIÓN DISPONIBLE PARA ENVIAR EL MENSAJE (ACCESO A INTERNET)
@@ -45,8 +43,8 @@ Partial Public Class FrmPrincipal
 
         My.Application.DoEvents()
 
-        ' Only an undefined configuration needs handling. VALIDATION_TRUE is True, so a defined
-        ' configuration matches the second case and carries on past the Select.
+        ' Only an undefined configuration needs handling. A defined configuration matches the
+        ' second case and carries on past the Select.
         Select Case MY_CLINT_SMTP.IsDefined
 
             Case False
@@ -92,7 +90,7 @@ Partial Public Class FrmPrincipal
 
                 End Select
 
-            Case VALIDATION_TRUE
+            Case True
 
         End Select
 
@@ -103,8 +101,6 @@ Partial Public Class FrmPrincipal
         Dim check_item As Windows.Forms.CheckedListBox.CheckedIndexCollection  ' accedemos a los items chequeados
 
         check_item = Me.CheckedListBox.CheckedIndices
-
-        Dim IsTrueForeach As Boolean = True
 
 
         ' Contacts are matched to checks by position. Index i1 in BiblioContacts.ArrayBiblio must
@@ -119,8 +115,6 @@ Partial Public Class FrmPrincipal
                 ' once.
                 If i1 = check_item.Item(i2) Then
 
-                    IsTrueForeach = False
-
                     contact = BiblioContacts.ArrayBiblio.Item(i1)
 
                     AR.Add(contact)
@@ -128,8 +122,6 @@ Partial Public Class FrmPrincipal
                 End If
 
             Next
-
-            IsTrueForeach = True
 
         Next
 
@@ -197,8 +189,6 @@ Partial Public Class FrmPrincipal
         MsgBody.Append(Chr(13) & Chr(10))
         MsgBody.Append(Chr(13) & Chr(10))
 
-
-        Num = Chr(34)  '"""
 
         MsgBody.Append("Para descifrar este mensaje necesitas el software ZenteDex Messenger. Descargalo GRATIS desde http://www.mensajero.example")
         MsgBody.Append(Chr(13) & Chr(10))
@@ -487,8 +477,6 @@ Partial Public Class FrmPrincipal
     Private Sub CortarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CortarToolStripMenuItem.Click
 
         With rTXT
-            Dim String_ As String
-            String_ = .SelectedText
             .Cut()
 
         End With

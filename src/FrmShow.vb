@@ -182,7 +182,6 @@ Public Class FrmShow
 
 
                     Fonts.HayScript_size_font = True
-                    Dim html_font_size As New ZenteDex.Html.CSS.HTML_font_size
 
                     ParamaterHTML.Font_syze = CLF_script_type_analisyst.F_result_size_font(Value)
 
@@ -193,7 +192,6 @@ Public Class FrmShow
                     Fonts.HayScript_type_font = True
                     Fonts.NameFont = CLF_script_type_analisyst.F_result_name_type_font(Value)
 
-                    Dim html_font_family As New ZenteDex.Html.CSS.HTML_Font_family
                     ParamaterHTML.Font_family = CLF_script_type_analisyst.F_result_name_type_font(Value)
 
                 Case Scripts.CLF_Scripts.Enumeracion_acciones_tipos_script.auto_destruction_msg
@@ -393,8 +391,7 @@ Public Class FrmShow
             Me.RichTextBoxShow.Clear()
             Me.RichTextBoxShow.Text = "¡Borrado!"
 
-            Dim HTML_Void1 As String = ""
-            Me.WebBrowser1.DocumentText = HTML_Void1
+            Me.WebBrowser1.DocumentText = ""
             FrmPrincipal.S_modo_desbloqueo_documento()
         End With
 
@@ -408,7 +405,7 @@ Public Class FrmShow
     Public Sub S_play_sound_script(ByVal Value As ZenteDex.Scripts.CLF_Scripts.Estructura_logica_script)
 
         Try
-            Dim Path_sound As String = My.Application.Info.DirectoryPath & "\audio_script\" & CStr(Value.Code) & ".wav"
+            Dim Path_sound As String = My.Application.Info.DirectoryPath & "\audio_script\" & Value.Code & ".wav"
 
             My.Computer.Audio.Play(Path_sound, AudioPlayMode.Background)
 
@@ -433,11 +430,7 @@ Public Class FrmShow
 
         Next
 
-        Dim resultado_cadena As String
-        resultado_cadena = RichTextBoxShow.Text
-
-
-        Return resultado_cadena
+        Return RichTextBoxShow.Text
     End Function
 
 #End Region '' =========================
@@ -495,7 +488,7 @@ Public Class FrmShow
         '' Llevamos a cabo la limpieza y la obtención del array
         Me.RichTextBoxResult.Clear()
         Me.RichTextBoxNormalice.Clear()
-        Dim array_para_obtenido As New CLR_estructura_array_scripts
+        Dim array_para_obtenido As CLR_estructura_array_scripts
         Me.RichTextBoxShow.Text = Texto
         array_para_obtenido = Obtener_array_scripts()
         ArrayScripts = array_para_obtenido
@@ -545,10 +538,8 @@ Public Class FrmShow
             Return False
         End Try
 
-        Dim HTML_process As Boolean = True
-
         Me.RichTextBoxShow.ReadOnly = True
-        Return HTML_process
+        Return True
 
     End Function
 #End Region ' =========
@@ -565,9 +556,6 @@ Public Class FrmShow
     End Sub
 
     Private Sub FrmShow_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Dim richtexset As RichTextBox = Me.RichTextBoxShow
-
-        richtexset = Nothing
     End Sub
 
 #End Region
@@ -613,7 +601,6 @@ Public Class FrmShow
         My.Computer.Clipboard.SetImage(Me.PictureBoxImage.Image)
 
         If My.Computer.Clipboard.ContainsImage Then
-            Dim pasteimage As Boolean = True
             Me.RichTextBoxShow.Paste()
 
         End If

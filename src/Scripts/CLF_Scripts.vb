@@ -457,95 +457,63 @@ End Class
 
         Dim Salida As New Hashtable
 
-        Dim Entrada As New Hashtable
+        Dim Entrada As Hashtable
 
         Entrada = F_create_scrips_FX()
 
         For Each F_fx As DictionaryEntry In Entrada
 
-            Novo_script = New Estructura_logica_script()
-
             Novo_script = Entrada.Item(F_fx.Key)
 
             Salida.Add(Novo_script.Code, Novo_script)
 
-            Novo_script = Nothing
-
         Next
-
-        Entrada = New Hashtable
 
         Entrada = F_create_scripts_glass_wall()
 
         For Each F_glass_wall As DictionaryEntry In Entrada
 
-            Novo_script = New Estructura_logica_script()
-
             Novo_script = Entrada.Item(F_glass_wall.Key)
 
             Salida.Add(Novo_script.Code, Novo_script)
 
-            Novo_script = Nothing
-
         Next
-
-        Entrada = New Hashtable
 
         Entrada = F_create_scripts_autodestruction_msg()
 
         For Each F_auto_destruction_msg As DictionaryEntry In Entrada
 
-            Novo_script = New Estructura_logica_script()
-
             Novo_script = Entrada.Item(F_auto_destruction_msg.Key)
 
             Salida.Add(Novo_script.Code, Novo_script)
 
-            Novo_script = Nothing
-
         Next
 
-
-        Entrada = New Hashtable
 
         Entrada = F_create_scripts_change_fore_color()
 
         For Each F_change_fore_color As DictionaryEntry In Entrada
 
-            Novo_script = New Estructura_logica_script()
-
             Novo_script = Entrada.Item(F_change_fore_color.Key)
 
             Salida.Add(Novo_script.Code, Novo_script)
 
-            Novo_script = Nothing
-
         Next
 
-
-        Entrada = New Hashtable
 
         Entrada = F_create_scripts_change_back_color()
 
         For Each F_change_back_color As DictionaryEntry In Entrada
 
-            Novo_script = New Estructura_logica_script()
-
             Novo_script = Entrada.Item(F_change_back_color.Key)
 
             Salida.Add(Novo_script.Code, Novo_script)
 
-            Novo_script = Nothing
-
         Next
-
-        Entrada = New Hashtable
 
         Entrada = F_create_scripts_emoticon()
 
         For Each F_emoticons As DictionaryEntry In Entrada
-
-            Novo_script = New Estructura_logica_script()
 
             Novo_script = Entrada.Item(F_emoticons.Key)
 
@@ -553,87 +521,55 @@ End Class
             ' an emoticon file name and a code from a category added above throws at this Add.
             Salida.Add(Novo_script.Code, Novo_script)
 
-            Novo_script = Nothing
-
         Next
-
-        Entrada = New Hashtable
 
         Entrada = F_create_scripts_size_screen()
 
         For Each F_size_screen As DictionaryEntry In Entrada
 
-            Novo_script = New Estructura_logica_script()
-
             Novo_script = Entrada.Item(F_size_screen.Key)
 
             Salida.Add(Novo_script.Code, Novo_script)
 
-            Novo_script = Nothing
-
         Next
-
-        Entrada = New Hashtable
 
         Entrada = F_create_scripts_sound()
 
         For Each F_sound As DictionaryEntry In Entrada
 
-            Novo_script = New Estructura_logica_script()
-
             Novo_script = Entrada.Item(F_sound.Key)
 
             Salida.Add(Novo_script.Code, Novo_script)
 
-            Novo_script = Nothing
-
         Next
-
-        Entrada = New Hashtable
 
         Entrada = F_create_scripts_size_font()
 
         For Each F_sound_font As DictionaryEntry In Entrada
 
-            Novo_script = New Estructura_logica_script()
-
             Novo_script = Entrada.Item(F_sound_font.Key)
 
             Salida.Add(Novo_script.Code, Novo_script)
 
-            Novo_script = Nothing
-
         Next
-
-        Entrada = New Hashtable
 
         Entrada = F_create_scripts_type_font()
 
         For Each F_type_font As DictionaryEntry In Entrada
 
-            Novo_script = New Estructura_logica_script()
-
             Novo_script = Entrada.Item(F_type_font.Key)
 
             Salida.Add(Novo_script.Code, Novo_script)
 
-            Novo_script = Nothing
-
         Next
-
-        Entrada = New Hashtable
 
         Entrada = F_create_scripts_protected_document()
 
         For Each F_protected As DictionaryEntry In Entrada
 
-            Novo_script = New Estructura_logica_script()
-
             Novo_script = Entrada.Item(F_protected.Key)
 
             Salida.Add(Novo_script.Code, Novo_script)
-
-            Novo_script = Nothing
 
         Next
 
@@ -1457,8 +1393,6 @@ End Class
 
         Dim E_Emotis As New Hashtable
 
-        Dim DiS_COLECCTIONS As New ArrayList
-
         ' This is the same gifs root that F_create_path_URL_gif rebuilds. If the folder name
         ' changes, both places must change together.
         COLECCION_DE_GIFS = IO.Path.Combine(COLECCION_DE_GIFS, "gifs")
@@ -1467,8 +1401,6 @@ End Class
 
         Dim NOVO_SCRIPT_E As Estructura_logica_script
 
-
-        Dim V_ As Integer
 
         Dim file_Directori As String
         Dim Collection_GIFS As String
@@ -1483,8 +1415,6 @@ End Class
             ' are skipped. GetFiles without a search option does not descend into deeper
             ' subfolders.
             For Each file_Directori In My.Computer.FileSystem.GetDirectories(COLECCION_DE_GIFS)
-
-                DiS_COLECCTIONS.Add(file_Directori)
 
                 Coleccion_de_archivos_gif_H_fx = My.Computer.FileSystem.GetName(file_Directori)
 
@@ -1512,8 +1442,6 @@ End Class
 
 
                 Next
-
-                V_ = 0
 
             Next
 
@@ -2062,7 +1990,7 @@ End Class
     End Function
     ''' <summary>
     ''' Builds an img tag whose src is the file-system path DirectoryPath\gifs\Directory\Name in
-    ''' double quotes; C_D holds a single quote character. Path.Combine throws ArgumentNullException
+    ''' double quotes; C_D holds one double quote character. Path.Combine throws ArgumentNullException
     ''' when Directory is Nothing. Only emoticon entries, whose Carpet is set, can be passed through
     ''' here.
     ''' </summary>
@@ -2083,9 +2011,7 @@ End Class
     ''' </summary>
     Public Function F_insert_script_emoti_image(ByVal script As Estructura_logica_script) As String
 
-        Dim res As String
-        res = F_create_path_URL_gif(script.Code, script.Carpet)
-        Return res
+        Return F_create_path_URL_gif(script.Code, script.Carpet)
 
     End Function
 

@@ -51,9 +51,6 @@ Public Class CLF_Mail
         Return SendOk
     End Function
     Public Sub New()
-        With Me
-
-        End With
     End Sub
 End Class
 End Namespace

@@ -13,15 +13,13 @@ Public Class CLF_FrmOptions
     ''' "\", so this is the same file the loader opens.
     ''' </summary>
     Public Function F_serializar_configuracion_mail_user(ByVal MailUser As ZenteDex.Structures.Email.CL_LANVALIO_Mail_config_client) As Boolean
-        Dim retorno_datos As Boolean
         Dim Serializador As New BinaryFormatter
         Dim archivo_nombre As String = "mailuser.bin"
         Dim archivo_ruta As String = My.Application.Info.DirectoryPath & "/" & archivo_nombre
         Dim file As System.IO.FileStream = System.IO.File.Create(archivo_ruta)
         Serializador.Serialize(file, MailUser)
         file.Close()
-        retorno_datos = True
-        Return retorno_datos
+        Return True
     End Function
 
     ''' <summary>
@@ -66,15 +64,13 @@ Public Class CLF_FrmOptions
     ''' Overwrites audio.bin. Errors are not caught, so True means the write succeeded.
     ''' </summary>
     Public Function F_serializar_configuracion_audio(ByVal AudioUser As ZenteDex.Structures.Audio.CL_LANVALIO_Sounds_system) As Boolean
-        Dim retorno_datos As Boolean
         Dim Serializador As New BinaryFormatter
         Dim archivo_nombre As String = "audio.bin"
         Dim archivo_ruta As String = My.Application.Info.DirectoryPath & "/" & archivo_nombre
         Dim file As System.IO.FileStream = System.IO.File.Create(archivo_ruta)
         Serializador.Serialize(file, AudioUser)
         file.Close()
-        retorno_datos = True
-        Return retorno_datos
+        Return True
     End Function
 
     ''' <summary>
@@ -126,9 +122,8 @@ Public Class CLF_FrmOptions
     ''' creating the file or writing fails.
     ''' </summary>
     Public Function f_serializar_configuracion_clave_aplicacion(ByVal config As ZenteDex.Structures.Clave.CL_LANVALIO_ClaveAcceso) As Boolean
-        Dim retorno_datos As Boolean, ClaveAccesoProteccion As ZenteDex.Structures.Clave.CL_LANVALIO_ClaveAcceso
+        Dim retorno_datos As Boolean
         retorno_datos = True
-        ClaveAccesoProteccion = New ZenteDex.Structures.Clave.CL_LANVALIO_ClaveAcceso
         Dim path As String = My.Application.Info.DirectoryPath
         Dim bformatter As New BinaryFormatter
         Try

@@ -11,11 +11,7 @@ Public Class CLF_Html
     End Sub
     Public Function F_create_path_URL_JavaScript(ByVal NameScript As String) As String
         Dim dc As String = """"
-        Dim VL As String
-        VL = NameScript
-        Dim _return As String
-        _return = "<script type=" + dc + "text/javascript" + dc + " src=" + dc + VL + dc + "></script>" + vbCrLf + vbCrLf
-        F_create_path_URL_JavaScript = _return
+        Return "<script type=" + dc + "text/javascript" + dc + " src=" + dc + NameScript + dc + "></script>" + vbCrLf + vbCrLf
     End Function
     Public Function F_CREATE_DOCUMENT(ByVal P As CLP_Page_configuration) As String
         Dim dc As String = """"
@@ -52,7 +48,7 @@ Public Class CLF_Html
     End Function
 
     Public Function F_normalizar_linea_texto(ByVal MatrixLines() As String) As String
-        Dim i As Integer, salto_de_linea_html As Boolean
+        Dim i As Integer
         Dim espacioenblanco, negrita_in, negrita_fin, salto_linea As String
         Dim SB As New StringBuilder
         Dim CadenaConverted As String
@@ -63,12 +59,10 @@ Public Class CLF_Html
         For i = 0 To MatrixLines.GetUpperBound(0)
             If MatrixLines(i).Length <= 0 Then
                 CadenaConverted = espacioenblanco
-                salto_de_linea_html = True
                 With SB
                     .Append(CadenaConverted & vbCrLf)
                 End With
             Else
-                salto_de_linea_html = False
                 If MatrixLines(i).Contains("<img") = True Then
                     CadenaConverted = MatrixLines(i)
                     With SB
