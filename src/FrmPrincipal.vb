@@ -1,5 +1,4 @@
 Imports ZenteDex.Structures.CL_LANVALIO_BiblioContacts
-Imports ZenteDex.Structures.CL_LANVALIO_contacto
 Imports ZenteDex.Publi.CL_motor_publicitario.CL_estructura_url_cliente
 Imports System.Net
 

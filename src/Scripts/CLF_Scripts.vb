@@ -354,13 +354,13 @@ End Class
 
 ''' <summary>
 ''' One catalogue entry. Code is both the Hashtable key and the string every F_result_* function
-''' compares against. Carpet is set only for emoticons and stays Nothing for every other type.
+''' compares against. Carpeta is set only for emoticons and stays Nothing for every other type.
 ''' </summary>
 Public Class Estructura_logica_script
 
     Public Code As String
 
-    Public Carpet As String
+    Public Carpeta As String
     ''' <summary>
     ''' Records which builder produced the entry. The F_result_* functions never read it and test
     ''' Code only. An entry of another type passed to them just reaches their fallback branch.
@@ -1389,22 +1389,22 @@ End Class
 
         Dim Salida As New Hashtable
 
-        Dim COLECCION_DE_GIFS As String = My.Application.Info.DirectoryPath
+        Dim Directorio_gifs As String = My.Application.Info.DirectoryPath
 
         Dim E_Emotis As New Hashtable
 
         ' This is the same gifs root that F_create_path_URL_gif rebuilds. If the folder name
         ' changes, both places must change together.
-        COLECCION_DE_GIFS = IO.Path.Combine(COLECCION_DE_GIFS, "gifs")
+        Directorio_gifs = IO.Path.Combine(Directorio_gifs, "gifs")
 
-        Dim Coleccion_de_archivos_gif_H_fx As String
+        Dim Nombre_carpeta As String
 
         Dim NOVO_SCRIPT_E As Estructura_logica_script
 
 
-        Dim file_Directori As String
-        Dim Collection_GIFS As String
-        Dim novo As String
+        Dim Directorio As String
+        Dim Archivo_gif As String
+        Dim Nombre_archivo As String
 
         ' If the gifs folder is missing, GetDirectories throws. The empty Catch then returns an
         ' empty table, so the catalogue simply has no emoticons.
@@ -1414,29 +1414,29 @@ End Class
             ' Only files exactly one level below gifs become emoticons. Loose files in gifs itself
             ' are skipped. GetFiles without a search option does not descend into deeper
             ' subfolders.
-            For Each file_Directori In My.Computer.FileSystem.GetDirectories(COLECCION_DE_GIFS)
+            For Each Directorio In My.Computer.FileSystem.GetDirectories(Directorio_gifs)
 
-                Coleccion_de_archivos_gif_H_fx = My.Computer.FileSystem.GetName(file_Directori)
+                Nombre_carpeta = My.Computer.FileSystem.GetName(Directorio)
 
-                For Each Collection_GIFS In My.Computer.FileSystem.GetFiles(file_Directori)
+                For Each Archivo_gif In My.Computer.FileSystem.GetFiles(Directorio)
 
 
                     NOVO_SCRIPT_E = New Estructura_logica_script()
 
 
-                    NOVO_SCRIPT_E.Carpet = Coleccion_de_archivos_gif_H_fx
+                    NOVO_SCRIPT_E.Carpeta = Nombre_carpeta
 
-                    novo = My.Computer.FileSystem.GetName(Collection_GIFS)
+                    Nombre_archivo = My.Computer.FileSystem.GetName(Archivo_gif)
 
                     NOVO_SCRIPT_E.Type = Enumeracion_acciones_tipos_script.emoticon
 
-                    ' The code is the full file name, extension included, and Carpet holds the
+                    ' The code is the full file name, extension included, and Carpeta holds the
                     ' subfolder name. F_create_path_URL_gif needs both to rebuild the image path.
-                    NOVO_SCRIPT_E.Code = novo
+                    NOVO_SCRIPT_E.Code = Nombre_archivo
 
                     ' E_Emotis maps each file name to itself. If two subfolders hold the same file
                     ' name, the one read last stands for both.
-                    E_Emotis(novo) = novo
+                    E_Emotis(Nombre_archivo) = Nombre_archivo
 
                     Salida(NOVO_SCRIPT_E.Code) = NOVO_SCRIPT_E
 
@@ -1991,7 +1991,7 @@ End Class
     ''' <summary>
     ''' Builds an img tag whose src is the file-system path DirectoryPath\gifs\Directory\Name in
     ''' double quotes; C_D holds one double quote character. Path.Combine throws ArgumentNullException
-    ''' when Directory is Nothing. Only emoticon entries, whose Carpet is set, can be passed through
+    ''' when Directory is Nothing. Only emoticon entries, whose Carpeta is set, can be passed through
     ''' here.
     ''' </summary>
     Private Function F_create_path_URL_gif(ByVal Name As String, ByVal Directory As String) As String
@@ -2007,11 +2007,11 @@ End Class
 
     ''' <summary>
     ''' Expects an entry built by F_create_scripts_emoticon, where Code is the file name with
-    ''' extension and Carpet is its gifs subfolder.
+    ''' extension and Carpeta is its gifs subfolder.
     ''' </summary>
     Public Function F_insert_script_emoti_image(ByVal script As Estructura_logica_script) As String
 
-        Return F_create_path_URL_gif(script.Code, script.Carpet)
+        Return F_create_path_URL_gif(script.Code, script.Carpeta)
 
     End Function
 
