@@ -91,14 +91,14 @@ Module Carga
     End Sub
 
     Private Sub S_modificar_nombres_archivos_gif()
-        Dim MyListaDirectoios As New ArrayList
+        Dim MyListaDirectorios As New ArrayList
         Dim validate As Boolean
         Dim contador_archivos As Integer
         Dim nomb As String
         Dim Directorio_principal As String = My.Application.Info.DirectoryPath
         Directorio_principal = IO.Path.Combine(Directorio_principal, "gifs")
         For Each nomb In My.Computer.FileSystem.GetDirectories(Directorio_principal)
-            MyListaDirectoios.Add(nomb)
+            MyListaDirectorios.Add(nomb)
             For Each archivo As String In My.Computer.FileSystem.GetFiles(nomb)
                 contador_archivos += 1
                 Try
@@ -115,7 +115,7 @@ Module Carga
     End Sub
 
     Private Sub S_modificar_nombres_archivos_sound_script()
-        Dim MyListaDirectoios As New ArrayList
+        Dim MyListaDirectorios As New ArrayList
         Dim contador_archivos As Integer
         Dim Directorio_principal As String = My.Application.Info.DirectoryPath
         Directorio_principal = IO.Path.Combine(Directorio_principal, "audio_script")

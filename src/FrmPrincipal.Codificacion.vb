@@ -7,7 +7,7 @@ Partial Public Class FrmPrincipal
     ''' Flags describing the state of the encrypt/decrypt buttons. F_CODIFICAR and F_DECODIFICAR always
     ''' set IsActionCodify and IsActionDecodify to opposite values.
     ''' </summary>
-    Structure Estuctura_variables_motor_codificacion
+    Structure Estructura_variables_motor_codificacion
 
         Public Stop_motor As Boolean
 
@@ -33,16 +33,16 @@ Partial Public Class FrmPrincipal
     End Class
 
     ''' <summary>
-    ''' The constructor creates the builder, so tEXT is never Nothing on a new instance.
+    ''' The constructor creates the builder, so Texto is never Nothing on a new instance.
     ''' </summary>
     Class Estructura_datos_devueltos_codificacion_texto_completo_2
 
-        Public tEXT As System.Text.StringBuilder
+        Public Texto As System.Text.StringBuilder
         Public NumWords As Integer
 
         Sub New()
 
-            tEXT = New System.Text.StringBuilder
+            Texto = New System.Text.StringBuilder
 
         End Sub
 
@@ -79,7 +79,7 @@ Partial Public Class FrmPrincipal
     ''' </summary>
     Private Sub En20SegundosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles En20SegundosToolStripMenuItem.Click
 
-        Dim Cadena As String = FScript.F_create_string_autodestrucction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_20_seconds)
+        Dim Cadena As String = FScript.F_create_string_autodestruction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_20_seconds)
 
         INSERT_STRING_SCRIPT(Cadena)
 
@@ -87,7 +87,7 @@ Partial Public Class FrmPrincipal
 
     Private Sub AlCierreDeVentanaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlCierreDeVentanaToolStripMenuItem.Click
 
-        Dim Cadena As String = FScript.F_create_string_autodestrucction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_close_form)
+        Dim Cadena As String = FScript.F_create_string_autodestruction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_close_form)
 
         INSERT_STRING_SCRIPT(Cadena)
 
@@ -96,7 +96,7 @@ Partial Public Class FrmPrincipal
 
     Private Sub En10SegundosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles En10SegundosToolStripMenuItem.Click
 
-        Dim Cadena As String = FScript.F_create_string_autodestrucction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_10_seconds)
+        Dim Cadena As String = FScript.F_create_string_autodestruction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_10_seconds)
 
         INSERT_STRING_SCRIPT(Cadena)
 
@@ -105,7 +105,7 @@ Partial Public Class FrmPrincipal
 
     Private Sub En15SegundosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles En15SegundosToolStripMenuItem.Click
 
-        Dim Cadena As String = FScript.F_create_string_autodestrucction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_15_seconds)
+        Dim Cadena As String = FScript.F_create_string_autodestruction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_15_seconds)
 
         INSERT_STRING_SCRIPT(Cadena)
 
@@ -113,7 +113,7 @@ Partial Public Class FrmPrincipal
 
     Private Sub En30SegundosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles En30SegundosToolStripMenuItem.Click
 
-        Dim Cadena As String = FScript.F_create_string_autodestrucction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_30_seconds)
+        Dim Cadena As String = FScript.F_create_string_autodestruction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_30_seconds)
 
         INSERT_STRING_SCRIPT(Cadena)
 
@@ -121,7 +121,7 @@ Partial Public Class FrmPrincipal
 
     Private Sub En45SegundosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles En45SegundosToolStripMenuItem.Click
 
-        Dim Cadena As String = FScript.F_create_string_autodestrucction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_45_seconds)
+        Dim Cadena As String = FScript.F_create_string_autodestruction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_45_seconds)
 
         INSERT_STRING_SCRIPT(Cadena)
 
@@ -129,7 +129,7 @@ Partial Public Class FrmPrincipal
 
     Private Sub En1MinutoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles En1MinutoToolStripMenuItem.Click
 
-        Dim Cadena As String = FScript.F_create_string_autodestrucction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_60_seconds)
+        Dim Cadena As String = FScript.F_create_string_autodestruction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_60_seconds)
 
         INSERT_STRING_SCRIPT(Cadena)
 
@@ -137,7 +137,7 @@ Partial Public Class FrmPrincipal
 
     Private Sub En2MinutosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles En2MinutosToolStripMenuItem.Click
 
-        Dim Cadena As String = FScript.F_create_string_autodestrucction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_120_seconds)
+        Dim Cadena As String = FScript.F_create_string_autodestruction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_120_seconds)
 
         INSERT_STRING_SCRIPT(Cadena)
 
@@ -145,7 +145,7 @@ Partial Public Class FrmPrincipal
 
     Private Sub En5MinutosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles En5MinutosToolStripMenuItem.Click
 
-        Dim Cadena As String = FScript.F_create_string_autodestrucction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_300_seconds)
+        Dim Cadena As String = FScript.F_create_string_autodestruction_msg(Biblioteca_tipos_script.E_auto_destruction_msg.in_300_seconds)
 
         INSERT_STRING_SCRIPT(Cadena)
 
@@ -467,21 +467,21 @@ Partial Public Class FrmPrincipal
 
         Dim Desplazamiento As Integer  'Caracteres ya replicados
         Dim PosiciónSubCadena As Integer
-        Dim Bloke As Integer  'Tamaño del bloque de selección
+        Dim Bloque As Integer  'Tamaño del bloque de selección
         Dim LongitudCadena As Integer    'Lo que falta por replic
         Dim Cadena As New System.Text.StringBuilder
 
 
         'Topamos el tamaño máximo de una linea:
-        Bloke = 50      '50 caracteres máximo
+        Bloque = 50      '50 caracteres máximo
 
         LongitudCadena = Texto.Length  'Tamaño total de caracteres
 
         Select Case Texto.Length
 
-            Case Is <= Bloke
+            Case Is <= Bloque
                 Cadena.Append(Texto)
-            Case Is > Bloke
+            Case Is > Bloque
 
                 Do
 
@@ -490,23 +490,23 @@ Partial Public Class FrmPrincipal
                     ' before the call.
                     With RTCtrl
 
-                        If LongitudCadena > Bloke Then
+                        If LongitudCadena > Bloque Then
 
                             .SelectionStart = PosiciónSubCadena
-                            .SelectionLength = Bloke 'Deseamos seleccionar un bloque completo
+                            .SelectionLength = Bloque 'Deseamos seleccionar un bloque completo
                             Subcadena = .SelectedText
                             Cadena.Append(Subcadena & Chr(13))
 
                             ' Selección topada a 50 caracteres:
 
-                            Desplazamiento += Bloke  'Que a la cadena inicial anterior agregue un bloque nuevo
-                            LongitudCadena -= Bloke    'Decrementamos  la longitud pendiente
+                            Desplazamiento += Bloque  'Que a la cadena inicial anterior agregue un bloque nuevo
+                            LongitudCadena -= Bloque    'Decrementamos  la longitud pendiente
 
                             ' PosiciónSubCadena moves forward by one block per full line, so the
                             ' next selection starts right after the last copied character.
-                            PosiciónSubCadena += Bloke
+                            PosiciónSubCadena += Bloque
 
-                        ElseIf LongitudCadena <= Bloke Then
+                        ElseIf LongitudCadena <= Bloque Then
 
                             .SelectionStart = PosiciónSubCadena
                             .SelectionLength = LongitudCadena 'Deseamos seleccionar lo que nos resta
@@ -792,7 +792,7 @@ Partial Public Class FrmPrincipal
     ''' Length checks below work even when the download was cancelled, failed, or produced no
     ''' client.
     ''' </summary>
-    Private Sub Download_string_complette_Event(ByVal sender As Object, ByVal e As System.Net.DownloadStringCompletedEventArgs)
+    Private Sub Download_string_complete_Event(ByVal sender As Object, ByVal e As System.Net.DownloadStringCompletedEventArgs)
 
         Dim NewClient As New Publi.CL_motor_publicitario.CL_estructura_url_cliente
         Dim Str As String
@@ -878,7 +878,7 @@ Partial Public Class FrmPrincipal
     End Sub
 
     ''' <summary>
-    ''' Starts the download only; the result arrives in Download_string_complette_Event. False means
+    ''' Starts the download only; the result arrives in Download_string_complete_Event. False means
     ''' the request could not start, for example while WebClient is still busy with an earlier
     ''' request.
     ''' </summary>
@@ -886,8 +886,8 @@ Partial Public Class FrmPrincipal
 
         Dim B_Result As Boolean = True
         Dim URL As New Uri("http://www.messenger-site.example/publi/urlpubli.txt")
-        RemoveHandler FWeb.DownloadStringCompleted, AddressOf Download_string_complette_Event
-        AddHandler FWeb.DownloadStringCompleted, AddressOf Download_string_complette_Event
+        RemoveHandler FWeb.DownloadStringCompleted, AddressOf Download_string_complete_Event
+        AddHandler FWeb.DownloadStringCompleted, AddressOf Download_string_complete_Event
 
         Try
             FWeb.DownloadStringAsync(URL, Cadena)

@@ -69,10 +69,10 @@ Partial Public Class FrmPrincipal
 
     Public Sub S_serializar_biblioteca_de_contactos()
         Dim Bin As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        Dim CUrrent_path As String = My.Application.Info.DirectoryPath + "\biblio.bin"
+        Dim Current_path As String = My.Application.Info.DirectoryPath + "\biblio.bin"
         ' FileMode.Open needs biblio.bin to exist already. The open happens before the Try, so a
         ' missing file throws to the caller instead of reaching the message box.
-        Dim StreamFile As FileStream = IO.File.Open(CUrrent_path, FileMode.Open)
+        Dim StreamFile As FileStream = IO.File.Open(Current_path, FileMode.Open)
         Try
             Bin.Serialize(StreamFile, BiblioContacts)
             StreamFile.Close()
@@ -84,8 +84,8 @@ Partial Public Class FrmPrincipal
 
     Public Sub S_Deserializar_biblioteca_de_contactos()
         Dim Bin As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        Dim CUrrent_path As String = My.Application.Info.DirectoryPath + "\biblio.bin"
-        Dim StreamFile As FileStream = IO.File.Open(CUrrent_path, FileMode.Open)
+        Dim Current_path As String = My.Application.Info.DirectoryPath + "\biblio.bin"
+        Dim StreamFile As FileStream = IO.File.Open(Current_path, FileMode.Open)
         ' Replaces the whole in-memory collection with what is on disk. The list box is rebuilt
         ' from it right after, so both stay in step.
         Try

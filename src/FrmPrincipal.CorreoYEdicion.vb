@@ -16,10 +16,10 @@ Partial Public Class FrmPrincipal
         Dim mail_ As New CLF_Mail
         Dim mail_prio As Net.Mail.MailPriority
         Dim Send_mail As Boolean
-        Dim subJECT As String
+        Dim Asunto As String
         Dim AR As ArrayList
         Dim contact As Estructura_datos_nuevo_contacto
-        Dim MY_CLINT_SMTP As Structures.Email.CL_LANVALIO_Mail_config_client
+        Dim MY_CLIENT_SMTP As Structures.Email.CL_LANVALIO_Mail_config_client
         Dim FRMOPT As New ZenteDex.Functions.FrmOptions.CLF_FrmOptions
 
         'VERIFICAR SI CUENTA CON UNA CONEXIÓN DISPONIBLE PARA ENVIAR EL MENSAJE (ACCESO A INTERNET)
@@ -39,13 +39,13 @@ Partial Public Class FrmPrincipal
         End If
 
         ''comprobar que la configuración de cliente existe y está generada o no
-        MY_CLINT_SMTP = FRMOPT.F_deserializar_configuracion_mail_config_()
+        MY_CLIENT_SMTP = FRMOPT.F_deserializar_configuracion_mail_config_()
 
         My.Application.DoEvents()
 
         ' Only an undefined configuration needs handling. A defined configuration matches the
         ' second case and carries on past the Select.
-        Select Case MY_CLINT_SMTP.IsDefined
+        Select Case MY_CLIENT_SMTP.IsDefined
 
             Case False
                 FrmModalMsg.ShowDialog()
@@ -147,7 +147,7 @@ Partial Public Class FrmPrincipal
         ' Body layout: sender line, blank line, the text, then the optional extra message after
         ' three blank lines. Next come two CR LF, the optional instructions, four CR LF, and the
         ' download line followed by ClientWeb.TexE_mail.
-        MsgBody.Append(MY_CLINT_SMTP.MyName & " (" & MY_CLINT_SMTP.MyMail_direction & " ) te ha enviado un mensaje secreto desde ZenteDex Messenger.")
+        MsgBody.Append(MY_CLIENT_SMTP.MyName & " (" & MY_CLIENT_SMTP.MyMail_direction & " ) te ha enviado un mensaje secreto desde ZenteDex Messenger.")
 
         ' Chr(13) & Chr(10) is CR LF. Two in a row leave one blank line.
         MsgBody.Append(Chr(13) & Chr(10))
@@ -216,10 +216,10 @@ Partial Public Class FrmPrincipal
 
             ' With subject text T this gives "Tienes un nuevo mensaje secreto!  " + MyName + "
             ' dice: " + T. Without it the sender name follows "de:".
-            subJECT = "Tienes un nuevo mensaje secreto!  " & "" & MY_CLINT_SMTP.MyName & " dice: " & TextBoxSubject.Text
+            Asunto = "Tienes un nuevo mensaje secreto!  " & "" & MY_CLIENT_SMTP.MyName & " dice: " & TextBoxSubject.Text
         Else
 
-            subJECT = "Tienes un nuevo mensaje secreto!     de: " & "" & MY_CLINT_SMTP.MyName
+            Asunto = "Tienes un nuevo mensaje secreto!     de: " & "" & MY_CLIENT_SMTP.MyName
 
         End If
 
@@ -234,7 +234,7 @@ Partial Public Class FrmPrincipal
             If Respuesta = MsgBoxResult.Yes Then
 
                 ' If the user answers No, Send_mail stays False and nothing after the send runs.
-                Send_mail = mail_.SEND_MAIL(AR, MY_CLINT_SMTP, MsgBody, subJECT, mail_prio)
+                Send_mail = mail_.SEND_MAIL(AR, MY_CLIENT_SMTP, MsgBody, Asunto, mail_prio)
                 My.Application.DoEvents()
                 ' Only the confirmed unencoded send disables the send button here.
                 ' TimerStatusSendMail_Tick enables it again.
@@ -244,7 +244,7 @@ Partial Public Class FrmPrincipal
 
         ElseIf ButtonCodificar.Enabled = False Then
 
-            Send_mail = mail_.SEND_MAIL(AR, MY_CLINT_SMTP, MsgBody, subJECT, mail_prio)
+            Send_mail = mail_.SEND_MAIL(AR, MY_CLIENT_SMTP, MsgBody, Asunto, mail_prio)
             My.Application.DoEvents()
 
         End If
@@ -576,55 +576,55 @@ Partial Public Class FrmPrincipal
 
     Private Sub NegroToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NegroToolStripMenuItem1.Click
 
-        Dim SCript_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorblack)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorblack)
+        INSERT_STRING_SCRIPT(Script_S)
 
     End Sub
 
     Private Sub BlancoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlancoToolStripMenuItem.Click
 
-        Dim SCript_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorwhite)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorwhite)
+        INSERT_STRING_SCRIPT(Script_S)
 
     End Sub
 
     Private Sub DarkBlueToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DarkBlueToolStripMenuItem.Click
 
 
-        Dim SCript_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorblueblack)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorblueblack)
+        INSERT_STRING_SCRIPT(Script_S)
 
     End Sub
 
     Private Sub DarkSlateGrayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DarkSlateGrayToolStripMenuItem.Click
 
 
-        Dim SCript_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorddark)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorddark)
+        INSERT_STRING_SCRIPT(Script_S)
 
     End Sub
 
     Private Sub DarkGreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DarkGreenToolStripMenuItem.Click
 
 
-        Dim SCript_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorgreen)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_back_color_change(Biblioteca_tipos_script.E_change_back_color.backcolorgreen)
+        INSERT_STRING_SCRIPT(Script_S)
 
     End Sub
 
     Private Sub NaranjaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NaranjaToolStripMenuItem.Click
 
 
-        Dim SCript_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolororange)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolororange)
+        INSERT_STRING_SCRIPT(Script_S)
 
     End Sub
 
     Private Sub GrisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GrisToolStripMenuItem.Click
 
 
-        Dim SCript_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorgray)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorgray)
+        INSERT_STRING_SCRIPT(Script_S)
 
     End Sub
 
@@ -632,15 +632,15 @@ Partial Public Class FrmPrincipal
     Private Sub OroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OroToolStripMenuItem.Click
 
 
-        Dim SCript_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorgold)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorgold)
+        INSERT_STRING_SCRIPT(Script_S)
 
     End Sub
 
     Private Sub ToolStripMenuItemForeRed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemForeRed.Click
 
-        Dim SCript_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorred)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorred)
+        INSERT_STRING_SCRIPT(Script_S)
 
 
     End Sub
@@ -649,15 +649,15 @@ Partial Public Class FrmPrincipal
     Private Sub VerdeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerdeToolStripMenuItem.Click
 
 
-        Dim SCript_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorgreen)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorgreen)
+        INSERT_STRING_SCRIPT(Script_S)
 
 
     End Sub
 
     Private Sub AmarilloToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmarilloToolStripMenuItem.Click
-        Dim SCript_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecoloryellow)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecoloryellow)
+        INSERT_STRING_SCRIPT(Script_S)
 
 
     End Sub
@@ -666,16 +666,16 @@ Partial Public Class FrmPrincipal
     Private Sub AzulToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AzulToolStripMenuItem.Click
 
 
-        Dim SCript_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorblue)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorblue)
+        INSERT_STRING_SCRIPT(Script_S)
 
     End Sub
 
     Private Sub NegroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NegroToolStripMenuItem.Click
 
 
-        Dim SCript_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorblack)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorblack)
+        INSERT_STRING_SCRIPT(Script_S)
 
 
     End Sub
@@ -683,8 +683,8 @@ Partial Public Class FrmPrincipal
     Private Sub RosaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RosaToolStripMenuItem.Click
 
 
-        Dim SCript_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorpink)
-        INSERT_STRING_SCRIPT(SCript_S)
+        Dim Script_S As String = FScript.F_create_string_script_fore_color_change(Biblioteca_tipos_script.E_change_fore_color.forecolorpink)
+        INSERT_STRING_SCRIPT(Script_S)
 
 
     End Sub
@@ -759,7 +759,7 @@ Partial Public Class FrmPrincipal
     ''' is set, F_DECODIFICAR runs with True; if IsActionDecodify is set, F_CODIFICAR runs. When both
     ''' flags are set, both run in that order.
     ''' </summary>
-    Private Sub F_deshacer_ultima_accion_C_D(ByVal Motor As FrmPrincipal.Estuctura_variables_motor_codificacion)
+    Private Sub F_deshacer_ultima_accion_C_D(ByVal Motor As FrmPrincipal.Estructura_variables_motor_codificacion)
 
         If Motor.IsActionCodify = True Then
             F_DECODIFICAR(rTXT.Text, True)
@@ -797,10 +797,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "1.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -809,10 +809,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "2.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -824,10 +824,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "9.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -836,10 +836,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "3.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
 
     End Sub
@@ -849,10 +849,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "4.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
 
     End Sub
@@ -862,10 +862,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "5.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -874,10 +874,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "6.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -886,10 +886,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "7.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -898,10 +898,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "8.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -910,10 +910,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "10.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
 
     End Sub
@@ -923,10 +923,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "11.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -935,10 +935,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "12.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -947,10 +947,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "13.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -959,10 +959,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "14.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -971,10 +971,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "15.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -983,10 +983,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "16.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -995,10 +995,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "17.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -1007,10 +1007,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "18.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 
@@ -1019,10 +1019,10 @@ Partial Public Class FrmPrincipal
         Dim i As String
 
         i = "19.gif"
-        Dim Scrip_S As String
-        Scrip_S = FScript.F_create_string_script_emoti(i)
+        Dim Script_S As String
+        Script_S = FScript.F_create_string_script_emoti(i)
 
-        INSERT_STRING_SCRIPT(Scrip_S, Enumeracion_acciones_tipos_script.emoticon)
+        INSERT_STRING_SCRIPT(Script_S, Enumeracion_acciones_tipos_script.emoticon)
 
     End Sub
 

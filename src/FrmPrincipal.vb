@@ -89,7 +89,7 @@ Partial Public Class FrmPrincipal
     ''' This is a Public field, not a property, so outside code can replace it without the form
     ''' being told.
     ''' </summary>
-    Public Motor As Estuctura_variables_motor_codificacion
+    Public Motor As Estructura_variables_motor_codificacion
 
     ''' <summary>
     ''' This counter starts at 0 when the form is created, and each new instance of the form starts

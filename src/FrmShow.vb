@@ -83,12 +83,12 @@ Public Class FrmShow
 
     Private Sub ACTIVAR_SCRIPT(ByVal Script As CLR_resultado_busqueda_script)
 
-        Dim CLF_script_type_analisyst As New ZenteDex.Scripts.CLF_Scripts()
+        Dim CLF_script_type_analyst As New ZenteDex.Scripts.CLF_Scripts()
         Dim CLF_html_javascript As New ZenteDex.Html.Function.CLF_Html()
 
-        Dim SCriptNormalizado As String = F_normalize_script(Script.ScriptCadena)
+        Dim ScriptNormalizado As String = F_normalize_script(Script.ScriptCadena)
 
-        Value = Biblioteca_scripts(SCriptNormalizado)
+        Value = Biblioteca_scripts(ScriptNormalizado)
 
         Dim Path_string_javascript As String
         Dim Url_path_js As String
@@ -101,26 +101,26 @@ Public Class FrmShow
 
                 Case Scripts.CLF_Scripts.Enumeracion_acciones_tipos_script.fx_script
 
-                    Path_string_javascript = CLF_script_type_analisyst.F_result_Fx_JavaScript(Value)
+                    Path_string_javascript = CLF_script_type_analyst.F_result_Fx_JavaScript(Value)
                     Url_path_js = CLF_html_javascript.F_create_path_URL_JavaScript(Path_string_javascript)
-                    ParamaterHTML.ArrayScriptsJV.Add(Url_path_js)
+                    ParameterHTML.ArrayScriptsJV.Add(Url_path_js)
 
                 Case Scripts.CLF_Scripts.Enumeracion_acciones_tipos_script.glass_wall
-                    GlassWall.CountDown = CLF_script_type_analisyst.F_result_seconds_for_closed_Glass_Wall(Value)
+                    GlassWall.CountDown = CLF_script_type_analyst.F_result_seconds_for_closed_Glass_Wall(Value)
                     GlassWall.HayGlassWall = True
                     GlassWall.Duration = GlassWall.CountDown
                 Case Scripts.CLF_Scripts.Enumeracion_acciones_tipos_script.fore_color_changed
 
-                    ParamaterHTML.Fore_color_text = CLF_script_type_analisyst.F_Result_change_fore_color(Value)
+                    ParameterHTML.Fore_color_text = CLF_script_type_analyst.F_Result_change_fore_color(Value)
 
                 Case Scripts.CLF_Scripts.Enumeracion_acciones_tipos_script.back_color_changed
 
-                    ParamaterHTML.Background_color = CLF_script_type_analisyst.F_change_back_color(Value)
+                    ParameterHTML.Background_color = CLF_script_type_analyst.F_change_back_color(Value)
 
                 Case Scripts.CLF_Scripts.Enumeracion_acciones_tipos_script.emoticon
 
 
-                    emoti_insert_string = CLF_script_type_analisyst.F_insert_script_emoti_image(Value)
+                    emoti_insert_string = CLF_script_type_analyst.F_insert_script_emoti_image(Value)
                     RichTextBoxShow.SelectionStart = Script.InitialPos + Emoti_previsor
                     RichTextBoxShow.SelectionLength = 0
                     RichTextBoxShow.SelectedText = emoti_insert_string
@@ -183,22 +183,22 @@ Public Class FrmShow
 
                     Fonts.HayScript_size_font = True
 
-                    ParamaterHTML.Font_syze = CLF_script_type_analisyst.F_result_size_font(Value)
+                    ParameterHTML.Font_size = CLF_script_type_analyst.F_result_size_font(Value)
 
 
 
                 Case Scripts.CLF_Scripts.Enumeracion_acciones_tipos_script.type_font
 
                     Fonts.HayScript_type_font = True
-                    Fonts.NameFont = CLF_script_type_analisyst.F_result_name_type_font(Value)
+                    Fonts.NameFont = CLF_script_type_analyst.F_result_name_type_font(Value)
 
-                    ParamaterHTML.Font_family = CLF_script_type_analisyst.F_result_name_type_font(Value)
+                    ParameterHTML.Font_family = CLF_script_type_analyst.F_result_name_type_font(Value)
 
                 Case Scripts.CLF_Scripts.Enumeracion_acciones_tipos_script.auto_destruction_msg
 
 
                     Autodestruction.Hay_autodestruccion_msg = True
-                    Autodestruction.Seconds = CLF_script_type_analisyst.F_result_seconds_for_autodestruction_msg(Value)
+                    Autodestruction.Seconds = CLF_script_type_analyst.F_result_seconds_for_autodestruction_msg(Value)
                     If Autodestruction.Seconds > 0 Then
                         Autodestruction.countdown = Autodestruction.Seconds
                     End If
@@ -252,14 +252,14 @@ Public Class FrmShow
     End Structure
     Private Fonts As Estructura_scripts_tamaños_fuente
 
-    Private ParamaterHTML As New ZenteDex.Html.CLP_Page_configuration
+    Private ParameterHTML As New ZenteDex.Html.CLP_Page_configuration
 
 #End Region ' ================================
 
 #Region "Localizar cadenas en la cadena de resultados."
     Public Structure Estructura_basica_coordenadas
         Public Initial As Integer
-        Public Lengh As Integer
+        Public Length As Integer
         Public Final As Integer
 
     End Structure
@@ -288,7 +288,7 @@ Public Class FrmShow
 
         With Localizar_posicion_cadena
             .Initial = RichTextBoxShow.Find(Cadena.ToUpper, InitialPos, RichTextBoxFinds.WholeWord)
-            .Lengh = Cadena.Length
+            .Length = Cadena.Length
             .Final = Cadena.Length + .Initial
             If .Initial < 0 Then
                 .Final = 0
@@ -442,7 +442,7 @@ Public Class FrmShow
         Me.RichTextBoxShow.ForeColor = Color.Black
         Me.RichTextBoxShow.BackColor = Color.White
         Me.RichTextBoxShow.Font = New Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Point)
-        ParamaterHTML.ArrayScriptsJV.Clear()
+        ParameterHTML.ArrayScriptsJV.Clear()
         Autodestruction.countdown = 0
         Autodestruction.Hay_autodestruccion_msg = False
         Autodestruction.Seconds = 0
@@ -498,11 +498,11 @@ Public Class FrmShow
         Dim fore_color_text As New ZenteDex.Html.CSS.HTML_fore_color_tex
         Dim font_size As New ZenteDex.Html.CSS.HTML_font_size
 
-        With ParamaterHTML
+        With ParameterHTML
             .Background_color = Back_ground_page.White
             .Fore_color_text = fore_color_text.forecolorblack
             .Font_family = font_family.Arial_base
-            .Font_syze = font_size.FS_12
+            .Font_size = font_size.FS_12
         End With
 
 
@@ -521,9 +521,9 @@ Public Class FrmShow
         If Me.CheckBoxLNormalizarTexto.CheckState = CheckState.Checked Then
             Me.RichTextBoxResult.Text = S_borrar_cadenas_script(array_para_obtenido)
         End If
-        ParamaterHTML.ArrayTexBody = Me.RichTextBoxShow.Lines
+        ParameterHTML.ArrayTexBody = Me.RichTextBoxShow.Lines
 
-        Dim strhtml As String = CLF_stringresult_html.F_CREATE_DOCUMENT(ParamaterHTML)
+        Dim strhtml As String = CLF_stringresult_html.F_CREATE_DOCUMENT(ParameterHTML)
         Me.RichTextBoxNormalice.Text = strhtml
         Dim absPath As String = My.Application.Info.DirectoryPath
         absPath = Path.Combine(absPath, "javascript")
@@ -567,7 +567,7 @@ Public Class FrmShow
         Dim Estado As Estructura_basica_coordenadas = Localizar_posicion_cadena(Cadena.ToUpper, 25)
 
         RichTextBoxResult.SelectedText = Cadena & "localizada en pos: " & Estado.Initial & vbCrLf
-        RichTextBoxResult.SelectedText = "Longitud: " & Estado.Lengh & vbCrLf
+        RichTextBoxResult.SelectedText = "Longitud: " & Estado.Length & vbCrLf
         RichTextBoxResult.SelectedText = "Término de la cadena, en pos: " & Estado.Final & vbCrLf
 
     End Sub

@@ -4,7 +4,7 @@ Public Class CLP_Page_configuration
     Public Fore_color_text As String
 
     Public Font_family As String
-    Public Font_syze As String
+    Public Font_size As String
 
     Public ArrayTexBody() As String
     Public ArrayScriptsJV As New ArrayList

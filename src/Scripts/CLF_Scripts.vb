@@ -61,7 +61,7 @@ Public Class Biblioteca_tipos_script
 
 
     ''' <summary>
-    ''' A new member also needs an entry in F_create_scrips_FX and a branch in
+    ''' A new member also needs an entry in F_create_scripts_FX and a branch in
     ''' F_result_Fx_JavaScript. Without the branch its code maps to "error-script".
     ''' </summary>
     Public Enum E_fx_scripts As Integer
@@ -395,7 +395,7 @@ End Class
         Return start & " " & Enume.ToString & " " & endd
 
     End Function
-    Public Function F_create_string_autodestrucction_msg(ByVal Enume As Biblioteca_tipos_script.E_auto_destruction_msg) As String
+    Public Function F_create_string_autodestruction_msg(ByVal Enume As Biblioteca_tipos_script.E_auto_destruction_msg) As String
 
         Return start & " " & Enume.ToString & " " & endd
 
@@ -459,7 +459,7 @@ End Class
 
         Dim Entrada As Hashtable
 
-        Entrada = F_create_scrips_FX()
+        Entrada = F_create_scripts_FX()
 
         For Each F_fx As DictionaryEntry In Entrada
 
@@ -579,7 +579,7 @@ End Class
 
     '_________________________________________________create_scripts________________________
 
-    Private Function F_create_scrips_FX() As Hashtable
+    Private Function F_create_scripts_FX() As Hashtable
 
         ' Each builder lists its members by hand instead of looping over the enum. A new enum
         ' member stays out of the catalogue until an entry is added here.
@@ -1704,106 +1704,106 @@ End Class
     End Function
 
     ''' <summary>
-    ''' Secods starts at 0, so any code not listed returns 0, the same value as in_close_form. The
+    ''' Segundos starts at 0, so any code not listed returns 0, the same value as in_close_form. The
     ''' result alone does not separate the two. Example: in_45_seconds gives 45.
     ''' </summary>
     Public Function F_result_seconds_for_autodestruction_msg(ByVal Script As Estructura_logica_script) As Integer
 
-        Dim Secods As Integer
+        Dim Segundos As Integer
         Dim code As String
 
         code = Script.Code
 
         If code = Biblioteca_tipos_script.E_auto_destruction_msg.in_10_seconds.ToString Then
 
-            Secods = 10
+            Segundos = 10
 
         ElseIf code = Biblioteca_tipos_script.E_auto_destruction_msg.in_15_seconds.ToString Then
 
 
-            Secods = 15
+            Segundos = 15
 
         ElseIf code = Biblioteca_tipos_script.E_auto_destruction_msg.in_20_seconds.ToString Then
 
-            Secods = 20
+            Segundos = 20
 
         ElseIf code = Biblioteca_tipos_script.E_auto_destruction_msg.in_30_seconds.ToString Then
 
-            Secods = 30
+            Segundos = 30
 
         ElseIf code = Biblioteca_tipos_script.E_auto_destruction_msg.in_45_seconds.ToString Then
 
-            Secods = 45
+            Segundos = 45
 
         ElseIf code = Biblioteca_tipos_script.E_auto_destruction_msg.in_60_seconds.ToString Then
 
-            Secods = 60
+            Segundos = 60
         ElseIf code = Biblioteca_tipos_script.E_auto_destruction_msg.in_120_seconds.ToString Then
 
-            Secods = 120
+            Segundos = 120
 
         ElseIf code = Biblioteca_tipos_script.E_auto_destruction_msg.in_300_seconds.ToString Then
 
-            Secods = 300
+            Segundos = 300
 
         ElseIf code = Biblioteca_tipos_script.E_auto_destruction_msg.in_close_form.ToString Then
 
-            Secods = 0
+            Segundos = 0
 
         End If
 
-        Return Secods
+        Return Segundos
 
     End Function
 
 
     ''' <summary>
-    ''' Any code not listed returns 0, since Secods is then never assigned. Branch order does not
+    ''' Any code not listed returns 0, since Segundos is then never assigned. Branch order does not
     ''' matter because each test is whole-string equality, so glass_wall_10 never matches
     ''' glass_wall_120.
     ''' </summary>
     Public Function F_result_seconds_for_closed_Glass_Wall(ByVal Script As Estructura_logica_script) As Integer
 
-        Dim Secods As Integer
+        Dim Segundos As Integer
         Dim code As String
 
         code = Script.Code
 
         If code = Biblioteca_tipos_script.E_protected_glass_wall.glass_wall_10.ToString Then
 
-            Secods = 10
+            Segundos = 10
 
         ElseIf code = Biblioteca_tipos_script.E_protected_glass_wall.glass_wall_120.ToString Then
 
 
-            Secods = 120
+            Segundos = 120
 
         ElseIf code = Biblioteca_tipos_script.E_protected_glass_wall.glass_wall_15.ToString Then
 
-            Secods = 15
+            Segundos = 15
 
         ElseIf code = Biblioteca_tipos_script.E_protected_glass_wall.glass_wall_20.ToString Then
 
-            Secods = 20
+            Segundos = 20
 
         ElseIf code = Biblioteca_tipos_script.E_protected_glass_wall.glass_wall_30.ToString Then
 
-            Secods = 30
+            Segundos = 30
 
         ElseIf code = Biblioteca_tipos_script.E_protected_glass_wall.glass_wall_300.ToString Then
 
-            Secods = 300
+            Segundos = 300
 
         ElseIf code = Biblioteca_tipos_script.E_protected_glass_wall.glass_wall_45.ToString Then
 
-            Secods = 45
+            Segundos = 45
         ElseIf code = Biblioteca_tipos_script.E_protected_glass_wall.glass_wall_60.ToString Then
 
-            Secods = 60
+            Segundos = 60
 
         End If
 
-        Return Secods
+        Return Segundos
 
     End Function
 
@@ -1907,43 +1907,43 @@ End Class
 
         Dim Res_color As String
 
-        Dim COLLECCION As New HTML_fore_color_tex
+        Dim COLECCION As New HTML_fore_color_tex
 
         Dim code As String = script.Code
 
         If code = Biblioteca_tipos_script.E_change_fore_color.forecolororange.ToString Then
 
-            Res_color = COLLECCION.forecolororange
+            Res_color = COLECCION.forecolororange
 
         ElseIf code = Biblioteca_tipos_script.E_change_fore_color.forecolorgold.ToString Then
 
-            Res_color = COLLECCION.forecolorgold
+            Res_color = COLECCION.forecolorgold
         ElseIf code = Biblioteca_tipos_script.E_change_fore_color.forecolorgray.ToString Then
 
-            Res_color = COLLECCION.forecolorgrey
+            Res_color = COLECCION.forecolorgrey
         ElseIf code = Biblioteca_tipos_script.E_change_fore_color.forecolorred.ToString Then
 
-            Res_color = COLLECCION.forecolorred
+            Res_color = COLECCION.forecolorred
 
         ElseIf code = Biblioteca_tipos_script.E_change_fore_color.forecolorgreen.ToString Then
 
-            Res_color = COLLECCION.forecolorgreen
+            Res_color = COLECCION.forecolorgreen
         ElseIf code = Biblioteca_tipos_script.E_change_fore_color.forecolorblue.ToString Then
 
-            Res_color = COLLECCION.forecolorblue
+            Res_color = COLECCION.forecolorblue
 
         ElseIf code = Biblioteca_tipos_script.E_change_fore_color.forecoloryellow.ToString Then
 
-            Res_color = COLLECCION.forecoloryellow
+            Res_color = COLECCION.forecoloryellow
         ElseIf code = Biblioteca_tipos_script.E_change_fore_color.forecolorblack.ToString Then
 
-            Res_color = COLLECCION.forecolorblack
+            Res_color = COLECCION.forecolorblack
         ElseIf code = Biblioteca_tipos_script.E_change_fore_color.forecolorpink.ToString Then
 
-            Res_color = COLLECCION.forecolorpink
+            Res_color = COLECCION.forecolorpink
         Else
 
-            Res_color = COLLECCION.forecolorblack
+            Res_color = COLECCION.forecolorblack
 
         End If
         Return Res_color
@@ -1958,30 +1958,30 @@ End Class
 
         Dim Res_color As String
 
-        Dim COLLECCION As New HTML_back_ground_page
+        Dim COLECCION As New HTML_back_ground_page
 
         Dim code As String = script.Code
 
         If code = Biblioteca_tipos_script.E_change_back_color.backcolorblack.ToString Then
 
-            Res_color = COLLECCION.Black
+            Res_color = COLECCION.Black
 
         ElseIf code = Biblioteca_tipos_script.E_change_back_color.backcolorblueblack.ToString Then
 
-            Res_color = COLLECCION.Blue
+            Res_color = COLECCION.Blue
         ElseIf code = Biblioteca_tipos_script.E_change_back_color.backcolorddark.ToString Then
 
-            Res_color = COLLECCION.DarkSlateGray
+            Res_color = COLECCION.DarkSlateGray
         ElseIf code = Biblioteca_tipos_script.E_change_back_color.backcolorgreen.ToString Then
 
-            Res_color = COLLECCION.DarkGreen
+            Res_color = COLECCION.DarkGreen
 
         ElseIf code = Biblioteca_tipos_script.E_change_back_color.backcolorwhite.ToString Then
 
-            Res_color = COLLECCION.White
+            Res_color = COLECCION.White
         Else
 
-            Res_color = COLLECCION.White
+            Res_color = COLECCION.White
 
         End If
         Return Res_color

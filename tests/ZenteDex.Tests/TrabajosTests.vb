@@ -87,7 +87,7 @@ Public Class TrabajosTests
                    F.ButtonCodificar.PerformClick()
                    F.ButtonDeshacer_C_D.PerformClick()
                    Assert.Equal("hola mundo", F.rTXT.Text)
-                   GetType(ZenteDex.FrmPrincipal).GetMethod("F_deshacer_ultima_accion_C_D", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F, {New ZenteDex.FrmPrincipal.Estuctura_variables_motor_codificacion})
+                   GetType(ZenteDex.FrmPrincipal).GetMethod("F_deshacer_ultima_accion_C_D", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F, {New ZenteDex.FrmPrincipal.Estructura_variables_motor_codificacion})
                    Assert.Equal("No hay acciones para deshacer.", F.ToolStripStatusLabelInfor.Text)
                End Sub)
     End Sub

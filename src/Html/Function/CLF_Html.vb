@@ -21,7 +21,7 @@ Public Class CLF_Html
             .Append("<head>" & vbCrLf)
             .Append("<style type=" + dc + "text/css" + dc + ">" & vbCrLf & vbCrLf _
                      & vbCrLf & vbCrLf & vbCrLf)
-            .Append("body,td,th {" + P.Fore_color_text + P.Font_family + P.Font_syze + "}" & vbCrLf)
+            .Append("body,td,th {" + P.Fore_color_text + P.Font_family + P.Font_size + "}" & vbCrLf)
             .Append("body  {" + P.Background_color + vbCrLf)
             .Append("</style>" & vbCrLf)
             .Append("</head>" & vbCrLf)
