@@ -134,7 +134,7 @@ Module Carga
         With FrmOptions
             If P_CLAVE_ACCESO.ISProtected = True Then
                 .CheckBoxPasswordApplication.CheckState = CheckState.Checked
-                .TextBoxPasswordApplication.Text = P_CLAVE_ACCESO.ClaveiD.ToString.ToUpper
+                .TextBoxPasswordApplication.Text = P_CLAVE_ACCESO.ClaveiD.ToUpper
                 .TextBoxPasswordApplication.Enabled = False
             Else
                 .CheckBoxPasswordApplication.CheckState = CheckState.Unchecked

@@ -22,59 +22,59 @@ Partial Class FSerialization
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.ButtonCrearMailUser = New System.Windows.Forms.Button
+        Me.ButtonClose = New System.Windows.Forms.Button
+        Me.TextBoxMailUser = New System.Windows.Forms.TextBox
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.ButtonShowDialog = New System.Windows.Forms.Button
         Me.ButtonCrearBiblioContacts = New System.Windows.Forms.Button
         Me.TextBoxBiblioBin = New System.Windows.Forms.TextBox
-        Me.Button4 = New System.Windows.Forms.Button
+        Me.ButtonCrearAudioConfig = New System.Windows.Forms.Button
         Me.TextBoxAudioConfig = New System.Windows.Forms.TextBox
         Me.TextBoxBiblioPerfil = New System.Windows.Forms.TextBox
-        Me.Button5 = New System.Windows.Forms.Button
+        Me.ButtonCrearBiblioPerfil = New System.Windows.Forms.Button
         Me.ButtonPassword = New System.Windows.Forms.Button
         Me.TextBoxPassword = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
-        'Button1
+        'ButtonCrearMailUser
         '
-        Me.Button1.Location = New System.Drawing.Point(24, 12)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(164, 20)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "Crear mail user"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.ButtonCrearMailUser.Location = New System.Drawing.Point(24, 12)
+        Me.ButtonCrearMailUser.Name = "ButtonCrearMailUser"
+        Me.ButtonCrearMailUser.Size = New System.Drawing.Size(164, 20)
+        Me.ButtonCrearMailUser.TabIndex = 0
+        Me.ButtonCrearMailUser.Text = "Crear mail user"
+        Me.ButtonCrearMailUser.UseVisualStyleBackColor = True
         '
-        'Button2
+        'ButtonClose
         '
-        Me.Button2.Location = New System.Drawing.Point(293, 188)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(116, 32)
-        Me.Button2.TabIndex = 1
-        Me.Button2.Text = "Cerrar"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.ButtonClose.Location = New System.Drawing.Point(293, 188)
+        Me.ButtonClose.Name = "ButtonClose"
+        Me.ButtonClose.Size = New System.Drawing.Size(116, 32)
+        Me.ButtonClose.TabIndex = 1
+        Me.ButtonClose.Text = "Cerrar"
+        Me.ButtonClose.UseVisualStyleBackColor = True
         '
-        'TextBox1
+        'TextBoxMailUser
         '
-        Me.TextBox1.Location = New System.Drawing.Point(194, 12)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(215, 20)
-        Me.TextBox1.TabIndex = 2
-        Me.TextBox1.Text = "mailuser.bin"
+        Me.TextBoxMailUser.Location = New System.Drawing.Point(194, 12)
+        Me.TextBoxMailUser.Name = "TextBoxMailUser"
+        Me.TextBoxMailUser.Size = New System.Drawing.Size(215, 20)
+        Me.TextBoxMailUser.TabIndex = 2
+        Me.TextBoxMailUser.Text = "mailuser.bin"
         '
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         '
-        'Button3
+        'ButtonShowDialog
         '
-        Me.Button3.Location = New System.Drawing.Point(171, 188)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(116, 32)
-        Me.Button3.TabIndex = 3
-        Me.Button3.Text = "Shw dialog"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.ButtonShowDialog.Location = New System.Drawing.Point(171, 188)
+        Me.ButtonShowDialog.Name = "ButtonShowDialog"
+        Me.ButtonShowDialog.Size = New System.Drawing.Size(116, 32)
+        Me.ButtonShowDialog.TabIndex = 3
+        Me.ButtonShowDialog.Text = "Shw dialog"
+        Me.ButtonShowDialog.UseVisualStyleBackColor = True
         '
         'ButtonCrearBiblioContacts
         '
@@ -93,14 +93,14 @@ Partial Class FSerialization
         Me.TextBoxBiblioBin.TabIndex = 5
         Me.TextBoxBiblioBin.Text = "biblio.bin"
         '
-        'Button4
+        'ButtonCrearAudioConfig
         '
-        Me.Button4.Location = New System.Drawing.Point(24, 64)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(164, 20)
-        Me.Button4.TabIndex = 6
-        Me.Button4.Text = "Crear audio config"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.ButtonCrearAudioConfig.Location = New System.Drawing.Point(24, 64)
+        Me.ButtonCrearAudioConfig.Name = "ButtonCrearAudioConfig"
+        Me.ButtonCrearAudioConfig.Size = New System.Drawing.Size(164, 20)
+        Me.ButtonCrearAudioConfig.TabIndex = 6
+        Me.ButtonCrearAudioConfig.Text = "Crear audio config"
+        Me.ButtonCrearAudioConfig.UseVisualStyleBackColor = True
         '
         'TextBoxAudioConfig
         '
@@ -118,14 +118,14 @@ Partial Class FSerialization
         Me.TextBoxBiblioPerfil.TabIndex = 8
         Me.TextBoxBiblioPerfil.Text = "biblioperfil.bin"
         '
-        'Button5
+        'ButtonCrearBiblioPerfil
         '
-        Me.Button5.Location = New System.Drawing.Point(24, 90)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(164, 20)
-        Me.Button5.TabIndex = 9
-        Me.Button5.Text = "biblioteca perfiles"
-        Me.Button5.UseVisualStyleBackColor = True
+        Me.ButtonCrearBiblioPerfil.Location = New System.Drawing.Point(24, 90)
+        Me.ButtonCrearBiblioPerfil.Name = "ButtonCrearBiblioPerfil"
+        Me.ButtonCrearBiblioPerfil.Size = New System.Drawing.Size(164, 20)
+        Me.ButtonCrearBiblioPerfil.TabIndex = 9
+        Me.ButtonCrearBiblioPerfil.Text = "biblioteca perfiles"
+        Me.ButtonCrearBiblioPerfil.UseVisualStyleBackColor = True
         '
         'ButtonPassword
         '
@@ -151,33 +151,33 @@ Partial Class FSerialization
         Me.ClientSize = New System.Drawing.Size(431, 239)
         Me.Controls.Add(Me.ButtonPassword)
         Me.Controls.Add(Me.TextBoxPassword)
-        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.ButtonCrearBiblioPerfil)
         Me.Controls.Add(Me.TextBoxBiblioPerfil)
         Me.Controls.Add(Me.TextBoxAudioConfig)
-        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.ButtonCrearAudioConfig)
         Me.Controls.Add(Me.TextBoxBiblioBin)
         Me.Controls.Add(Me.ButtonCrearBiblioContacts)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.ButtonShowDialog)
+        Me.Controls.Add(Me.TextBoxMailUser)
+        Me.Controls.Add(Me.ButtonClose)
+        Me.Controls.Add(Me.ButtonCrearMailUser)
         Me.Name = "FSerialization"
         Me.Text = "FSerialization"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonCrearMailUser As System.Windows.Forms.Button
+    Friend WithEvents ButtonClose As System.Windows.Forms.Button
+    Friend WithEvents TextBoxMailUser As System.Windows.Forms.TextBox
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents ButtonShowDialog As System.Windows.Forms.Button
     Friend WithEvents ButtonCrearBiblioContacts As System.Windows.Forms.Button
     Friend WithEvents TextBoxBiblioBin As System.Windows.Forms.TextBox
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents ButtonCrearAudioConfig As System.Windows.Forms.Button
     Friend WithEvents TextBoxAudioConfig As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxBiblioPerfil As System.Windows.Forms.TextBox
-    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonCrearBiblioPerfil As System.Windows.Forms.Button
     Friend WithEvents ButtonPassword As System.Windows.Forms.Button
     Friend WithEvents TextBoxPassword As System.Windows.Forms.TextBox
 End Class

@@ -22,7 +22,7 @@ Public Class FSerialization
     Dim Srlz As New BinaryFormatter
     Dim Stream As FileStream
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub ButtonClose_Click(sender As Object, e As EventArgs) Handles ButtonClose.Click
         ' Hiding keeps the form instance and its edited file names.
         Me.Hide()
     End Sub
@@ -32,23 +32,23 @@ Public Class FSerialization
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub ButtonCrearMailUser_Click(sender As Object, e As EventArgs) Handles ButtonCrearMailUser.Click
         Dim fileName As String
 
-        Dim CL_LANVALIO_Mail_direction_ As New CL_LANVALIO_Mail_config_client
-        With CL_LANVALIO_Mail_direction_
+        Dim Mail_config As New CL_LANVALIO_Mail_config_client
+        With Mail_config
             .IsDefined = False
             .MyMail_direction = "ejemplo@hotmail.com"
             .MyName = "Nombre"
         End With
-        fileName = TextBox1.Text
+        fileName = TextBoxMailUser.Text
 
         ' The text box holds only a file name; "mailuser.bin" becomes the program folder plus
         ' "\mailuser.bin".
         Dim ruta = My.Application.Info.DirectoryPath & "\" & fileName
         ' File.Create replaces any existing file of that name with these defaults.
         Stream = File.Create(ruta)
-        Srlz.Serialize(Stream, CL_LANVALIO_Mail_direction_)
+        Srlz.Serialize(Stream, Mail_config)
         Stream.Close()
 
         With OpenFileDialog1
@@ -58,7 +58,7 @@ Public Class FSerialization
         End With
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub ButtonShowDialog_Click(sender As Object, e As EventArgs) Handles ButtonShowDialog.Click
         With OpenFileDialog1
             .InitialDirectory = My.Application.Info.DirectoryPath
             .ShowDialog()
@@ -86,7 +86,7 @@ Public Class FSerialization
         End With
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub ButtonCrearAudioConfig_Click(sender As Object, e As EventArgs) Handles ButtonCrearAudioConfig.Click
         Dim Audio_config As New CL_LANVALIO_Sounds_system
         With Audio_config
             .No_Sounds = False
@@ -110,7 +110,7 @@ Public Class FSerialization
 
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+    Private Sub ButtonCrearBiblioPerfil_Click(sender As Object, e As EventArgs) Handles ButtonCrearBiblioPerfil.Click
         ' Written as newly constructed, with no fields set here.
         Dim Perfiles_config As New LANVALIO_Biblioteca_perfiles
         Dim fileName = TextBoxBiblioPerfil.Text

@@ -204,8 +204,8 @@ Public Class TrabajosTests
         EnHilo(Sub()
                    Dim Herramienta = ZenteDex.My.Forms.FSerialization
                    Herramienta.Show()
-                   Dim Cajas = {Herramienta.TextBox1, Herramienta.TextBoxBiblioBin, Herramienta.TextBoxAudioConfig, Herramienta.TextBoxBiblioPerfil, Herramienta.TextBoxPassword}
-                   Dim Botones = {Herramienta.Button1, Herramienta.ButtonCrearBiblioContacts, Herramienta.Button4, Herramienta.Button5, Herramienta.ButtonPassword}
+                   Dim Cajas = {Herramienta.TextBoxMailUser, Herramienta.TextBoxBiblioBin, Herramienta.TextBoxAudioConfig, Herramienta.TextBoxBiblioPerfil, Herramienta.TextBoxPassword}
+                   Dim Botones = {Herramienta.ButtonCrearMailUser, Herramienta.ButtonCrearBiblioContacts, Herramienta.ButtonCrearAudioConfig, Herramienta.ButtonCrearBiblioPerfil, Herramienta.ButtonPassword}
                    Dim Tipos = {GetType(ZenteDex.Structures.Email.CL_LANVALIO_Mail_config_client), GetType(ZenteDex.Structures.CL_LANVALIO_BiblioContacts), GetType(ZenteDex.Structures.Audio.CL_LANVALIO_Sounds_system), GetType(ZenteDex.Structures.Perfiles.LANVALIO_Biblioteca_perfiles), GetType(ZenteDex.Structures.Clave.CL_LANVALIO_ClaveAcceso)}
                    For I As Integer = 0 To 4
                        Cajas(I).Text = "prueba" & I & ".bin"
