@@ -458,7 +458,7 @@ Partial Public Class FrmPrincipal
 
     ''' <summary>
     ''' Splits the encrypted text into lines of at most 50 characters, each ending in a carriage
-    ''' return (Chr(13)). For 120 characters this gives 50 + 50 + 20, with three line breaks. Text
+    ''' return (vbCr). For 120 characters this gives 50 + 50 + 20, with three line breaks. Text
     ''' of 50 characters or fewer is returned unchanged, with no break added.
     ''' </summary>
     Private Function F_Normalizar_texto_codificado(ByVal Texto As String) As String
@@ -495,7 +495,7 @@ Partial Public Class FrmPrincipal
                             .SelectionStart = PosiciónSubCadena
                             .SelectionLength = Bloque 'Deseamos seleccionar un bloque completo
                             Subcadena = .SelectedText
-                            Cadena.Append(Subcadena & Chr(13))
+                            Cadena.Append(Subcadena & vbCr)
 
                             ' Selección topada a 50 caracteres:
 
@@ -511,7 +511,7 @@ Partial Public Class FrmPrincipal
                             .SelectionStart = PosiciónSubCadena
                             .SelectionLength = LongitudCadena 'Deseamos seleccionar lo que nos resta
                             Subcadena = .SelectedText
-                            Cadena.Append(Subcadena & Chr(13))
+                            Cadena.Append(Subcadena & vbCr)
 
                             ' Selección topada a 50 caracteres:
 

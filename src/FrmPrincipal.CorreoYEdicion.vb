@@ -149,9 +149,9 @@ Partial Public Class FrmPrincipal
         ' download line followed by ClientWeb.TexE_mail.
         MsgBody.Append(MY_CLIENT_SMTP.MyName & " (" & MY_CLIENT_SMTP.MyMail_direction & " ) te ha enviado un mensaje secreto desde ZenteDex Messenger.")
 
-        ' Chr(13) & Chr(10) is CR LF. Two in a row leave one blank line.
-        MsgBody.Append(Chr(13) & Chr(10))
-        MsgBody.Append(Chr(13) & Chr(10))
+        ' Two vbCrLf in a row leave one blank line.
+        MsgBody.Append(vbCrLf)
+        MsgBody.Append(vbCrLf)
 
         ' rTXT.Text is plain text, so RichTextBox formatting is not sent. Inserted script codes
         ' are part of the text and are sent.
@@ -159,39 +159,39 @@ Partial Public Class FrmPrincipal
 
         If CheckBoxAdtionalMsg.CheckState = CheckState.Checked Then
 
-            MsgBody.Append(Chr(13) & Chr(10))
-            MsgBody.Append(Chr(13) & Chr(10))
-            MsgBody.Append(Chr(13) & Chr(10))
-            MsgBody.Append(Chr(13) & Chr(10))
+            MsgBody.Append(vbCrLf)
+            MsgBody.Append(vbCrLf)
+            MsgBody.Append(vbCrLf)
+            MsgBody.Append(vbCrLf)
             MsgBody.Append("Mensaje adicional:")
-            MsgBody.Append(Chr(13) & Chr(10))
+            MsgBody.Append(vbCrLf)
             MsgBody.Append(RichTextBoxAddAditionalMsg.Text)
 
         End If
 
-        MsgBody.Append(Chr(13) & Chr(10))
-        MsgBody.Append(Chr(13) & Chr(10))
+        MsgBody.Append(vbCrLf)
+        MsgBody.Append(vbCrLf)
 
         If CheckBoxInstructions.CheckState = CheckState.Checked Then
 
 
-            MsgBody.Append("Instrucciones para leer el mensaje:" & Chr(13) & Chr(10))
-            MsgBody.Append("Para decodificar este mensaje, necesitas el programa ZenteDex Messenger." & Chr(13) & Chr(10))
-            MsgBody.Append("1) Copia el mensaje cifrado." & Chr(13) & Chr(10))
-            MsgBody.Append("2) Pégalo en la caja de texto de ZenteDex Messenger" & Chr(13) & Chr(10))
-            MsgBody.Append("3) ¡Necesitarás saber el password de decodificación! Sólo la persona que creó este mensaje lo conoce." & Chr(13) & Chr(10))
+            MsgBody.Append("Instrucciones para leer el mensaje:" & vbCrLf)
+            MsgBody.Append("Para decodificar este mensaje, necesitas el programa ZenteDex Messenger." & vbCrLf)
+            MsgBody.Append("1) Copia el mensaje cifrado." & vbCrLf)
+            MsgBody.Append("2) Pégalo en la caja de texto de ZenteDex Messenger" & vbCrLf)
+            MsgBody.Append("3) ¡Necesitarás saber el password de decodificación! Sólo la persona que creó este mensaje lo conoce." & vbCrLf)
 
         End If
 
 
-        MsgBody.Append(Chr(13) & Chr(10))
-        MsgBody.Append(Chr(13) & Chr(10))
-        MsgBody.Append(Chr(13) & Chr(10))
-        MsgBody.Append(Chr(13) & Chr(10))
+        MsgBody.Append(vbCrLf)
+        MsgBody.Append(vbCrLf)
+        MsgBody.Append(vbCrLf)
+        MsgBody.Append(vbCrLf)
 
 
         MsgBody.Append("Para descifrar este mensaje necesitas el software ZenteDex Messenger. Descargalo GRATIS desde http://www.mensajero.example")
-        MsgBody.Append(Chr(13) & Chr(10))
+        MsgBody.Append(vbCrLf)
         MsgBody.Append(ClientWeb.TexE_mail) ' link del software...
 
         ' Indexes 0, 1 and 2 map to Low, Normal and High. With no selection (-1) mail_prio keeps
